@@ -1,0 +1,2 @@
+Partial Class MailboxDS
+End Class

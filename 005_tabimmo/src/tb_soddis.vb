@@ -1,0 +1,49 @@
+Imports System.Data.OleDb
+Imports System.Data.SqlTypes
+Imports System.Object
+Imports System.Windows
+Imports System
+Imports System.Math
+Imports Microsoft.VisualBasic
+Imports System.Data.dataview
+Public Class tb_soddis
+
+    Public AZI_codice As String
+    Public AZI_user As String
+    Private Sub tb_soddis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        G_azi = AZI_codice
+        ' Must run before the connection string below is built, because it reads G_dir.
+        assegnadir()
+        Me.TB_SODDISTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + G_dir + "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
+        Me.TB_SODDISTableAdapter.Fill(Me.TB_soddis_DS.TB_SODDIS)
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
+        ' Commits the cell still being edited, so Update sees its value.
+        TBSODDISBindingSource.EndEdit()
+        Dim max As Integer
+        Try
+            max = TBSODDISBindingSource.Count
+        Catch ex As Exception
+            max = -1
+        End Try
+        If max < 0 Then
+            Exit Sub
+        End If
+        max = max - 1
+        ' A negative ID marks a row the database has not numbered yet. Only the last grid row is
+        ' checked.
+        If grd.Item("ID", max).Value < 0 Then
+            TBSODDISBindingSource.RemoveCurrent()
+            TBSODDISBindingSource.EndEdit()
+        End If
+        Me.TB_SODDISTableAdapter.Update(Me.TB_soddis_DS)
+        ' Marks all rows unchanged, so the next save does not send them again.
+        Me.TB_soddis_DS.AcceptChanges()
+
+    End Sub
+
+    Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click
+        Help.ShowHelp(Parent, "c:\brinebex.net\Help\gs_crm.chm", "soddisfazione.html")
+    End Sub
+End Class
