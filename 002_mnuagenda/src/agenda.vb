@@ -1297,7 +1297,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
         rs.AddNew()
         rs.Fields("LOG_UTENTE").Value = AZI_user
         rs.Fields("LOG_DATA").Value = FormatDateTime(Today, vbShortDate)
-        rs.Fields("LOG_ORA").Value = FormatDateTime(TimeOfDay, vbShortTime)
+        rs.Fields("LOG_ORA").Value = FormatDateTime(DateAndTime.TimeOfDay, vbShortTime)
         ' Only the first 50 characters of the description are stored.
         rs.Fields("LOG_DES").Value = Mid(descri, 1, 50)
         rs.Update()
