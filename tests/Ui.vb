@@ -11,7 +11,8 @@ Public NotInheritable Class Ui
     ''' </summary>
     Public Shared Function Run(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK, Optional ByVal onDialog As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
-        Dim handled As New HashSet(Of Form)
+        ' Windows already open (the modal window that a nested call runs inside) are left alone.
+        Dim handled As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim t As New Timer With {.Interval = 30}
         AddHandler t.Tick, Sub()
                                For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())

@@ -163,4 +163,21 @@ Module Module1
         rs1.Close()
         db1.Close()
     End Sub
+    ''' <summary>
+    ''' Writes what the controls bound to bs show into its current row, as EndEdit does on Windows and
+    ''' not on Mono; a value that does not parse is left out. On Mono a control never shown has no
+    ''' handle and its binding stays idle, so its value is copied as it is.
+    ''' </summary>
+    Public Sub scrivi_campi(ByVal bs As BindingSource)
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            Try
+                If b.IsBinding Then
+                    b.WriteValue()
+                Else
+                    CType(bs.Current, DataRowView)(b.BindingMemberInfo.BindingField) = CallByName(b.Control, b.PropertyName, CallType.Get)
+                End If
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
 End Module

@@ -214,7 +214,7 @@ Partial Class nota
         '
         Me.fl_svolto.AutoSize = True
         Me.fl_svolto.BackColor = System.Drawing.Color.Transparent
-        Me.fl_svolto.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CONTATTIBindingSource, "CO_SVOLTO", True))
+        Me.fl_svolto.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CONTATTIBindingSource, "CO_SVOLTO", True))
         Me.fl_svolto.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fl_svolto.ForeColor = System.Drawing.Color.Navy
         Me.fl_svolto.Location = New System.Drawing.Point(320, 22)

@@ -67,6 +67,7 @@ Partial Public Class appuntamenti
             ' The log entry is written before the contact update, so it exists even if the update
             ' throws.
             agg_log("Ins.Con.:" & Mid(desric.Text, 1, 40) & " " & editCO_RICHI.Text)
+            scrivi_campi(Me.CONTATTIBindingSource)
             Me.CONTATTIBindingSource.EndEdit()
             Me.CONTATTITableAdapter.Update(Me.ContattiDS.CONTATTI)
             Me.ContattiDS.AcceptChanges()
@@ -79,6 +80,7 @@ Partial Public Class appuntamenti
                 wcoid = CInt(coid.Text)
                 'ripristino sostituzione 9999 con ""
                 editCO_RIC.Text = ""
+                scrivi_campi(Me.CONTATTIBindingSource)
                 Me.CONTATTIBindingSource.EndEdit()
                 Me.CONTATTITableAdapter.Update(Me.ContattiDS.CONTATTI)
                 Me.ContattiDS.AcceptChanges()
@@ -104,6 +106,7 @@ Partial Public Class appuntamenti
                 editPLID2.Text = editCO_ID.Text
                 editPLBOOK1.Text = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
                 editPLBOOK2.Text = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_FIN2.Text, 1, 2) & ":" & Mid(editCO_FIN2.Text, 4, 2)
+                scrivi_campi(Me.PLANBindingSource)
                 Me.PLANBindingSource.EndEdit()
                 Me.PLANTableAdapter.Update(Me.PlanDS.PLAN)
                 Me.PlanDS.AcceptChanges()
@@ -114,7 +117,8 @@ Partial Public Class appuntamenti
             MsgBox("Nuovo appuntamento inserito")
             disable_campi()
             ' A form opened in the "NUOVO" state closes after a single insert.
-            If P_stato = "NUOVO" Then
+            If P_stato = "ANNULLA" Then
+                P_stato = "NUOVO"
                 Me.Hide()
                 disable_campi()
                 Exit Sub
@@ -155,6 +159,7 @@ Partial Public Class appuntamenti
             ' A failed contact update is only reported. The PLAN update and the log entry still
             ' run.
             Try
+                scrivi_campi(Me.CONTATTIBindingSource)
                 Me.CONTATTIBindingSource.EndEdit()
                 Me.CONTATTITableAdapter.Update(Me.ContattiDS.CONTATTI)
                 Me.ContattiDS.AcceptChanges()
@@ -166,6 +171,7 @@ Partial Public Class appuntamenti
             Me.PLANTableAdapter.FillPLID(Me.PlanDS.PLAN, P_COID)
             editPLBOOK1.Text = wpla
             editPLBOOK2.Text = wid
+            scrivi_campi(Me.PLANBindingSource)
             Me.PLANBindingSource.EndEdit()
             Me.PLANTableAdapter.Update(Me.PlanDS.PLAN)
             Me.PlanDS.AcceptChanges()

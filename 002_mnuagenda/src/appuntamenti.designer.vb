@@ -303,7 +303,7 @@ Partial Class appuntamenti
         '
         Me.editCO_SVOLTO.AutoSize = True
         Me.editCO_SVOLTO.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.editCO_SVOLTO.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CONTATTIBindingSource, "CO_SVOLTO", True))
+        Me.editCO_SVOLTO.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CONTATTIBindingSource, "CO_SVOLTO", True))
         Me.editCO_SVOLTO.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.editCO_SVOLTO.ForeColor = System.Drawing.Color.Navy
         Me.editCO_SVOLTO.Location = New System.Drawing.Point(720, 20)
@@ -356,7 +356,7 @@ Partial Class appuntamenti
         '
         Me.editCO_ANNULATO.AutoSize = True
         Me.editCO_ANNULATO.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.editCO_ANNULATO.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CONTATTIBindingSource, "CO_ANNULLATO", True))
+        Me.editCO_ANNULATO.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CONTATTIBindingSource, "CO_ANNULLATO", True))
         Me.editCO_ANNULATO.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.editCO_ANNULATO.ForeColor = System.Drawing.Color.Navy
         Me.editCO_ANNULATO.Location = New System.Drawing.Point(810, 20)
@@ -391,7 +391,7 @@ Partial Class appuntamenti
         '
         Me.editCO_CONFAPP.AutoSize = True
         Me.editCO_CONFAPP.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.editCO_CONFAPP.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CONTATTIBindingSource, "CO_CONFAPP", True))
+        Me.editCO_CONFAPP.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CONTATTIBindingSource, "CO_CONFAPP", True))
         Me.editCO_CONFAPP.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.editCO_CONFAPP.ForeColor = System.Drawing.Color.Navy
         Me.editCO_CONFAPP.Location = New System.Drawing.Point(600, 20)
