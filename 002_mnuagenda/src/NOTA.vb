@@ -258,6 +258,7 @@ Public Class nota
             enable_campi()
             binda_campi()
             Me.CONTATTIBindingSource.AddNew()
+            Me.CONTATTIBindingSource.MoveLast() ' on Mono AddNew leaves the old row current
             G_contnuo = True
             G_contvis = False
             ' The new row's bound fields are cleared, then filled with the caller's day, start
@@ -347,6 +348,7 @@ Public Class nota
         enable_campi()
         binda_campi()
         Me.CONTATTIBindingSource.AddNew()
+        Me.CONTATTIBindingSource.MoveLast() ' on Mono AddNew leaves the old row current
         G_contnuo = True
         G_contvis = False
         editCO_RIC.Text = ""
@@ -411,6 +413,7 @@ Public Class nota
             End If
             ' The log is written before the update, so a log row exists even if the update fails.
             agg_log("Ins.Con.:")
+            scrivi_campi(Me.CONTATTIBindingSource)
             Me.CONTATTIBindingSource.EndEdit()
             CONTATTITableAdapter.Update(Me.ContattiDS.CONTATTI)
             Me.ContattiDS.AcceptChanges()
@@ -423,6 +426,7 @@ Public Class nota
                 Me.CONTATTITableAdapter.FillRIC(Me.ContattiDS.CONTATTI, CDate(codapp))
                 id_contatto = coid.Text
                 editCO_RIC.Text = ""
+                scrivi_campi(Me.CONTATTIBindingSource)
                 Me.CONTATTIBindingSource.EndEdit()
                 CONTATTITableAdapter.Update(Me.ContattiDS.CONTATTI)
                 Me.ContattiDS.AcceptChanges()
@@ -465,6 +469,7 @@ Public Class nota
                     editPLBOOK1.Text = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
                     editPLBOOK2.Text = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_FIN2.Text, 1, 2) & ":" & Mid(editCO_FIN2.Text, 4, 2)
 
+                    scrivi_campi(PLANBindingSource)
                     PLANBindingSource.EndEdit()
                     PLANTableAdapter.Update(Me.PlanDS.PLAN)
                     Me.PlanDS.AcceptChanges()
@@ -534,6 +539,7 @@ Public Class nota
                 End If
             End If
             Try
+                scrivi_campi(Me.CONTATTIBindingSource)
                 Me.CONTATTIBindingSource.EndEdit()
                 CONTATTITableAdapter.Update(Me.ContattiDS.CONTATTI)
                 Me.ContattiDS.AcceptChanges()
@@ -552,6 +558,7 @@ Public Class nota
             PLANTableAdapter.FillPLID(Me.PlanDS.PLAN, P_COID)
             editPLBOOK1.Text = Dx1
             editPLBOOK2.Text = Dx2
+            scrivi_campi(PLANBindingSource)
             PLANBindingSource.EndEdit()
             PLANTableAdapter.Update(Me.PlanDS.PLAN)
             Me.PlanDS.AcceptChanges()

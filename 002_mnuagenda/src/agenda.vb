@@ -838,7 +838,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
             Exit Sub
         End If
 
-        leggi_day()
+        vis_plan()
     End Sub
 
     Private Sub colora(ByVal col As Integer, ByVal riga As Integer)
@@ -1720,6 +1720,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
             fl_CONF.Checked = True
             ' EndEdit has to come before Update, so the row already holds the new value when the
             ' adapter writes it.
+            scrivi_campi(CONTATTIBindingSource)
             CONTATTIBindingSource.EndEdit()
             Me.CONTATTITableAdapter.Update(Me.ContattiDS.CONTATTI)
             Me.ContattiDS.AcceptChanges()
@@ -1826,6 +1827,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
         If CONTATTIBindingSource.Count >= 1 Then
             ' fl_svolto is bound to CO_SVOLTO, and the same EndEdit-then-Update order applies.
             fl_svolto.Checked = True
+            scrivi_campi(CONTATTIBindingSource)
             CONTATTIBindingSource.EndEdit()
             Me.CONTATTITableAdapter.Update(Me.ContattiDS.CONTATTI)
             Me.ContattiDS.AcceptChanges()
@@ -1896,6 +1898,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
         appuntamento.AZI_codice = AZI_codice
         appuntamento.Azi_user = AZI_user
         appuntamento.ShowDialog()
+        vis_plan()
 
     End Sub
 
@@ -2001,6 +2004,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
         If CONTATTIBindingSource.Count >= 1 Then
             ' fl_annulla is bound to CO_ANNULLATO, and the same EndEdit-then-Update order applies.
             fl_annulla.Checked = True
+            scrivi_campi(CONTATTIBindingSource)
             CONTATTIBindingSource.EndEdit()
             Me.CONTATTITableAdapter.Update(Me.ContattiDS.CONTATTI)
             Me.ContattiDS.AcceptChanges()

@@ -268,6 +268,7 @@ Partial Public Class appuntamenti
             Call enable_campi()
             Call binda_campi()
             CONTATTIBindingSource.AddNew()
+            CONTATTIBindingSource.MoveLast() ' on Mono AddNew leaves the old row current
             G_contnuo = True
             G_contvis = False
             Call azz_campi()
@@ -464,6 +465,7 @@ Partial Public Class appuntamenti
         Call enable_campi()
         Call binda_campi()
         CONTATTIBindingSource.AddNew()
+        CONTATTIBindingSource.MoveLast() ' on Mono AddNew leaves the old row current
         G_contnuo = True
         G_contvis = False
         editCO_DC.Text = CStr(Date.Today)

@@ -1,0 +1,72 @@
+Imports System.Reflection
+
+''' <summary>Helpers of the 002 mnu_agenda tests: forms opened as CRM opens them, dialogs answered as a user would.</summary>
+Public MustInherit Class AgendaBase
+    Inherits CrmTest
+
+    Protected Const Stampe As String = "c:\brinebex.net\arc\STFATTURE.MDB"
+    ''' <summary>Reports that st_documento was opened with (P_nomerep).</summary>
+    Protected ReadOnly Report As New List(Of String)
+
+    Protected Sub New()
+        VerificaDb()
+        Exec(Crmdb, "INSERT INTO PROFILOAG (PROFILO) VALUES ('Mario')")
+        Exec(Crmdb, "INSERT INTO AGENTI (AG_CODICE, AG_COGNOME, AG_NOME) VALUES (7, 'Verdi', 'Luca')")
+        Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI, CITCLI, AGENTE, TELCASA, EMAIL, TIPO) VALUES (5, 'Rossi Srl', 'ROMA', 7, '06123', 'rossi@example.org', 'Azienda')")
+        Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI, CITCLI, AGENTE, TELCASA, EMAIL, TIPO) VALUES (6, 'Bianchi Spa', 'MILANO', 7, '02456', 'bianchi@example.org', 'Privato')")
+    End Sub
+
+    ''' <summary>Shows f as CRM does: AZI_codice "01", the user admin, an MDI child of a main window.</summary>
+    Protected Function Apri(Of T As Form)(ByVal f As T) As T
+        Dim mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
+        mdi.Show()
+        CallByName(f, "AZI_codice", CallType.Let, "01")
+        CallByName(f, "AZI_user", CallType.Let, "admin")
+        f.MdiParent = mdi
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>A control or toolbar button of a form of another part (Friend there).</summary>
+    Protected Shared Function Campo(ByVal f As Object, ByVal nome As String) As Object
+        Return f.GetType().GetProperty(nome, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f, Nothing)
+    End Function
+
+    ''' <summary>Raises a control's event as the user's keys and mouse do (OnKeyDown, OnDoubleClick...).</summary>
+    Protected Shared Sub Evento(ByVal c As Control, ByVal nome As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod("On" & nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
+    End Sub
+
+    ''' <summary>F3 on a field; the lookup that opens is answered by scelta (Nothing: closed, a cancelled pick).</summary>
+    Protected Shared Function F3(ByVal c As Control, ByVal scelta As Action(Of Form)) As List(Of String)
+        Return Ui.Run(Sub() Evento(c, "KeyDown", New KeyEventArgs(Keys.F3)), onDialog:=scelta)
+    End Function
+
+    ''' <summary>Double-clicks the row of the lookup's list with a cell that starts with testo (the first row if Nothing).</summary>
+    Protected Shared Function Riga(Optional ByVal testo As String = Nothing, Optional ByVal cerca As Boolean = False) As Action(Of Form)
+        Return Sub(d)
+                   If cerca Then
+                       CType(Campo(d, "editRAGCLI"), TextBox).Text = testo
+                       CType(Campo(d, "btn_cerca"), ToolStripButton).PerformClick()
+                   End If
+                   Dim g As DataGridView = Griglia(d)
+                   Dim r As DataGridViewRow = g.Rows.Cast(Of DataGridViewRow)().First(Function(x) testo Is Nothing OrElse x.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(If(TypeOf c.Value Is DBNull, "", c.Value)).StartsWith(testo)))
+                   g.CurrentCell = r.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+                   Evento(g, "DoubleClick", EventArgs.Empty)
+               End Sub
+    End Function
+
+    Protected Shared Function Griglia(ByVal c As Control) As DataGridView
+        For Each x As Control In c.Controls
+            Dim g As DataGridView = If(TypeOf x Is DataGridView, CType(x, DataGridView), Griglia(x))
+            If g IsNot Nothing Then Return g
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Runs a print: message boxes answered, st_documento's report recorded in Report and closed.</summary>
+    Protected Function Stampa(ByVal azione As Action) As List(Of String)
+        Return Ui.Run(azione, onDialog:=Sub(d) If d.GetType().Name = "st_documento" Then Report.Add(CStr(CallByName(d, "P_nomerep", CallType.Get))))
+    End Function
+End Class
