@@ -13,11 +13,13 @@ Public NotInheritable Class Ui
         Dim texts As New List(Of String)
         ' Windows already open (the modal window that a nested call runs inside) are left alone.
         Dim handled As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim answered As New List(Of Form)
         Dim t As New Timer With {.Interval = 30}
         AddHandler t.Tick, Sub()
                                For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
                                    If Not f.Modal OrElse Not f.Visible OrElse handled.Contains(f) Then Continue For
                                    handled.Add(f)
+                                   answered.Insert(0, f)
                                    If f.GetType().Name = "MessageBoxForm" Then
                                        texts.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                                        f.DialogResult = answer
@@ -35,6 +37,11 @@ Public NotInheritable Class Ui
         Finally
             t.Stop()
             t.Dispose()
+            ' Disposed newest first, before the windows that own them: on Mono a window finalized
+            ' after its owner fails and ends the run.
+            For Each f As Form In answered
+                f.Dispose()
+            Next
         End Try
         Return texts
     End Function

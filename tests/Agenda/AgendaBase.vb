@@ -3,6 +3,7 @@ Imports System.Reflection
 ''' <summary>Helpers of the 002 mnu_agenda tests: forms opened as CRM opens them, dialogs answered as a user would.</summary>
 Public MustInherit Class AgendaBase
     Inherits CrmTest
+    Implements IDisposable
 
     Protected Const Stampe As String = "c:\brinebex.net\arc\STFATTURE.MDB"
     ''' <summary>Reports that st_documento was opened with (P_nomerep).</summary>
@@ -14,6 +15,24 @@ Public MustInherit Class AgendaBase
         Exec(Crmdb, "INSERT INTO AGENTI (AG_CODICE, AG_COGNOME, AG_NOME) VALUES (7, 'Verdi', 'Luca')")
         Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI, CITCLI, AGENTE, TELCASA, EMAIL, TIPO) VALUES (5, 'Rossi Srl', 'ROMA', 7, '06123', 'rossi@example.org', 'Azienda')")
         Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI, CITCLI, AGENTE, TELCASA, EMAIL, TIPO) VALUES (6, 'Bianchi Spa', 'MILANO', 7, '02456', 'bianchi@example.org', 'Privato')")
+    End Sub
+
+    ''' <summary>
+    ''' The windows a test leaves are disposed, dialogs before the window that owns them: on Mono a form
+    ''' finalized after its owner fails and ends the run.
+    ''' </summary>
+    Public Shadows Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Chiudi(f)
+        Next
+        MyBase.Dispose()
+    End Sub
+
+    Private Shared Sub Chiudi(ByVal f As Form)
+        For Each o As Form In f.OwnedForms
+            Chiudi(o)
+        Next
+        f.Dispose()
     End Sub
 
     ''' <summary>Shows f as CRM does: AZI_codice "01", the user admin, an MDI child of a main window.</summary>
