@@ -445,7 +445,7 @@ Partial Class Dia_giorno
         '
         Me.Id.DataPropertyName = "id"
         Me.Id.HeaderText = "id"
-        Me.Id.Name = "Id"
+        Me.Id.Name = "id"
         Me.Id.ReadOnly = True
         Me.Id.Visible = False
         '

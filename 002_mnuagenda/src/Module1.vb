@@ -164,17 +164,23 @@ Module Module1
         db1.Close()
     End Sub
     ''' <summary>
-    ''' Writes what the controls bound to bs show into its current row, as EndEdit does on Windows and
-    ''' not on Mono; a value that does not parse is left out. On Mono a control never shown has no
-    ''' handle and its binding stays idle, so its value is copied as it is.
+    ''' Writes into bs's current row what its bound controls show and it doesn't hold yet, as EndEdit
+    ''' does on Windows and not on Mono; a value that does not parse is left out. On Mono a control
+    ''' never shown has no handle and its binding stays idle, so its value is copied as it is.
     ''' </summary>
     Public Sub scrivi_campi(ByVal bs As BindingSource)
+        Dim riga As DataRowView = TryCast(bs.Current, DataRowView)
+        Dim cambiati As New List(Of Binding)
+        If riga Is Nothing Then Exit Sub
         For Each b As Binding In bs.CurrencyManager.Bindings
+            If CStr(CallByName(b.Control, b.PropertyName, CallType.Get)) <> Convert.ToString(riga(b.BindingMemberInfo.BindingField)) Then cambiati.Add(b)
+        Next
+        For Each b As Binding In cambiati
             Try
                 If b.IsBinding Then
                     b.WriteValue()
                 Else
-                    CType(bs.Current, DataRowView)(b.BindingMemberInfo.BindingField) = CallByName(b.Control, b.PropertyName, CallType.Get)
+                    riga(b.BindingMemberInfo.BindingField) = CallByName(b.Control, b.PropertyName, CallType.Get)
                 End If
             Catch ex As Exception
             End Try

@@ -1697,8 +1697,8 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
 
             Dim lg As New Dia_giorno
             lg = New Dia_giorno
-            appuntamento.AZI_codice = AZI_codice
-            appuntamento.Azi_user = AZI_user
+            lg.AZI_codice = AZI_codice
+            lg.AZI_user = AZI_user
             lg.P_COID = COID  'riga conprende anche il codclo per cui bisogna togliere 4 caratteri per avere il codcli
             lg.ShowDialog()
             COID = lg.P_COID

@@ -88,4 +88,9 @@ Public MustInherit Class AgendaBase
     Protected Function Stampa(ByVal azione As Action) As List(Of String)
         Return Ui.Run(azione, onDialog:=Sub(d) If d.GetType().Name = "st_documento" Then Report.Add(CStr(CallByName(d, "P_nomerep", CallType.Get))))
     End Function
+
+    ''' <summary>The values of every row that sql reads, row after row.</summary>
+    Protected Function Valori(ByVal db As String, ByVal sql As String, ByVal ParamArray args() As Object) As Object()
+        Return Rows(db, sql, args).Rows.Cast(Of DataRow)().SelectMany(Function(r) r.ItemArray).ToArray()
+    End Function
 End Class
