@@ -18,6 +18,8 @@ Public NotInheritable Class Ui
         AddHandler t.Tick, Sub()
                                For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
                                    If Not f.Modal OrElse Not f.Visible OrElse handled.Contains(f) Then Continue For
+                                   ' A window whose Load is still running (its own DoEvents) waits for Shown.
+                                   If Not CBool(GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)) Then Continue For
                                    handled.Add(f)
                                    answered.Insert(0, f)
                                    If f.GetType().Name = "MessageBoxForm" Then

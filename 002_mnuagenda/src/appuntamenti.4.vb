@@ -41,7 +41,7 @@ Partial Public Class appuntamenti
                 co_pd = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_FIN2.Text, 1, 2) & ":" & Mid(editCO_FIN2.Text, 4, 2)
                 ' This loads PLAN rows that fall between the start key and the end key. More than
                 ' one match is always treated as an overlap.
-                Me.PLANTableAdapter.FillPLID2(Me.PlanDS.PLAN, Avar, co_pd)
+                Me.PLANTableAdapter.FillPLID2(Me.PlanDS.PLAN, Mid(Avar, 1, 4) & wggric & Mid(Avar, 9), Mid(co_pd, 1, 4) & wggric & Mid(co_pd, 9))
                 If Me.PLANBindingSource.Count > 1 Then
                     MsgBox("Verificare orario per sovrapposizione appuntamento")
                     Exit Sub
@@ -145,7 +145,7 @@ Partial Public Class appuntamenti
                 wggric = Mid(wggric, Len(wggric) - 2, 3)
                 wpla = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
                 wid = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_FIN2.Text, 1, 2) & ":" & Mid(editCO_FIN2.Text, 4, 2)
-                Me.PLANTableAdapter.FillPLID2(Me.PlanDS.PLAN, wpla, wid)
+                Me.PLANTableAdapter.FillPLID2(Me.PlanDS.PLAN, Mid(wpla, 1, 4) & wggric & Mid(wpla, 9), Mid(wid, 1, 4) & wggric & Mid(wid, 9))
                 If Me.PLANBindingSource.Count > 1 Then
                     MsgBox("Verificare orario per sovrapposizione appuntamento")
                     Exit Sub
@@ -214,12 +214,38 @@ Partial Public Class appuntamenti
 
     End Sub
 
-    Private Sub editCO_PROFILO_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub editCO_PROFILO_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles editCO_PROFILO.KeyDown
 
     End Sub
 
-    Private Sub editCO_PROFILO_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub editCO_PROFILO_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editCO_PROFILO.TextChanged
 
+    End Sub
+
+    Private Sub profilo_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles profilo.Enter
+        profilo.BackColor = Color.Yellow
+        stb00.Panels(1).Text = "F3 - Ricerca"
+    End Sub
+
+    ''' <summary>
+    ''' F3 picks the profile from Dia_profilo: its name is shown and its ID goes into CO_PROFILO. A
+    ''' cancelled pick leaves both as they are.
+    ''' </summary>
+    Private Sub profilo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles profilo.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            Dim dia_prof As New Utility.Dia_profilo
+            dia_prof.AZI_codice = AZI_codice
+            dia_prof.AZI_user = Azi_user
+            dia_prof.ShowDialog()
+            If dia_prof.P_settore = "ANNULLA" Then Exit Sub
+            profilo.Text = dia_prof.P_settore
+            editCO_PROFILO.Text = dia_prof.P_codset
+        End If
+    End Sub
+
+    Private Sub profilo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles profilo.Leave
+        profilo.BackColor = Color.Gainsboro
+        stb00.Panels(1).Text = Date.Now.Date
     End Sub
 
     Private Sub editCO_TEL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles editCO_TEL.Enter
@@ -558,5 +584,46 @@ Partial Public Class appuntamenti
         db1.Update()
         db1.Close()
         db.Close()
+    End Sub
+
+    Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click
+        Help.ShowHelp(Me.Parent, "c:\brinebex.net\Help\gs_crm.chm", "appuntamenti.html")
+    End Sub
+
+    ''' <summary>
+    ''' Prints the customer's appointments listed in grd_imm as ricapp prints its list: ST_CONTATTI is
+    ''' emptied and refilled from the grid, then the report reads it.
+    ''' </summary>
+    Private Sub btn_stampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_stampa.Click
+        Dim dbstf As DAO.Database
+        Dim RS3 As DAO.Recordset
+        Dim stamp As Utility.st_documento
+        Dim riga As Integer
+        If grd_imm.RowCount <= 0 Then
+            MsgBox("Nulla da stampare")
+            Exit Sub
+        End If
+        dbstf = DAODBEngine_definst.OpenDatabase("C:\BRINEBEX.NET\ARC\STFATTURE.MDB")
+        RS3 = dbstf.OpenRecordset("ST_CONTATTI")
+        While Not (RS3.NoMatch Or RS3.EOF)
+            RS3.Delete()
+            RS3.MoveNext()
+        End While
+        For riga = 0 To grd_imm.RowCount - 1
+            RS3.AddNew()
+            RS3.Fields("ID").Value = riga
+            RS3.Fields("ST_DATCON").Value = grd_imm.Item("CODCDataGridViewTextBoxColumn", riga).Value
+            RS3.Fields("ST_TIPOAPP").Value = grd_imm.Item("COTIPOAPP", riga).Value
+            RS3.Fields("ST_DATAAPP").Value = grd_imm.Item("CORICDataGridViewTextBoxColumn", riga).Value
+            RS3.Fields("ST_ORE").Value = grd_imm.Item("COINI2DataGridViewTextBoxColumn", riga).Value
+            RS3.Fields("ST_NOTE").Value = grd_imm.Item("CONOTEDataGridViewTextBoxColumn", riga).Value
+            RS3.Update()
+        Next riga
+        RS3.Close()
+        dbstf.Close()
+        stamp = New Utility.st_documento
+        stamp.P_titrep = "Stampa ELENCO CONTATTI/APPUNTAMENTI"
+        stamp.P_nomerep = "st_contatti.rpt"
+        stamp.ShowDialog()
     End Sub
 End Class

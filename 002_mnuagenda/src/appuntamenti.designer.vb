@@ -240,7 +240,6 @@ Partial Class appuntamenti
         Me.btn_stampa.Name = "btn_stampa"
         Me.btn_stampa.Size = New System.Drawing.Size(34, 34)
         Me.btn_stampa.Text = "Stampa"
-        Me.btn_stampa.Visible = False
         '
         'Label1
         '
