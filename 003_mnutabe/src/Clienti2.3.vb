@@ -18,7 +18,7 @@ Partial Public Class clienti2
         If Not (rs_biva.NoMatch Or rs_biva.EOF) Then
             ' A match on the record being edited is not a duplicate; only a different CODCLI
             ' triggers the warning, and only the first match is reported.
-            If rs_biva.Fields("CODCLI").Value <> editCODCLI.Text Then
+            If CStr(rs_biva.Fields("CODCLI").Value) <> editCODCLI.Text Then
                 MsgBox("Partita IVA già inserita con codice cliente n.:" & rs_biva.Fields("CODCLI").Value)
             End If
         End If

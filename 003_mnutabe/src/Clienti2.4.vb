@@ -556,6 +556,8 @@ Partial Public Class clienti2
                 Dim conta As Integer
                 ' editCODCLI is bound to CODCLI, so the code must be in the text box before
                 ' EndEdit pushes the field values into the row.
+                ' Mono's EndEdit does not read the bound controls back, as Windows' does: validating them does.
+                Me.ValidateChildren()
                 Me.CLIENTIBindingSource.EndEdit()
                 Me.CLIENTITableAdapter.Update(Me.Clienti2DS.CLIENTI)
                 Me.Clienti2DS.AcceptChanges()
@@ -609,6 +611,7 @@ Partial Public Class clienti2
                 ' path below.
                 Exit Sub
             End If
+            Me.ValidateChildren()
             Me.CLIENTIBindingSource.EndEdit()
             ' Any exception while saving is reported as a change by another user. The log entry
             ' and confirmation below run whether or not this block failed.

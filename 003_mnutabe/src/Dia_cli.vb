@@ -4,6 +4,7 @@ Imports System.Data.OleDb
 Public Class Dia_cli
     Private G_clinuo, G_clivis As Boolean
     Public AZI_user As String
+    Public AZI_codice As String
     ''' <summary>
     ''' P_codcli must be set before the form loads, because Load fills CLIENTI with this code.
     ''' </summary>
@@ -36,6 +37,7 @@ Public Class Dia_cli
     End Sub
 
     Private Sub clienti2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        G_azi = AZI_codice
         assegnadir()
         ' Both adapters need this path before any fill. It is built from G_dir right after
         ' assegnadir runs.
@@ -237,6 +239,8 @@ Public Class Dia_cli
 
         ' The previous result is cleared first, so no contacts from another search remain in the
         ' grid.
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd_cont.DataSource = Nothing
         Me.ContattiDS.Clear()
         ' Constraints are off so the fill is not rejected by the dataset schema's constraints on
         ' the returned rows.
@@ -245,6 +249,7 @@ Public Class Dia_cli
         ' editCODCLI must hold an integer. Empty or non-numeric text makes CInt throw before any
         ' fill.
         Me.CONTATTITableAdapter.FillCORICHI(Me.ContattiDS.CONTATTI, CInt(editCODCLI.Text))
+        grd_cont.DataSource = CONTATTIBindingSource
 
 
         Me.grd_cont.Refresh()

@@ -34,6 +34,7 @@ Public Class tabcrm
     End Sub
 
     Private Sub clienti2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        G_azi = AZI_codice
         assegnadir()
         ' The path depends on G_dir, so this must follow assegnadir and precede Fill, which opens
         ' the connection.
@@ -61,6 +62,8 @@ Public Class tabcrm
     Private Sub btn_salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
         ' EndEdit commits the value still being typed into the row; without it Update would miss
         ' the last edit.
+        ' Mono's EndEdit does not read the bound controls back, as Windows' does: validating them does.
+        Me.ValidateChildren()
         TABCRMBindingSource.EndEdit()
         TABCRMTableAdapter.Update(TabcrmDS.TABCRM)
         ' This runs only if Update did not throw, marking rows unchanged so a second click resends

@@ -30,11 +30,11 @@ Partial Class clienti2
     ''' <summary>
     ''' Closes the connections of both table adapters used to browse clients and client codes.
     ''' </summary>
-    Private Sub clienti2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub clienti2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         CLIENTITableAdapter.Connection.Close()
         CODCLIENTITableAdapter.Connection.Close()
     End Sub
-    Private Sub clienti2_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub clienti2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         G_azi = AZI_codice
         assegnadir()
@@ -104,11 +104,16 @@ Partial Class clienti2
         ' The services and proposals grids are refilled only for a numeric client code. Otherwise
         ' they keep the rows of the last numeric code shown.
         If IsNumeric(editCODCLI.Text) Then
+            ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+            grd_uso.DataSource = Nothing
             Servizi_DS.Clear()
             Me.SERVIZITableAdapter.FillCODCLI(Me.Servizi_DS.SERVIZI, CType(editCODCLI.Text, Integer?))
+            grd_uso.DataSource = SERVIZIBindingSource
             grd_uso.Refresh()
+            grd_propos.DataSource = Nothing
             Serpro_DS.Clear()
             Me.SERPROTableAdapter.FillCODCLI(Me.Serpro_DS.SERPRO, CType(editCODCLI.Text, Integer?))
+            grd_propos.DataSource = SERPROBindingSource
             grd_propos.Refresh()
         End If
     End Sub
@@ -205,14 +210,18 @@ Partial Class clienti2
             btnLast.Enabled = True
             btnNavPrev.Enabled = True
             btnCancel.Enabled = True
+            grd_uso.DataSource = Nothing
             Me.Servizi_DS.Clear()
             ' Unlike numrec, this branch fills the grids without checking that the client code is
             ' numeric.
             lblNavLocation.Text = (CLIENTIBindingSource.Position + 1) & " di " & CLIENTIBindingSource.Count.ToString
             Me.SERVIZITableAdapter.FillCODCLI(Me.Servizi_DS.SERVIZI, CType(editCODCLI.Text, Integer?))
+            grd_uso.DataSource = SERVIZIBindingSource
             grd_uso.Refresh()
+            grd_propos.DataSource = Nothing
             Serpro_DS.Clear()
             Me.SERPROTableAdapter.FillCODCLI(Me.Serpro_DS.SERPRO, CType(editCODCLI.Text, Integer?))
+            grd_propos.DataSource = SERPROBindingSource
             grd_propos.Refresh()
         End If
 
@@ -293,7 +302,7 @@ Partial Class clienti2
             ' Only the first matching row is checked. The warning fires when that row belongs to a
             ' different client code, so re-entering the current client's own code stays silent.
             ' The field is not blocked either way.
-            If ana200.Fields("CODCLI").Value <> editCODCLI.Text Then
+            If CStr(ana200.Fields("CODCLI").Value) <> editCODCLI.Text Then
                 MsgBox("Codice Fiscale IVA già inserito con codice cliente n.:" & ana200.Fields("CODCLI").Value)
             End If
         End If

@@ -167,7 +167,9 @@ Partial Public Class clienti2
 
         ' The inquiries grid is refilled for the current customer before it is read. CInt throws
         ' unless editCODCLI holds a whole number, and that throw is outside any Try.
+        grd_cont.DataSource = Nothing
         Me.INDAGINITableAdapter.FillCODCLI(Me.IndaginiDS.INDAGINI, CInt(Me.editCODCLI.Text))
+        grd_cont.DataSource = INDAGINIBindingSource
         Me.grd_cont.Refresh()
         Try
             NR = Me.grd_cont.RowCount - 1
@@ -217,11 +219,13 @@ Partial Public Class clienti2
             Next
         End If
 
+        grd_app.DataSource = Nothing
         Me.ContattiDS.Clear()
         ' Constraints are switched off so this partial fill of CONTATTI doesn't raise constraint
         ' errors.
         Me.ContattiDS.EnforceConstraints = False
         Me.CONTATTITableAdapter.FillCORICHI(Me.ContattiDS.CONTATTI, CInt(Me.editCODCLI.Text))
+        grd_app.DataSource = CONTATTIBindingSource
         Me.grd_app.Refresh()
         Try
             NR = Me.grd_app.RowCount - 1
@@ -375,6 +379,7 @@ Partial Public Class clienti2
             ' The company name is taken before removal, because afterwards the bound fields show
             ' another record.
             a1 = Me.editRAGCLI.Text
+            Dim c1 As String = Me.editCODCLI.Text
             CLIENTIBindingSource.RemoveCurrent()
             CLIENTIBindingSource.MoveNext()
             numrec()
@@ -385,7 +390,7 @@ Partial Public Class clienti2
             Me.Clienti2DS.AcceptChanges()
             Me.Clienti2DS.Clear()
             ' Mid keeps at most the first 39 characters of the name in the log entry.
-            agg_log("Canc.Cli.:" + Mid(a1, 1, 39) + " " + Me.editCODCLI.Text)
+            agg_log("Canc.Cli.:" + Mid(a1, 1, 39) + " " + c1)
 
             ' With both flags off, print, delete and add-service exit early until a customer is
             ' loaded again.
@@ -444,9 +449,11 @@ Partial Public Class clienti2
     End Sub
 
     Private Sub btn_cercont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_searchapp.Click
+        grd_app.DataSource = Nothing
         Me.ContattiDS.Clear()
         Me.ContattiDS.EnforceConstraints = False
         Me.CONTATTITableAdapter.FillCORICHI(Me.ContattiDS.CONTATTI, CInt(Me.editCODCLI.Text))
+        grd_app.DataSource = CONTATTIBindingSource
         Me.grd_app.Refresh()
     End Sub
 

@@ -446,9 +446,11 @@ Partial Public Class clienti2
 
     Private Sub btn_searchcont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_searchcont.Click
         ' Clearing first keeps contacts from a previous search out of the grid.
+        grd_cont.DataSource = Nothing
         Me.IndaginiDS.Clear()
         ' An empty or non-numeric code makes CInt throw.
         Me.INDAGINITableAdapter.FillCODCLI(Me.IndaginiDS.INDAGINI, CInt(editCODCLI.Text))
+        grd_cont.DataSource = INDAGINIBindingSource
         Me.grd_cont.Refresh()
     End Sub
 

@@ -7,12 +7,16 @@ Public Class tb_tipocli
     End Sub
 
     Private Sub tb_tipocli_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        G_azi = AZI_codice
         assegnadir()
         Me.TB_TIPOCLITableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _
          G_dir & "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
         ' The connection string must be set before this first Fill.
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd_tipo.DataSource = Nothing
         Me.TB_TIPOCLITableAdapter.Fill(Me.TIPOCLIDataSet1.TB_TIPOCLI)
+        grd_tipo.DataSource = TBTIPOCLIBindingSource
     End Sub
     Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_salva.Click
         Me.TBTIPOCLIBindingSource.EndEdit()
@@ -25,15 +29,19 @@ Public Class tb_tipocli
             Me.TBTIPOCLIBindingSource.EndEdit()
             Me.TB_TIPOCLITableAdapter.Update(Me.TIPOCLIDataSet1)  '' DICHIAR IL DB GRAF ALTER TABLE
             Me.TIPOCLIDataSet1.AcceptChanges()
+            grd_tipo.DataSource = Nothing
             Me.TIPOCLIDataSet1.Clear()
             Me.TB_TIPOCLITableAdapter.Fill(Me.TIPOCLIDataSet1.TB_TIPOCLI)
+            grd_tipo.DataSource = TBTIPOCLIBindingSource
             Exit Sub
         End If
         Me.TB_TIPOCLITableAdapter.Update(Me.TIPOCLIDataSet1)  '' DICHIAR IL DB GRAF ALTER TABLE
         Me.TIPOCLIDataSet1.AcceptChanges()
         ' Reload so the grid shows exactly what the database now holds.
+        grd_tipo.DataSource = Nothing
         Me.TIPOCLIDataSet1.Clear()
         Me.TB_TIPOCLITableAdapter.Fill(Me.TIPOCLIDataSet1.TB_TIPOCLI)
+        grd_tipo.DataSource = TBTIPOCLIBindingSource
     End Sub
 
     Private Sub grd_tipo_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grd_tipo.CellContentClick
@@ -47,8 +55,10 @@ Public Class tb_tipocli
         Me.TBTIPOCLIBindingSource.EndEdit()
         Me.TB_TIPOCLITableAdapter.Update(Me.TIPOCLIDataSet1)  '' DICHIAR IL DB GRAF ALTER TABLE
         Me.TIPOCLIDataSet1.AcceptChanges()
+        grd_tipo.DataSource = Nothing
         Me.TIPOCLIDataSet1.Clear()
         Me.TB_TIPOCLITableAdapter.Fill(Me.TIPOCLIDataSet1.TB_TIPOCLI)
+        grd_tipo.DataSource = TBTIPOCLIBindingSource
     End Sub
 
   
