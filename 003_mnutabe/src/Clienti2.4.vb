@@ -556,8 +556,14 @@ Partial Public Class clienti2
                 Dim conta As Integer
                 ' editCODCLI is bound to CODCLI, so the code must be in the text box before
                 ' EndEdit pushes the field values into the row.
-                ' Mono's EndEdit does not read the bound controls back, as Windows' does: validating them does.
-                Me.ValidateChildren()
+                ' Mono's EndEdit does not read the bound controls back, as Windows' does: each binding is written here
+                ' (a value that does not parse is left out).
+                For Each b As Binding In Me.CLIENTIBindingSource.CurrencyManager.Bindings
+                    Try
+                        b.WriteValue()
+                    Catch ex As Exception
+                    End Try
+                Next
                 Me.CLIENTIBindingSource.EndEdit()
                 Me.CLIENTITableAdapter.Update(Me.Clienti2DS.CLIENTI)
                 Me.Clienti2DS.AcceptChanges()
@@ -611,7 +617,12 @@ Partial Public Class clienti2
                 ' path below.
                 Exit Sub
             End If
-            Me.ValidateChildren()
+            For Each b As Binding In Me.CLIENTIBindingSource.CurrencyManager.Bindings
+                Try
+                    b.WriteValue()
+                Catch ex As Exception
+                End Try
+            Next
             Me.CLIENTIBindingSource.EndEdit()
             ' Any exception while saving is reported as a change by another user. The log entry
             ' and confirmation below run whether or not this block failed.

@@ -34,6 +34,9 @@ Public Class Dia_cli
     
     Private Sub clienti2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Me.CLIENTITableAdapter.Connection.Close()
+        ' Mono validates every bound field before closing (Windows only the active control): an empty
+        ' number field of this read-only card must not keep it open.
+        e.Cancel = False
     End Sub
 
     Private Sub clienti2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

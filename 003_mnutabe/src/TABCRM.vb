@@ -62,8 +62,13 @@ Public Class tabcrm
     Private Sub btn_salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
         ' EndEdit commits the value still being typed into the row; without it Update would miss
         ' the last edit.
-        ' Mono's EndEdit does not read the bound controls back, as Windows' does: validating them does.
-        Me.ValidateChildren()
+        ' Mono's EndEdit does not read the bound controls back, as Windows' does: each binding is written here.
+        For Each b As Binding In TABCRMBindingSource.CurrencyManager.Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
         TABCRMBindingSource.EndEdit()
         TABCRMTableAdapter.Update(TabcrmDS.TABCRM)
         ' This runs only if Update did not throw, marking rows unchanged so a second click resends

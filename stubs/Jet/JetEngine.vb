@@ -126,6 +126,7 @@ Namespace JetStub
                 Return s
             End If
             If TypeOf v Is Boolean AndAlso Kind(declType) = "text" Then Return If(CBool(v), "True", "False")
+            If TypeOf v Is Date AndAlso Kind(declType) = "text" Then Return CStr(v)
             Return ToDb(v)
         End Function
 
