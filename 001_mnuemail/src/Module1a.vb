@@ -9,6 +9,26 @@ Module Module1a
     Public G_SMTP As String
     Public G_Email As String
     Public G_pop3 As String
+    ' frmAccount's connection, its query text and the command builder of its adapter.
+    Public Conn As OleDb.OleDbConnection
+    Public sql As String
+    Public cmdb As OleDb.OleDbCommandBuilder
+
+    ' gs_mail_file imports both System.DateTime and DateAndTime, which each offer Today.
+    Public ReadOnly Property Today As Date
+        Get
+            Return DateAndTime.Today
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Opens Conn on the company's CRMDB.MDB; assegnadir must have set G_dir first.
+    ''' </summary>
+    Sub connettiDb()
+        If Conn IsNot Nothing Then Conn.Close()
+        Conn = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & G_dir & "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+        Conn.Open()
+    End Sub
 
     ''' <summary>
     ''' G_azi must be set first; if no row matches, G_SMTP, G_Email and G_pop3 keep their previous

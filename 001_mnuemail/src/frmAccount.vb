@@ -148,6 +148,7 @@ Public Class frmAccount
         ' Fields are bound before AddNew so the blank row appears in them.
         binda_campi()
         bs.AddNew()
+        bs.Position = bs.Count - 1 ' Mono's AddNew, unlike .NET's, leaves the position where it was.
 
         ' In new mode only the position is shown, without the count.
         lblNavLocation.Text = bs.Position + 1
@@ -188,6 +189,10 @@ Public Class frmAccount
                 End If
 
 
+                ' Mono's EndEdit, unlike .NET's, doesn't first write the bound controls into the row.
+                For Each b As Binding In bs.CurrencyManager.Bindings
+                    b.WriteValue()
+                Next
                 ' EndEdit commits the pending row, including one from AddNew, so Update sees it.
                 bs.EndEdit()
 

@@ -601,6 +601,8 @@ Public Class mod_db
             CAMPO = T.CreateField("EM_INOUT", DAO.DataTypeEnum.dbText, 10)
             CAMPO.AllowZeroLength = True
             T.Fields.Append(CAMPO)
+            CAMPO = T.CreateField("EM_ACCOUNT", DAO.DataTypeEnum.dbText, 50)
+            T.Fields.Append(CAMPO)
             DB.TableDefs.Append(T)
             Try
                 DB.Execute("CREATE INDEX ID  ON " & "EMAIL" & " (ID)")

@@ -1,0 +1,65 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+
+''' <summary>
+''' Base of the e-mail part's tests: the forms' controls by name, the account of the seed user and
+''' the stand-in mail server (stubs/MailServer) on two free ports, stopped at the end.
+''' </summary>
+Public MustInherit Class EmailTest
+    Inherits CrmTest
+    Implements IDisposable
+
+    Protected Const Indirizzo As String = "io@example.com"
+    Protected SmtpPort, Pop3Port As Integer
+    Private _server As Process
+
+    ''' <summary>A control or component of a form (the designer declares them Friend).</summary>
+    Protected Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
+        Return f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    ''' <summary>Raises a private event handler of a form, as the control it handles would.</summary>
+    Protected Shared Sub Raise(ByVal f As Object, ByVal handler As String, ByVal e As EventArgs)
+        f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f, e})
+    End Sub
+
+    Protected Shared Function FreePort() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        FreePort = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+    End Function
+
+    ''' <summary>Starts the stand-in mail server (built by the solution) and waits till it listens.</summary>
+    Protected Sub StartServer()
+        SmtpPort = FreePort()
+        Pop3Port = FreePort()
+        Dim repo As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(EmailTest).Assembly.Location), "..", "..", "..", ".."))
+        Dim exe As String = Path.Combine(repo, "stubs", "MailServer", "bin", "Debug", "net48", "MailServer.exe")
+        Dim psi As New ProcessStartInfo("mono", String.Format("""{0}"" {1} {2} ""{3}""", exe, SmtpPort, Pop3Port, Path.Combine(Root, "mail"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        _server = Process.Start(psi)
+        _server.StandardOutput.ReadLine()
+    End Sub
+
+    ''' <summary>The messages the server keeps for an address.</summary>
+    Protected Function Held(ByVal address As String) As String()
+        Dim box As String = Path.Combine(Root, "mail", address)
+        Return If(Directory.Exists(box), Directory.GetFiles(box, "*.eml"), New String() {})
+    End Function
+
+    ''' <summary>An account of the seed user "admin" on the stand-in server.</summary>
+    Protected Sub Account(ByVal address As String, ByVal name As String, Optional ByVal pop3Port As Integer = 0)
+        Exec(Crmdb, "INSERT INTO AccountUt (AccountC, Password1, NomeVis, SMTP1, Psmtp, Pop3, Ppop3, sslS, Utente, UTENTE2, PASSWORD2) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+             address, "pw", name, "127.0.0.1", SmtpPort, "127.0.0.1", If(pop3Port = 0, Pop3Port, pop3Port), False, "admin", address, "pw")
+    End Sub
+
+    Public Overloads Sub Dispose() Implements IDisposable.Dispose
+        If _server IsNot Nothing Then
+            _server.Kill()
+            _server.WaitForExit()
+        End If
+        MyBase.Dispose()
+    End Sub
+End Class
