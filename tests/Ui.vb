@@ -16,6 +16,8 @@ Public NotInheritable Class Ui
         AddHandler t.Tick, Sub()
                                For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
                                    If Not f.Modal OrElse Not f.Visible OrElse handled.Contains(f) Then Continue For
+                                   ' A form whose Load still runs (pumping messages with DoEvents) waits till it is shown.
+                                   If Not CBool(GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)) Then Continue For
                                    handled.Add(f)
                                    If f.GetType().Name = "MessageBoxForm" Then
                                        texts.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))

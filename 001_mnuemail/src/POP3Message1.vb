@@ -93,7 +93,7 @@ Module POP3Message1
         If headers.ContainsKey("to") Then msg._To = Parole(headers("to"))
         If headers.ContainsKey("subject") Then msg._Subject = Parole(headers("subject"))
         If headers.ContainsKey("date") Then msg._Date = headers("date")
-        msg._Body = Testo(headers, body)
+        msg._Body = Testo(headers, body).TrimEnd(ControlChars.Cr, ControlChars.Lf)
         Return msg
     End Function
 

@@ -304,7 +304,7 @@ Public Class frmNMess
             allegati = ""
             For i = 0 To lsvAll.Items.Count - 1
                 Parole = Split(lsvAll.Items(i).SubItems(1).Text, "\")
-                oggetto = Parole(Parole.Length - 1)
+                oggetto = IO.Path.GetFileName(lsvAll.Items(i).SubItems(1).Text)
                 oggetto = "c:\brinebex.net\email\allegati\" & Trim(oggetto)
                 Try
                     ' CopyFile does not overwrite. Any copy failure shows the "exists" message,
@@ -572,7 +572,7 @@ Public Class frmNMess
             strapp = posiz.ToString
             strapp = Trim(strapp)
             nomeimg = "imma" & strapp & nomeimg
-            .Image = My.Computer.Clipboard.GetImage
+            .Image = img ' the picture put on the clipboard: Mono's clipboard holds none
             esten = apri_img.SafeFileName
             ' esten is the last three characters of the file name, compared case-sensitively. For
             ' example "foto.png" gives "png". If no branch matches, nothing is saved.

@@ -639,6 +639,7 @@ Public Class gs_mail_file
                     End Try
 
                     Me.MAILBOXBindingSource.AddNew()
+                    Me.MAILBOXBindingSource.Position = Me.MAILBOXBindingSource.Count - 1 ' Mono's AddNew doesn't move there
                     ' j is reused here as a grid row index. A VB For loop fixes its end value when
                     ' it starts, so this does not change how many messages are read.
                     ' AllowUserToAddRows is off, so RowCount - 1 is the row AddNew has just
@@ -674,6 +675,7 @@ Public Class gs_mail_file
 
 
                     Me.MAILBOXBindingSource.EndEdit()
+                    Me.MAILBOXBindingSource.ResetBindings(False) ' Mono's grid adds a second row for the committed one
                 End If
             Next
             ' Update writes the rows added to MailboxDS. AcceptChanges then marks them unchanged,
@@ -878,7 +880,7 @@ Public Class gs_mail_file
         Dim rtbDocument As New System.Windows.Forms.RichTextBox
         rtbDocument.Clear()
         Try
-            rtbDocument.LoadFile("C:\gea.net\email\testo\" & s, RichTextBoxStreamType.RichText)
+            rtbDocument.LoadFile("C:\brinebex.net\email\testo\" & s, RichTextBoxStreamType.RichText)
         Catch ex As Exception
             MsgBox("Testo email cancellato", 0, "A T T E N Z I O N E")
             rtbDocument.Text = ""

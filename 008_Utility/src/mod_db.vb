@@ -523,7 +523,7 @@ Public Class mod_db
             T.Fields.Append(CAMPO)
             CAMPO = T.CreateField("MB_DATA", DAO.DataTypeEnum.dbDate, DateFormat.ShortDate)
             T.Fields.Append(CAMPO)
-            CAMPO = T.CreateField("MB_ORA", DAO.DataTypeEnum.dbDate, DateFormat.ShortTime)
+            CAMPO = T.CreateField("MB_ORA", DAO.DataTypeEnum.dbText, 8) ' text, as MailboxDS and every writer have it
             T.Fields.Append(CAMPO)
             CAMPO = T.CreateField("MB_OGGETTO", DAO.DataTypeEnum.dbText, 100)
             CAMPO.AllowZeroLength = True

@@ -318,6 +318,8 @@ Namespace JetStub
             End If
             m = Regex.Match(s, "^DROP\s+INDEX\s+(\[[^\]]+\]|\w+)\s+ON\s+(\[[^\]]+\]|\w+)$", RegexOptions.IgnoreCase)
             If m.Success Then Return "DROP INDEX """ & IndexName(Unquote(m.Groups(2).Value), Unquote(m.Groups(1).Value)) & """"
+            ' The AutoNumber that the last INSERT of this connection gave.
+            If Regex.IsMatch(s, "^SELECT\s+@@IDENTITY$", RegexOptions.IgnoreCase) Then Return "SELECT last_insert_rowid()"
             Return Expressions(s, dao)
         End Function
 

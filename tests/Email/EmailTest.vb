@@ -13,6 +13,7 @@ Public MustInherit Class EmailTest
     Protected Const Indirizzo As String = "io@example.com"
     Protected SmtpPort, Pop3Port As Integer
     Private _server As Process
+    Private Shared ReadOnly Ports As New Random()
 
     ''' <summary>A control or component of a form (the designer declares them Friend).</summary>
     Protected Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
@@ -24,11 +25,18 @@ Public MustInherit Class EmailTest
         f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f, e})
     End Sub
 
+    ''' <summary>A port where nothing listens, below 32768: AccountUt keeps ports as 16-bit integers.</summary>
     Protected Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        FreePort = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
+        Do
+            Dim port As Integer = Ports.Next(20000, 32000)
+            Try
+                Dim l As New TcpListener(IPAddress.Loopback, port)
+                l.Start()
+                l.Stop()
+                Return port
+            Catch ex As SocketException
+            End Try
+        Loop
     End Function
 
     ''' <summary>Starts the stand-in mail server (built by the solution) and waits till it listens.</summary>
@@ -50,9 +58,9 @@ Public MustInherit Class EmailTest
     End Function
 
     ''' <summary>An account of the seed user "admin" on the stand-in server.</summary>
-    Protected Sub Account(ByVal address As String, ByVal name As String, Optional ByVal pop3Port As Integer = 0)
+    Protected Sub Account(ByVal address As String, ByVal name As String, Optional ByVal porta As Integer = 0)
         Exec(Crmdb, "INSERT INTO AccountUt (AccountC, Password1, NomeVis, SMTP1, Psmtp, Pop3, Ppop3, sslS, Utente, UTENTE2, PASSWORD2) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
-             address, "pw", name, "127.0.0.1", SmtpPort, "127.0.0.1", If(pop3Port = 0, Pop3Port, pop3Port), False, "admin", address, "pw")
+             address, "pw", name, "127.0.0.1", SmtpPort, "127.0.0.1", If(porta = 0, Pop3Port, porta), False, "admin", address, "pw")
     End Sub
 
     Public Overloads Sub Dispose() Implements IDisposable.Dispose
