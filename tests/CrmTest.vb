@@ -11,6 +11,7 @@ Public MustInherit Class CrmTest
 
     Protected ReadOnly Root As String
     Private ReadOnly _cwd As String = Directory.GetCurrentDirectory()
+    Private _mdi As Form
     Protected Const Crmdb As String = "c:\gea.net\arc\01\CRMDB.MDB"
     Protected Const Stfatture As String = "c:\gea.net\arc\STFATTURE.MDB"
 
@@ -30,6 +31,55 @@ Public MustInherit Class CrmTest
         m.Azi_percorso = "c:\gea.net\arc"
         m.verifica_db()
     End Sub
+
+    ''' <summary>Opens a form as CRM opens it: company 01, the user (admin, the seed's), MDI child, Show.</summary>
+    Protected Function Apri(Of T As {Form, New})(Optional ByVal utente As String = "admin") As T
+        If _mdi Is Nothing Then
+            _mdi = New Form With {.IsMdiContainer = True}
+            _mdi.Show()
+        End If
+        Dim f As Object = New T
+        f.AZI_codice = "01"
+        f.AZI_user = utente
+        f.MdiParent = _mdi
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>A control of a form by its designer name.</summary>
+    Protected Shared Function Ctl(ByVal f As Control, ByVal nome As String) As Control
+        Return f.Controls.Find(nome, True)(0)
+    End Function
+
+    ''' <summary>Clicks a button of a form's tool bar by its designer name.</summary>
+    Protected Shared Sub Premi(ByVal f As Form, ByVal nome As String)
+        For Each c As Control In f.Controls
+            If TypeOf c Is ToolStrip AndAlso CType(c, ToolStrip).Items.ContainsKey(nome) Then CType(c, ToolStrip).Items(nome).PerformClick() : Return
+        Next
+        Throw New ArgumentException(nome)
+    End Sub
+
+    Private Shared Function Griglia(ByVal c As Control) As DataGridView
+        If TypeOf c Is DataGridView Then Return c
+        For Each k As Control In c.Controls
+            If Griglia(k) IsNot Nothing Then Return Griglia(k)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>What the first grid of a form shows in the column bound to the field (one line per row).</summary>
+    Protected Shared Function Elenco(ByVal f As Control, ByVal campo As String) As List(Of String)
+        Dim grd As DataGridView = Griglia(f)
+        Dim l As New List(Of String)
+        For Each col As DataGridViewColumn In grd.Columns
+            If col.DataPropertyName <> campo Then Continue For
+            For Each r As DataGridViewRow In grd.Rows
+                If Not r.IsNewRow Then l.Add(CStr(r.Cells(col.Index).FormattedValue))
+            Next
+            Exit For
+        Next
+        Return l
+    End Function
 
     Protected Function Rows(ByVal db As String, ByVal sql As String, ByVal ParamArray args() As Object) As DataTable
         Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db)
@@ -55,6 +105,7 @@ Public MustInherit Class CrmTest
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If _mdi IsNot Nothing Then _mdi.Dispose()
         Directory.SetCurrentDirectory(_cwd)
         Try
             Directory.Delete(Root, True)

@@ -27,7 +27,7 @@ Public Class tb_servizi
             ' k is the last row's index: with 5 rows, k is 4.
             k = k - 1
         End If
-        If grd.Item("ID", k).Value < 0 Then
+        If k >= 0 AndAlso grd.Item("ID", k).Value < 0 Then
             Me.TBSERVIZIBindingSource.RemoveCurrent()
             Me.TBSERVIZIBindingSource.EndEdit()
         End If

@@ -33,7 +33,7 @@ Public Class tb_soddis
         max = max - 1
         ' A negative ID marks a row the database has not numbered yet. Only the last grid row is
         ' checked.
-        If grd.Item("ID", max).Value < 0 Then
+        If max >= 0 AndAlso grd.Item("ID", max).Value < 0 Then
             TBSODDISBindingSource.RemoveCurrent()
             TBSODDISBindingSource.EndEdit()
         End If

@@ -1,0 +1,42 @@
+Public Class tb_fascia
+    Public AZI_codice As String
+    Public AZI_user As String
+
+    Private Sub tb_fascia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        G_azi = AZI_codice
+        assegnadir()
+        ' G_dir is read here, so this must follow assegnadir and come before Fill.
+        Me.TB_FASCIATableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & G_dir & "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
+        Me.TB_FASCIATableAdapter.Fill(Me.TB_fascia_DS.TB_FASCIA)
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
+        ' Commits the grid's open edit so Count and Update include it.
+        Me.TBFASCIABindingSource.EndEdit()
+        Dim k As Integer
+        Try
+            k = Me.TBFASCIABindingSource.Count
+        Catch ex As Exception
+            k = -1
+            Exit Try
+        End Try
+        If k < 0 Then
+            Exit Sub
+        Else
+            ' Last row index: 3 rows give k = 2.
+            k = k - 1
+        End If
+        If k >= 0 AndAlso grd.Item("ID", k).Value < 0 Then
+            Me.TBFASCIABindingSource.RemoveCurrent()
+            Me.TBFASCIABindingSource.EndEdit()
+        End If
+        ' The table is not reloaded after saving, so rows stay as edited.
+        Me.TB_FASCIATableAdapter.Update(Me.TB_fascia_DS)
+        Me.TB_fascia_DS.AcceptChanges()
+
+    End Sub
+
+    Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click
+        Help.ShowHelp(Parent, "c:\brinebex.net\Help\gs_crm.chm", "fascia.html")
+    End Sub
+End Class

@@ -1,0 +1,134 @@
+Imports tab_immo
+
+''' <summary>005_tabimmo: the table editors of the CRM menu "Tabelle", and Utility's lookup dialogs over the same tables.</summary>
+Public Class TabelleTest
+    Inherits CrmTest
+
+    ''' <summary>
+    ''' Opens an editor as CRM does, with its grid as Windows shows it. Mono's grid (6.8) enters its own new row
+    ''' when Load's Fill turns its empty list into a full one, adding a row to the list (AddNew) and dropping the
+    ''' others from view: that row is cancelled and the grid bound again.
+    ''' </summary>
+    Private Function Editor(Of T As {Form, New})() As Form
+        Dim f As Form = Apri(Of T)()
+        Dim grd As DataGridView = Ctl(f, "grd"), bs As BindingSource = grd.DataSource
+        bs.CancelEdit()
+        grd.DataSource = Nothing
+        grd.DataSource = bs
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Adds rows as the grid hands typed rows to its BindingSource (AddNew, the values, EndEdit). Mono's grid adds
+    ''' rows of its own when its list grows while it shows it, so it is unbound meanwhile; the cursor is left on the
+    ''' last row, as after typing it.
+    ''' </summary>
+    Private Shared Sub Scrivi(ByVal f As Form, ByVal ParamArray righe()() As Object)
+        Dim grd As DataGridView = Ctl(f, "grd"), bs As BindingSource = grd.DataSource
+        grd.DataSource = Nothing
+        For Each riga In righe
+            Dim r As DataRowView = bs.AddNew()
+            For i As Integer = 0 To riga.Length - 1 Step 2
+                r(riga(i)) = riga(i + 1)
+            Next
+            bs.EndEdit()
+        Next
+        grd.DataSource = bs
+        bs.MoveLast()
+    End Sub
+
+    ''' <summary>Types a value over a cell of a row of the grid, as a user does.</summary>
+    Private Shared Sub Cambia(ByVal f As Form, ByVal riga As Integer, ByVal colonna As String, ByVal valore As String)
+        Dim grd As DataGridView = Ctl(f, "grd")
+        grd.CurrentCell = grd.Rows(riga).Cells(colonna)
+        grd.BeginEdit(True)
+        grd.EditingControl.Text = valore
+        grd.EndEdit()
+    End Sub
+
+    ''' <summary>
+    ''' The job of a table editor over one description column (campo, grid column colonna): saving the empty grid
+    ''' does nothing; three rows typed and a blank row left where the cursor stands are saved without the blank one;
+    ''' after reopening one row is changed and one deleted (the grid removes it from its BindingSource); reopened, the
+    ''' editor, the table and the lookup dialog of Utility (opened as its callers open it) list what was saved.
+    ''' </summary>
+    Private Sub Giro(Of T As {Form, New})(ByVal tabella As String, ByVal campo As String, ByVal colonna As String, ByVal dialogo As Form, Optional ByVal altri() As Object = Nothing)
+        VerificaDb()
+        Dim f As Form = Editor(Of T)()
+        Premi(f, "btn_salva")
+        Assert.Equal(0, Rows(Crmdb, "SELECT * FROM " & tabella).Rows.Count)
+        Dim uno As New List(Of Object)({campo, "Uno"})
+        If altri IsNot Nothing Then uno.AddRange(altri)
+        Scrivi(f, uno.ToArray(), {campo, "Due"}, {campo, "Tre"}, {})
+        Premi(f, "btn_salva")
+        f.Close()
+        Assert.Equal({"Uno", "Due", "Tre"}, Elenco(Editor(Of T)(), campo))
+
+        f = Editor(Of T)()
+        Cambia(f, 0, colonna, "Primo")
+        CType(CType(Ctl(f, "grd"), DataGridView).DataSource, BindingSource).RemoveAt(1)
+        Premi(f, "btn_salva")
+        f.Close()
+        Assert.Equal({"Primo", "Tre"}, Elenco(Editor(Of T)(), campo))
+        Dim salvati As New List(Of Object)
+        For Each r As DataRow In Rows(Crmdb, "SELECT " & campo & " FROM " & tabella).Rows
+            salvati.Add(r(0))
+        Next
+        Assert.Equal({"Primo", "Tre"}, salvati)
+
+        CObj(dialogo).AZI_codice = "01"
+        CObj(dialogo).AZI_user = "admin"
+        Dim lista As List(Of String) = Nothing
+        Ui.Run(Sub() dialogo.ShowDialog(), onDialog:=Sub(d) lista = Elenco(d, campo))
+        Assert.Equal({"Primo", "Tre"}, lista)
+    End Sub
+
+    <Fact>
+    Public Sub Fascia()
+        Giro(Of tb_fascia)("TB_FASCIA", "TI_DESC", "TI_DESC", New Utility.Dia_fascia)
+    End Sub
+
+    <Fact>
+    Public Sub Settore()
+        Giro(Of tb_settore)("TB_SETTORE", "SI_DESC", "SI_DESC", New Utility.Dia_settore)
+    End Sub
+
+    <Fact>
+    Public Sub Soddisfazione()
+        Giro(Of tb_soddis)("TB_SODDIS", "SO_DESC", "SO_DESC", New Utility.dia_soddis)
+    End Sub
+
+    <Fact>
+    Public Sub Servizi()
+        Giro(Of tb_servizi)("TB_SERVIZI", "TS_SERVIZIO", "TSSERVIZIO", New Utility.Dia_servizi, {"TS_DESCRI", "Assistenza"})
+        Assert.Equal("Assistenza", Rows(Crmdb, "SELECT TS_DESCRI FROM TB_SERVIZI WHERE TS_SERVIZIO='Primo'").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub ProfiliAgenda()
+        Giro(Of tb_profiloage)("PROFILOAG", "PROFILO", "PROFILO", New Utility.Dia_profilo)
+    End Sub
+
+    <Fact>
+    Public Sub Fonte()
+        Giro(Of tb_fonte)("TB_FONTE", "FONTEDES", "FONTEDES", New Utility.Dia_fonte)
+    End Sub
+
+    ''' <summary>
+    ''' Elenco promozioni: the rows as above, then the flags of the first row: a click on Telefono, and two on Mailing,
+    ''' raise CellClick, which flips them (Facebook is typed with the row).
+    ''' </summary>
+    <Fact>
+    Public Sub ElencoPromozioni()
+        Giro(Of tb_promozioni)("TB_PROMO", "PROM_NOME", "PROMNOME", New Utility.Dia_promozioni, {"PROM_DATA", #12/15/2026#, "PROM_FB", True})
+        Dim f = Editor(Of tb_promozioni)()
+        Dim grd As DataGridView = Ctl(f, "grd")
+        For Each c In {"PROMTEL", "PROMMAIL", "PROMMAIL"}
+            grd.CurrentCell = grd.Rows(0).Cells(c)
+            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grd, {New DataGridViewCellEventArgs(grd.Columns(c).Index, 0)})
+        Next
+        Premi(f, "btn_salva")
+        Dim r As DataRow = Rows(Crmdb, "SELECT PROM_TEL, PROM_MAIL, PROM_POSTA, PROM_FB, PROM_DATA FROM TB_PROMO WHERE PROM_NOME='Primo'").Rows(0)
+        Assert.Equal({True, False, False, True, #12/15/2026#}, r.ItemArray)
+    End Sub
+End Class
