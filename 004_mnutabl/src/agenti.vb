@@ -93,6 +93,8 @@ Public Class agenti
         ' The new row must exist before binding so the controls attach to it; azz_campi then
         ' blanks whatever the bound controls show.
         AGENTIBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; Windows moves it to the new row.
+        AGENTIBindingSource.Position = AGENTIBindingSource.Count - 1
         binda_campi()
         azz_campi()
         G_ageins = True
@@ -119,6 +121,8 @@ Public Class agenti
             numage.Text = numage.Text + 1
             ' Pushes the new numage text into the CODAGENTI row; without it the Update below would
             ' find no change and the counter would not advance.
+            ' Mono's EndCurrentEdit does not pull the controls' values into the row as Windows does.
+            numage.DataBindings("Text").WriteValue()
             Me.BindingContext(CodAgeDS, "CODAGENTI").EndCurrentEdit()
             CodAgeBindingSource.EndEdit()
             CodAageTableAdapter.Update(CodAgeDS)
@@ -127,6 +131,7 @@ Public Class agenti
             ' Set before EndEdit so the bound code box is pulled into the new row along with the
             ' other fields.
             editAGCODICE.Text = sProgr
+            For Each b As Binding In AGENTIBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             AGENTIBindingSource.EndEdit()
             AGENTITableAdapter.Update(Me.AgentiDataSet)
             AgentiDataSet.AcceptChanges()
@@ -141,6 +146,7 @@ Public Class agenti
         ' Edits and removals made while browsing reach the database only here, since elimina
         ' removes rows from the dataset alone.
         If G_agevis Then
+            For Each b As Binding In AGENTIBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             AGENTIBindingSource.EndEdit()
             AGENTITableAdapter.Update(Me.AgentiDataSet)
             AgentiDataSet.AcceptChanges()
@@ -276,6 +282,8 @@ Public Class agenti
     ''' </summary>
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         If G_ageins Then
+            ' Drops the row that nuovo added, which the next AddNew would otherwise commit without a code.
+            AGENTIBindingSource.CancelEdit()
             G_ageins = False
             G_agevis = False
             libera_campi()

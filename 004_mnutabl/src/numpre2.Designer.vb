@@ -81,7 +81,7 @@ Partial Class numpre2
         'editNUMCLI
         '
         Me.editNUMCLI.BackColor = System.Drawing.Color.Gainsboro
-        Me.editNUMCLI.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CODCLIENTIBindingSource, "NUMCLI", True))
+        Me.editNUMCLI.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CODCLIENTIBindingSource, "NUMCLI", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editNUMCLI.Location = New System.Drawing.Point(120, 57)
         Me.editNUMCLI.Name = "editNUMCLI"
         Me.editNUMCLI.Size = New System.Drawing.Size(80, 20)
@@ -90,7 +90,7 @@ Partial Class numpre2
         'editNUMAGE
         '
         Me.editNUMAGE.BackColor = System.Drawing.Color.Gainsboro
-        Me.editNUMAGE.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CodAgeBindingSource, "NUMAGE", True))
+        Me.editNUMAGE.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CodAgeBindingSource, "NUMAGE", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editNUMAGE.Location = New System.Drawing.Point(120, 92)
         Me.editNUMAGE.Name = "editNUMAGE"
         Me.editNUMAGE.Size = New System.Drawing.Size(80, 20)
