@@ -46,6 +46,48 @@ Public MustInherit Class CrmTest
         Return f
     End Function
 
+    ''' <summary>
+    ''' Opens an editor as CRM does, with its grid as Windows shows it. Mono's grid (6.8) enters its own new row
+    ''' when Load's Fill turns its empty list into a full one, adding a row to the list (AddNew) and dropping the
+    ''' others from view: that row is cancelled and the grid bound again.
+    ''' </summary>
+    Protected Function Editor(Of T As {Form, New})() As Form
+        Dim f As Form = Apri(Of T)()
+        Dim grd As DataGridView = Ctl(f, "grd"), bs As BindingSource = grd.DataSource
+        bs.CancelEdit()
+        grd.DataSource = Nothing
+        grd.DataSource = bs
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Adds rows as the grid hands typed rows to its BindingSource (AddNew, the values, EndEdit). Mono's grid adds
+    ''' rows of its own when its list grows while it shows it, so it is unbound meanwhile; the cursor is left on the
+    ''' last row, as after typing it.
+    ''' </summary>
+    Protected Shared Sub Aggiungi(ByVal f As Form, ByVal ParamArray righe()() As Object)
+        Dim grd As DataGridView = Ctl(f, "grd"), bs As BindingSource = grd.DataSource
+        grd.DataSource = Nothing
+        For Each riga In righe
+            Dim r As DataRowView = bs.AddNew()
+            For i As Integer = 0 To riga.Length - 1 Step 2
+                r(riga(i)) = riga(i + 1)
+            Next
+            bs.EndEdit()
+        Next
+        grd.DataSource = bs
+        bs.MoveLast()
+    End Sub
+
+    ''' <summary>Types a value over a cell of a row of the grid, as a user does.</summary>
+    Protected Shared Sub Cambia(ByVal f As Form, ByVal riga As Integer, ByVal colonna As String, ByVal valore As String)
+        Dim grd As DataGridView = Ctl(f, "grd")
+        grd.CurrentCell = grd.Rows(riga).Cells(colonna)
+        grd.BeginEdit(True)
+        grd.EditingControl.Text = valore
+        grd.EndEdit()
+    End Sub
+
     ''' <summary>A control of a form by its designer name.</summary>
     Protected Shared Function Ctl(ByVal f As Control, ByVal nome As String) As Control
         Return f.Controls.Find(nome, True)(0)

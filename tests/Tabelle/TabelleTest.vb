@@ -5,48 +5,6 @@ Public Class TabelleTest
     Inherits CrmTest
 
     ''' <summary>
-    ''' Opens an editor as CRM does, with its grid as Windows shows it. Mono's grid (6.8) enters its own new row
-    ''' when Load's Fill turns its empty list into a full one, adding a row to the list (AddNew) and dropping the
-    ''' others from view: that row is cancelled and the grid bound again.
-    ''' </summary>
-    Private Function Editor(Of T As {Form, New})() As Form
-        Dim f As Form = Apri(Of T)()
-        Dim grd As DataGridView = Ctl(f, "grd"), bs As BindingSource = grd.DataSource
-        bs.CancelEdit()
-        grd.DataSource = Nothing
-        grd.DataSource = bs
-        Return f
-    End Function
-
-    ''' <summary>
-    ''' Adds rows as the grid hands typed rows to its BindingSource (AddNew, the values, EndEdit). Mono's grid adds
-    ''' rows of its own when its list grows while it shows it, so it is unbound meanwhile; the cursor is left on the
-    ''' last row, as after typing it.
-    ''' </summary>
-    Private Shared Sub Scrivi(ByVal f As Form, ByVal ParamArray righe()() As Object)
-        Dim grd As DataGridView = Ctl(f, "grd"), bs As BindingSource = grd.DataSource
-        grd.DataSource = Nothing
-        For Each riga In righe
-            Dim r As DataRowView = bs.AddNew()
-            For i As Integer = 0 To riga.Length - 1 Step 2
-                r(riga(i)) = riga(i + 1)
-            Next
-            bs.EndEdit()
-        Next
-        grd.DataSource = bs
-        bs.MoveLast()
-    End Sub
-
-    ''' <summary>Types a value over a cell of a row of the grid, as a user does.</summary>
-    Private Shared Sub Cambia(ByVal f As Form, ByVal riga As Integer, ByVal colonna As String, ByVal valore As String)
-        Dim grd As DataGridView = Ctl(f, "grd")
-        grd.CurrentCell = grd.Rows(riga).Cells(colonna)
-        grd.BeginEdit(True)
-        grd.EditingControl.Text = valore
-        grd.EndEdit()
-    End Sub
-
-    ''' <summary>
     ''' The job of a table editor over one description column (campo, grid column colonna): saving the empty grid
     ''' does nothing; three rows typed and a blank row left where the cursor stands are saved without the blank one;
     ''' after reopening one row is changed and one deleted (the grid removes it from its BindingSource); reopened, the
@@ -59,7 +17,7 @@ Public Class TabelleTest
         Assert.Equal(0, Rows(Crmdb, "SELECT * FROM " & tabella).Rows.Count)
         Dim uno As New List(Of Object)({campo, "Uno"})
         If altri IsNot Nothing Then uno.AddRange(altri)
-        Scrivi(f, uno.ToArray(), {campo, "Due"}, {campo, "Tre"}, {})
+        Aggiungi(f, uno.ToArray(), {campo, "Due"}, {campo, "Tre"}, {})
         Premi(f, "btn_salva")
         f.Close()
         Assert.Equal({"Uno", "Due", "Tre"}, Elenco(Editor(Of T)(), campo))
