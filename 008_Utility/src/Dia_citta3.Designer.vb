@@ -51,6 +51,7 @@ Partial Class Dia_citta3
         '
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.PowderBlue
         Me.grd_citta.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.grd_citta.AllowUserToAddRows = False
         Me.grd_citta.AutoGenerateColumns = False
         Me.grd_citta.BackgroundColor = System.Drawing.Color.Gainsboro
         Me.grd_citta.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -98,6 +98,7 @@ Partial Class Dia_nazione
         Me.DataGrid1.BackgroundColor = System.Drawing.Color.Gainsboro
         Me.DataGrid1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGrid1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NOME, Me.CODICEDataGridViewTextBoxColumn, Me.SIGLADataGridViewTextBoxColumn, Me.IDDataGridViewTextBoxColumn, Me.IDLINGUADataGridViewTextBoxColumn})
+        Me.DataGrid1.AllowUserToAddRows = False
         Me.DataGrid1.DataSource = Me.GEONAZIONIBindingSource
         Me.DataGrid1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGrid1.Location = New System.Drawing.Point(0, 0)

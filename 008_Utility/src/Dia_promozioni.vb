@@ -54,7 +54,7 @@ Public Class Dia_promozioni
             MsgBox("Riga non selezionate")
             Return
         End If
-        ' The column lookup by name ignores case, so "ID" finds the column named "Id".
+        ' Mono looks a column up by its exact name, so the designer names this column "ID" too.
         P_codid = grd_promo.Item("ID", riga).Value
         ' A null name leaves P_nome as "ANNULLA", so the caller sees a cancel.
         If Not IsDBNull(grd_promo.Item("PROMNOME", riga).Value) Then

@@ -106,7 +106,7 @@ Public Class Dia_riccli
         ' EOF is true when no customer has this PIVA. Only the first matching row is reported.
         If Not (RS.NoMatch Or RS.EOF) Then
             ' A match on the customer's own code shown in editCODCLI is not a duplicate.
-            If RS.Fields("CODCLI").Value <> editCODCLI.Text Then
+            If RS.Fields("CODCLI").Value <> Val(editCODCLI.Text) Then
                 MsgBox("Partita IVA già inserita con codice cliente n.:" & RS.Fields("CODCLI").Value)
             End If
         End If
@@ -219,12 +219,19 @@ Public Class Dia_riccli
         If e.KeyCode = Keys.Enter Then
             Me.GetNextControl(ActiveControl, e.KeyCode = Keys.Enter).Focus()
         End If
-        ' F3 copies D_cap and D_prov into the CAP and province fields as they stand. The city text
-        ' is only trimmed.
+        ' F3 picks a town from Dia_citta and copies it, with its CAP and province, through D_citta,
+        ' D_cap and D_prov into the fields. A cancel leaves the fields as they are.
         If e.KeyCode = Keys.F3 Then
             'f3
             D_citta = Trim(editCITCLI.Text)
-
+            Dim sc As New Dia_citta
+            sc.AZI_Codice = AZI_codice
+            sc.AZI_User = AZI_user
+            sc.ShowDialog()
+            If sc.P_incomune = "ANNULLA" Then Exit Sub
+            D_citta = sc.P_incomune
+            D_cap = sc.P_cap
+            D_prov = sc.P_inprov
             editCITCLI.Text = D_citta
             editCAP.Text = D_cap
             editPR.Text = D_prov
@@ -269,7 +276,12 @@ Public Class Dia_riccli
 
     Private Sub editCL_TIPO_KeyDown(sender As Object, e As KeyEventArgs) Handles editCL_TIPO.KeyDown
         If e.KeyCode = Keys.F3 Then
-            ' F3 replaces the type with whatever D_des holds.
+            ' F3 replaces the type with the one picked in Dia_tipocli2, through D_des.
+            Dim tc As New Dia_tipocli2
+            tc.AZI_codice = AZI_codice
+            tc.AZI_user = AZI_user
+            tc.ShowDialog()
+            D_des = tc.G_tipocli
             editCL_TIPO.Text = D_des
         End If
     End Sub
@@ -346,7 +358,7 @@ Public Class Dia_riccli
             If Trim(vw1) = "" Then
                 vw1 = "(CAP ='" & Trim(editCAP.Text) & "')"
             Else
-                vw1 = vw1 & " AND (CAP >='" & Trim(editCAP.Text) & "')"
+                vw1 = vw1 & " AND (CAP ='" & Trim(editCAP.Text) & "')"
             End If
         End If
         If Trim(editPR.Text) <> "" Then
@@ -552,5 +564,13 @@ Public Class Dia_riccli
 
     Private Sub editCODCLI_TextChanged(sender As Object, e As EventArgs) Handles editCODCLI.TextChanged
 
+    End Sub
+
+    ''' <summary>
+    ''' The dialog hands its pick back with Hide. Windows then ends ShowDialog with Cancel and enables
+    ''' the caller's windows again; Mono does the latter only for a dialog closed with a DialogResult.
+    ''' </summary>
+    Private Sub Dia_riccli_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible AndAlso Me.Modal AndAlso Me.DialogResult = DialogResult.None Then Me.DialogResult = DialogResult.Cancel
     End Sub
 End Class

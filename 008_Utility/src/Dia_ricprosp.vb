@@ -105,6 +105,8 @@ Public Class Dia_ricprosp
                 ' Web mode queries the database on every keystroke with "%text%", so the name
                 ' matches anywhere.
                 PROSPECTTableAdapter.FillRICWEB(Me.ProspectDS.CLIENTI, "%" & Trim(stringa) & "%")
+                ' The rows that the query found are the list: the filter of Load or of an alphabetic search goes.
+                PROSPECTBindingSource.RemoveFilter()
                 grd_clienti.Refresh()
 
             End If
@@ -166,4 +168,11 @@ Public Class Dia_ricprosp
         cercacli()
     End Sub
 
+    ''' <summary>
+    ''' The dialog hands its pick back with Hide. Windows then ends ShowDialog with Cancel and enables
+    ''' the caller's windows again; Mono does the latter only for a dialog closed with a DialogResult.
+    ''' </summary>
+    Private Sub Dia_ricprosp_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible AndAlso Me.Modal AndAlso Me.DialogResult = DialogResult.None Then Me.DialogResult = DialogResult.Cancel
+    End Sub
 End Class
