@@ -4,21 +4,17 @@ Public Class AccountTest
 
     Private Function Open() As mnu_email.frmAccount
         VerificaDb()
-        Dim main As New Form With {.IsMdiContainer = True}
-        main.Show()
-        Dim f As New mnu_email.frmAccount With {.AZI_codice = "01", .AZI_user = "admin", .MdiParent = main}
-        f.Show()
-        Return f
+        Return Apri(Of mnu_email.frmAccount)()
     End Function
 
     ''' <summary>Nuovo, the fields typed in, Salva; returns the message boxes shown.</summary>
     Private Function Add(ByVal f As mnu_email.frmAccount, ByVal ParamArray values() As String) As List(Of String)
-        Ctl(f, "btn_nuovo").PerformClick()
+        Premi(f, "btn_nuovo")
         Dim names() As String = {"txtEmail", "txtPass", "txtNomeVis", "txtsmtp", "txtPsmtp", "txtPOP3", "txtPpop3"}
         For i As Integer = 0 To values.Length - 1
             Ctl(f, names(i)).Text = values(i)
         Next
-        Return Ui.Run(Sub() Ctl(f, "btn_salva").PerformClick())
+        Return Ui.Run(Sub() Premi(f, "btn_salva"))
     End Function
 
     <Fact>
@@ -31,20 +27,20 @@ Public Class AccountTest
         Assert.Equal(New Object() {"b@example.com", "pb", "Bruno", "smtp.b", 587S, "pop.b", 995S, "admin"}, t.Rows(1).ItemArray)
 
         ' Visualizza shows the first account; the navigation buttons move through them.
-        Ctl(f, "btn_visualizza").PerformClick()
+        Premi(f, "btn_visualizza")
         Assert.Equal("1 di 2", Ctl(f, "lblNavLocation").Text)
-        Ctl(f, "btnNavNext").PerformClick()
+        CType(Ctl(f, "btnNavNext"), Button).PerformClick()
         Assert.Equal("2 di 2", Ctl(f, "lblNavLocation").Text)
         Assert.Equal("Bruno", Ctl(f, "txtNomeVis").Text)
-        Ctl(f, "btnNavFirst").PerformClick()
+        CType(Ctl(f, "btnNavFirst"), Button).PerformClick()
         Assert.Equal("a@example.com", Ctl(f, "txtEmail").Text)
 
         ' The shown account is changed and saved, then deleted.
         Ctl(f, "txtNomeVis").Text = "Anna Bianchi"
         Ctl(f, "txtsmtp").Text = "smtp.nuovo"
-        Assert.Equal({"Account aggiornato!"}, Ui.Run(Sub() Ctl(f, "btn_salva").PerformClick()))
+        Assert.Equal({"Account aggiornato!"}, Ui.Run(Sub() Premi(f, "btn_salva")))
         Assert.Equal(New Object() {"Anna Bianchi", "smtp.nuovo"}, Rows(Crmdb, "SELECT NomeVis, SMTP1 FROM AccountUt WHERE AccountC = ?", "a@example.com").Rows(0).ItemArray)
-        Assert.Equal({"Eliminare l'account corrente?"}, Ui.Run(Sub() Ctl(f, "btn_elimina").PerformClick(), DialogResult.Yes))
+        Assert.Equal({"Eliminare l'account corrente?"}, Ui.Run(Sub() Premi(f, "btn_elimina"), DialogResult.Yes))
         t = Rows(Crmdb, "SELECT AccountC FROM AccountUt")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal("b@example.com", t.Rows(0)(0))

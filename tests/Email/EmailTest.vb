@@ -3,7 +3,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 
 ''' <summary>
-''' Base of the e-mail part's tests: the forms' controls by name, the account of the seed user and
+''' Base of the e-mail part's tests: the forms' components by name, the account of the seed user and
 ''' the stand-in mail server (stubs/MailServer) on two free ports, stopped at the end.
 ''' </summary>
 Public MustInherit Class EmailTest
@@ -15,9 +15,9 @@ Public MustInherit Class EmailTest
     Private _server As Process
     Private Shared ReadOnly Ports As New Random()
 
-    ''' <summary>A control or component of a form (the designer declares them Friend).</summary>
-    Protected Shared Function Ctl(ByVal f As Object, ByVal name As String) As Object
-        Return f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
+    ''' <summary>A component of a form that Ctl can't find among its controls: a menu item, a file dialog.</summary>
+    Protected Shared Function Componente(ByVal f As Form, ByVal nome As String) As Object
+        Return f.GetType().GetProperty(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
 
     ''' <summary>Raises a private event handler of a form, as the control it handles would.</summary>

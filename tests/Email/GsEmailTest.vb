@@ -10,10 +10,7 @@ Public Class GsEmailTest
         StartServer()
         VerificaDb()
         Account(Indirizzo, "Io", porta)
-        Dim main As New Form With {.IsMdiContainer = True}
-        main.Show()
-        Dim f As New mnu_email.gs_mail_file With {.AZI_Codice = "01", .AZI_User = "admin", .MdiParent = main}
-        f.Show()
+        Dim f As mnu_email.gs_mail_file = Apri(Of mnu_email.gs_mail_file)()
         Assert.Equal(Indirizzo, Ctl(f, "emaillist").Text)
         Return f
     End Function
@@ -37,16 +34,16 @@ Public Class GsEmailTest
         File.WriteAllText("offerta.txt", "listino")
         Call New Drawing.Bitmap(8, 8).Save("foto.png", Drawing.Imaging.ImageFormat.Png)
         Dim sent As List(Of String) = Nothing
-        Dim texts As List(Of String) = Ui.Run(Sub() Ctl(f, "btn_nuovo").PerformClick(), DialogResult.OK,
+        Dim texts As List(Of String) = Ui.Run(Sub() Premi(f, "btn_nuovo"), DialogResult.OK,
             Sub(d As Form)
                 Ctl(d, "edit_A").Text = "tu@example.com"
                 Ctl(d, "edit_Oggetto").Text = "Offerta"
                 Ctl(d, "editBody").Text = "Ecco il listino"
-                Dim allega As OpenFileDialog = Ctl(d, "dlgApri")
+                Dim allega As OpenFileDialog = Componente(d, "dlgApri")
                 allega.FileName = Path.Combine(Root, "offerta.txt")
                 GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(allega, New Object() {New ComponentModel.CancelEventArgs()})
-                Ui.Run(Sub() Ctl(d, "mnu_insimg").PerformClick(), DialogResult.OK, Sub(x) Choose(Ctl(d, "apri_img"), Path.Combine(Root, "foto.png")))
-                sent = Ui.Run(Sub() Ctl(d, "btn_Invia").PerformClick())
+                Ui.Run(Sub() Componente(d, "mnu_insimg").PerformClick(), DialogResult.OK, Sub(x) Choose(Componente(d, "apri_img"), Path.Combine(Root, "foto.png")))
+                sent = Ui.Run(Sub() Premi(d, "btn_Invia"))
             End Sub)
         Assert.Empty(texts)
         Assert.Equal({"Messaggio inviato con successo!"}, sent)
@@ -77,7 +74,7 @@ Public Class GsEmailTest
                   .Subject = "Preventivo", .Body = "<html><body>Buongiorno</body></html>", .IsBodyHtml = True})
         smtp.Send(New MailMessage("bianchi@example.com", Indirizzo, "Però grazie", "A presto"))
 
-        Assert.Empty(Ui.Run(Sub() Ctl(f, "btn_ricevi").PerformClick()))
+        Assert.Empty(Ui.Run(Sub() Premi(f, "btn_ricevi")))
         Dim t As DataTable = Rows(Crmdb, "SELECT DISTINCT TRIM(MB_NOME), MB_DAA, MB_OGGETTO, MB_DATA, MB_BODY FROM MAILBOX WHERE EM_TIPO = 'ARRIVATA' AND MB_ACCOUNT = ? ORDER BY MB_OGGETTO", Indirizzo)
         Assert.Equal(2, t.Rows.Count)
         Assert.Equal(New Object() {"bianchi@example.com", "", "Però grazie", Today, "A presto"}, t.Rows(0).ItemArray)
@@ -90,7 +87,7 @@ Public Class GsEmailTest
         Assert.Equal(New String() {"Mario Rossi ", "mario@example.com", "Preventivo"}, {Ctl(f, "lbl_MItt").Text, Ctl(f, "lbl_Mitmail").Text, Ctl(f, "txtOg").Text})
 
         Dim id As Integer = grid("MBID", 0).Value
-        Assert.Equal({"Sicuro di cancellare la mail selezionata?" & vbCr & "Preventivo"}, Ui.Run(Sub() Ctl(f, "btn_elimina").PerformClick(), DialogResult.Yes))
+        Assert.Equal({"Sicuro di cancellare la mail selezionata?" & vbCr & "Preventivo"}, Ui.Run(Sub() Premi(f, "btn_elimina"), DialogResult.Yes))
         Assert.Equal(1, grid.RowCount)
         Assert.Equal(0, Rows(Crmdb, "SELECT * FROM MAILBOX WHERE MB_ID = ?", id).Rows.Count)
     End Sub
@@ -98,7 +95,7 @@ Public Class GsEmailTest
     <Fact>
     Public Sub ShowsTheErrorWhenNothingListensOnThePop3Port()
         Dim f As mnu_email.gs_mail_file = Open(FreePort())
-        Dim texts As List(Of String) = Ui.Run(Sub() Ctl(f, "btn_ricevi").PerformClick())
+        Dim texts As List(Of String) = Ui.Run(Sub() Premi(f, "btn_ricevi"))
         Assert.Equal(2, texts.Count)
         Assert.StartsWith("Connessione in corso...Errore: ", texts(0))
         Assert.Equal("Nessun messaggio in arrivo", texts(1))

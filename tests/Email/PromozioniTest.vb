@@ -15,7 +15,7 @@ Public Class PromozioniTest
                    listed = list.Items.Cast(Of Object)().ToArray()
                    list.Focus()
                    list.SelectedIndex = 1
-                   Ctl(d, "btnsalva2").PerformClick()
+                   CType(Ctl(d, "btnsalva2"), Button).PerformClick()
                End Sub)
         Assert.Equal(New Object() {"a@example.com", "b@example.com"}, listed)
         Assert.Equal(New Object() {"b@example.com", "pw", "127.0.0.1", SmtpPort, "Bruno"}, New Object() {sel.P_account, sel.P_password, sel.P_Smtp, sel.P_PSmtp, sel.P_nomevis})
