@@ -18,9 +18,9 @@ Module POP3Message1
     Private ReadOnly Bytes As Encoding = Encoding.GetEncoding(28591)
 
     ''' <summary>
-    ''' A message's headers, decoded from their encoded words, and its text: the HTML part (else the
-    ''' first text part) of a multipart message, out of base64. Quoted-printable text is left as it
-    ''' came, for the callers decode it themselves.
+    ''' A message's headers, their encoded words decoded, and its text: the HTML part (else the first
+    ''' text part) of a multipart message, base64 decoded. Quoted-printable text is left as it came,
+    ''' since the callers decode it themselves.
     ''' </summary>
     Public Class Message
         Public _From As String = ""

@@ -5,6 +5,7 @@ Public Class PromozioniTest
     <Fact>
     Public Sub SelMailReturnsTheChosenAccount()
         VerificaDb()
+        SmtpPort = 587
         Account("a@example.com", "Anna")
         Account("b@example.com", "Bruno")
         Dim sel As New mnu_email.sel_mail With {.AZI_Codice = "01", .AZI_User = "admin"}
