@@ -9,18 +9,6 @@ Public Class ClientiTest
 
     Private Const StBrinebex As String = "c:\brinebex.net\arc\STFATTURE.MDB"
 
-    Private Function Open(Of T As {Form, New})() As T
-        Dim mdi As New Form With {.IsMdiContainer = True}
-        mdi.Show()
-        Dim f As New T
-        CallByName(f, "AZI_codice", CallType.Let, "01")
-        CallByName(f, "AZI_user", CallType.Let, "admin")
-        f.MdiParent = mdi
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
-
     ''' <summary>Raises a control's event as the keyboard and the focus do (Enter, Leave, KeyDown).</summary>
     Private Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
         GetType(Control).GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
@@ -30,7 +18,7 @@ Public Class ClientiTest
     Private Shared Sub Pick(ByVal d As Form, ByVal ok As String)
         Dim g As DataGridView = Grid(d)
         g.CurrentCell = g.Rows(0).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-        CType(d.Controls.Find(ok, True)(0), Button).PerformClick()
+        CType(Ctl(d, ok), Button).PerformClick()
     End Sub
 
     Private Shared Function Grid(ByVal c As Control) As DataGridView
@@ -66,7 +54,7 @@ Public Class ClientiTest
     <Fact>
     Public Sub NewCustomerTakesTheNextNumberFromCodclientiAndIsLogged()
         VerificaDb()
-        Dim f = Open(Of mnu_tabe.clienti2)()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
         Customer(f, "Rossi Srl")
         Customer(f, "Bianchi Spa")
         Assert.Equal({"1|Rossi Srl", "2|Bianchi Spa"}, Column(Crmdb, "SELECT CODCLI, RAGCLI FROM CLIENTI ORDER BY CODCLI"))
@@ -77,7 +65,7 @@ Public Class ClientiTest
     <Fact>
     Public Sub BrowseEditAndDelete()
         VerificaDb()
-        Dim f = Open(Of mnu_tabe.clienti2)()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
         Customer(f, "Rossi Srl")
         Customer(f, "Bianchi Spa")
         f.btn_load.PerformClick()
@@ -96,7 +84,7 @@ Public Class ClientiTest
     <Fact>
     Public Sub VatNumberAndTaxCodeChecks()
         VerificaDb()
-        Dim f = Open(Of mnu_tabe.clienti2)()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
         Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI, PIVA, CODFIS) VALUES (1, 'Rossi Srl', '12345678903', 'RSSMRA80A01H501U')")
         f.btn_nuovo.PerformClick()
         f.editPIVA.Text = "12345678901"
@@ -117,7 +105,7 @@ Public Class ClientiTest
     <Fact>
     Public Sub PickersFillTheirFields()
         VerificaDb()
-        Dim f = Open(Of mnu_tabe.clienti2)()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
         Exec(Crmdb, "INSERT INTO GEO_COMUNI (COMUNE, CAP, SIGLA) VALUES ('ROMA', '00100', 'RM')")
         Exec(Crmdb, "INSERT INTO GEO_NAZIONI (NOME, CODICE, SIGLA) VALUES ('ITALIA', 'Z000', 'IT')")
         Exec(Crmdb, "INSERT INTO AGENTI (AG_CODICE, AG_COGNOME, AG_NOME) VALUES (7, 'Verdi', 'Luca')")
@@ -150,7 +138,7 @@ Public Class ClientiTest
     <Fact>
     Public Sub ServicesInUseAndProposedAreSavedWithTheCustomer()
         VerificaDb()
-        Dim f = Open(Of mnu_tabe.clienti2)()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
         Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI) VALUES (1, 'Rossi Srl')")
         Exec(Crmdb, "INSERT INTO SERVIZI (SER, SERDES, SERCOD, SERCLI) VALUES ('Mail', 'Posta', 1, 1)")
         Exec(Crmdb, "INSERT INTO SERPRO (SPSER, SPDES, SPCOD, SPCLI) VALUES ('Mail', 'Posta', 1, 1)")
@@ -181,7 +169,7 @@ Public Class ClientiTest
     <Fact>
     Public Sub ContactsAndAppointmentsAreListedAndPrinted()
         VerificaDb()
-        Dim f = Open(Of mnu_tabe.clienti2)()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
         Contacts()
         f.btn_load.PerformClick()
         f.TabControl1.SelectedIndex = 3
@@ -202,7 +190,7 @@ Public Class ClientiTest
     <Fact>
     Public Sub ProspectSheetFillsStProspAndSttemp()
         VerificaDb()
-        Dim f = Open(Of mnu_tabe.clienti2)()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
         Contacts()
         Exec(Crmdb, "INSERT INTO SERVIZI (SER, SERDES, SERCOD, SERCLI) VALUES ('Mail', 'Posta', 1, 1)")
         Exec(Crmdb, "INSERT INTO SERPRO (SPSER, SPDES, DATAPRO, SPCOD, SPCLI) VALUES ('Web', 'Sito', ?, 2, 1)", New Date(2026, 3, 4))
@@ -217,7 +205,7 @@ Public Class ClientiTest
     <Fact>
     Public Sub CrmCaptionsSavedInTabcrmShowOnTheCustomerCrmTab()
         VerificaDb()
-        Dim t = Open(Of mnu_tabe.tabcrm)()
+        Dim t = Apri(Of mnu_tabe.tabcrm)()
         Dim edits = {t.editCRM01, t.editCRM02, t.editCRM03, t.editCRM04, t.editCRM05, t.editCRM06, t.editCRM07}
         Assert.Equal("Settore", t.editCRM01.Text)
         For i As Integer = 0 To 6
@@ -225,7 +213,7 @@ Public Class ClientiTest
         Next
         Assert.Equal({"Dati aggiornati"}, Ui.Run(Sub() t.btn_salva.PerformClick()))
         Assert.Equal({"Campo 1|Campo 2|Campo 3|Campo 4|Campo 5|Campo 6|Campo 7"}, Column(Crmdb, "SELECT CRM_01, CRM_02, CRM_03, CRM_04, CRM_05, CRM_06, CRM_07 FROM TABCRM"))
-        Dim f = Open(Of mnu_tabe.clienti2)()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
         Assert.Equal({"Campo 1", "Campo 2", "Campo 3", "Campo 4", "Campo 5", "Campo 6", "Campo 7"},
                      {f.lbl_crm01.Text, f.lbl_crm02.Text, f.lbl_crm03.Text, f.lbl_crm04.Text, f.lbl_crm05.Text, f.lbl_crm06.Text, f.lbl_crm07.Text})
     End Sub
@@ -235,7 +223,7 @@ Public Class ClientiTest
         VerificaDb()
         Exec(Crmdb, "INSERT INTO TB_TIPOCLI (TC_DESC) VALUES ('Azienda')")
         Exec(Crmdb, "INSERT INTO TB_TIPOCLI (TC_DESC) VALUES ('Privato')")
-        Dim f = Open(Of mnu_tabe.tb_tipocli)()
+        Dim f = Apri(Of mnu_tabe.tb_tipocli)()
         Dim g = f.grd_tipo
         Assert.Equal(3, g.RowCount)
         g.CurrentCell = g.Rows(g.NewRowIndex).Cells("TCDESC")
