@@ -45,21 +45,6 @@ Public MustInherit Class CrmTest
         f.Show()
         Return f
     End Function
-
-    ''' <summary>
-    ''' Opens an editor as CRM does, with its grid as Windows shows it. Mono's grid (6.8) enters its own new row
-    ''' when Load's Fill turns its empty list into a full one, adding a row to the list (AddNew) and dropping the
-    ''' others from view: that row is cancelled and the grid bound again.
-    ''' </summary>
-    Protected Function Editor(Of T As {Form, New})() As Form
-        Dim f As Form = Apri(Of T)()
-        Dim grd As DataGridView = Ctl(f, "grd"), bs As BindingSource = grd.DataSource
-        bs.CancelEdit()
-        grd.DataSource = Nothing
-        grd.DataSource = bs
-        Return f
-    End Function
-
     ''' <summary>
     ''' Adds rows as the grid hands typed rows to its BindingSource (AddNew, the values, EndEdit). Mono's grid adds
     ''' rows of its own when its list grows while it shows it, so it is unbound meanwhile; the cursor is left on the

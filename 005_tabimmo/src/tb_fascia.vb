@@ -7,7 +7,10 @@ Public Class tb_fascia
         assegnadir()
         ' G_dir is read here, so this must follow assegnadir and come before Fill.
         Me.TB_FASCIATableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & G_dir & "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd.DataSource = Nothing
         Me.TB_FASCIATableAdapter.Fill(Me.TB_fascia_DS.TB_FASCIA)
+        grd.DataSource = TBFASCIABindingSource
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click

@@ -9,7 +9,10 @@ Public Class tb_profiloage
         PROFILOAGTableAdapter.Connection.ConnectionString = _
 "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & G_dir & "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd.DataSource = Nothing
         Me.PROFILOAGTableAdapter.Fill(Me.ProfiloagDS.PROFILOAG)
+        grd.DataSource = PROFILOAGBindingSource
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles btn_salva.Click

@@ -10,7 +10,10 @@ Public Class tb_promozioni
         G_azi = AZI_codice
         assegnadir()
         TB_PROMOTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & G_dir & "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=<DB_PASSWORD>"
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd.DataSource = Nothing
         TB_PROMOTableAdapter.Fill(TBpromo_DS.TB_PROMO)
+        grd.DataSource = TBPROMOBindingSource
     End Sub
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles btn_salva.Click
         Dim conta As Integer

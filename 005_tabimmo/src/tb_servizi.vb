@@ -8,7 +8,10 @@ Public Class tb_servizi
         ' G_dir is read here, so this must run after assegnadir; it replaces the adapter's
         ' design-time connection before the first Fill.
         Me.TB_SERVIZITableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & G_dir & "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd.DataSource = Nothing
         Me.TB_SERVIZITableAdapter.Fill(Me.TBservizi_DS.TB_SERVIZI)
+        grd.DataSource = TBSERVIZIBindingSource
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
@@ -34,8 +37,10 @@ Public Class tb_servizi
         Me.TB_SERVIZITableAdapter.Update(Me.TBservizi_DS)
         Me.TBservizi_DS.AcceptChanges()
         ' Clearing and refilling shows the table as stored after the update.
+        grd.DataSource = Nothing
         Me.TBservizi_DS.Clear()
         Me.TB_SERVIZITableAdapter.Fill(Me.TBservizi_DS.TB_SERVIZI)
+        grd.DataSource = TBSERVIZIBindingSource
     End Sub
 
     Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click

@@ -15,7 +15,10 @@ Public Class tb_soddis
         ' Must run before the connection string below is built, because it reads G_dir.
         assegnadir()
         Me.TB_SODDISTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + G_dir + "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd.DataSource = Nothing
         Me.TB_SODDISTableAdapter.Fill(Me.TB_soddis_DS.TB_SODDIS)
+        grd.DataSource = TBSODDISBindingSource
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click

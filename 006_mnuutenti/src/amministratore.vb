@@ -10,7 +10,10 @@ Public Class amministratore
         G_azi = AZI_Codice
         assegnadir()
         UTENTITableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & G_dir & "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=<DB_PASSWORD>"
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd.DataSource = Nothing
         UTENTITableAdapter.Fill(Me.UtentiDS.UTENTI)
+        grd.DataSource = UTENTIBindingSource
     End Sub
 
     Private Sub btn_SALVA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SALVA.Click

@@ -12,7 +12,7 @@ Public Class TabelleTest
     ''' </summary>
     Private Sub Giro(Of T As {Form, New})(ByVal tabella As String, ByVal campo As String, ByVal colonna As String, ByVal dialogo As Form, Optional ByVal altri() As Object = Nothing)
         VerificaDb()
-        Dim f As Form = Editor(Of T)()
+        Dim f As Form = Apri(Of T)()
         Premi(f, "btn_salva")
         Assert.Equal(0, Rows(Crmdb, "SELECT * FROM " & tabella).Rows.Count)
         Dim uno As New List(Of Object)({campo, "Uno"})
@@ -20,14 +20,14 @@ Public Class TabelleTest
         Aggiungi(f, uno.ToArray(), {campo, "Due"}, {campo, "Tre"}, {})
         Premi(f, "btn_salva")
         f.Close()
-        Assert.Equal({"Uno", "Due", "Tre"}, Elenco(Editor(Of T)(), campo))
+        Assert.Equal({"Uno", "Due", "Tre"}, Elenco(Apri(Of T)(), campo))
 
-        f = Editor(Of T)()
+        f = Apri(Of T)()
         Cambia(f, 0, colonna, "Primo")
         CType(CType(Ctl(f, "grd"), DataGridView).DataSource, BindingSource).RemoveAt(1)
         Premi(f, "btn_salva")
         f.Close()
-        Assert.Equal({"Primo", "Tre"}, Elenco(Editor(Of T)(), campo))
+        Assert.Equal({"Primo", "Tre"}, Elenco(Apri(Of T)(), campo))
         Dim salvati As New List(Of Object)
         For Each r As DataRow In Rows(Crmdb, "SELECT " & campo & " FROM " & tabella).Rows
             salvati.Add(r(0))
@@ -79,7 +79,7 @@ Public Class TabelleTest
     <Fact>
     Public Sub ElencoPromozioni()
         Giro(Of tb_promozioni)("TB_PROMO", "PROM_NOME", "PROMNOME", New Utility.Dia_promozioni, {"PROM_DATA", #12/15/2026#, "PROM_FB", True})
-        Dim f = Editor(Of tb_promozioni)()
+        Dim f = Apri(Of tb_promozioni)()
         Dim grd As DataGridView = Ctl(f, "grd")
         For Each c In {"PROMTEL", "PROMMAIL", "PROMMAIL"}
             grd.CurrentCell = grd.Rows(0).Cells(c)
