@@ -26,10 +26,10 @@ Partial Class numpre2
         Me.editNUMCLI = New System.Windows.Forms.TextBox()
         Me.editNUMAGE = New System.Windows.Forms.TextBox()
         Me.CODCLIENTIBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.NumcliDS = New mnu_tabl.NumcliDS()
+        Me.NumcliDS = New mnu_tabe.NumcliDS()
         Me.CodAgeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.CodAgeDS = New mnu_tabl.CodAgeDS()
-        Me.CODCLIENTITableAdapter = New mnu_tabl.NumcliDSTableAdapters.CODCLIENTITableAdapter()
+        Me.CODCLIENTITableAdapter = New mnu_tabe.NumcliDSTableAdapters.CODCLIENTITableAdapter()
         Me.CODAGENTITableAdapter = New mnu_tabl.CodAgeDSTableAdapters.CODAGENTITableAdapter()
         CType(Me.CODCLIENTIBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumcliDS, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -155,9 +155,9 @@ Partial Class numpre2
     Friend WithEvents editNUMCLI As System.Windows.Forms.TextBox
     Friend WithEvents editNUMAGE As System.Windows.Forms.TextBox
     Friend WithEvents CODCLIENTIBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents NumcliDS As mnu_tabl.NumcliDS
+    Friend WithEvents NumcliDS As mnu_tabe.NumcliDS
     Friend WithEvents CodAgeBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents CodAgeDS As mnu_tabl.CodAgeDS
-    Friend WithEvents CODCLIENTITableAdapter As mnu_tabl.NumcliDSTableAdapters.CODCLIENTITableAdapter
+    Friend WithEvents CODCLIENTITableAdapter As mnu_tabe.NumcliDSTableAdapters.CODCLIENTITableAdapter
     Friend WithEvents CODAGENTITableAdapter As mnu_tabl.CodAgeDSTableAdapters.CODAGENTITableAdapter
 End Class
