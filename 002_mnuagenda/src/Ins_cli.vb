@@ -36,10 +36,10 @@ Public Class Ins_cli
             cn.Open()
             cmd.ExecuteNonQuery()
         End Using
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub btn_annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_annulla.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

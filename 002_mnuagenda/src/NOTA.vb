@@ -748,4 +748,12 @@ Public Class nota
         ' CO_DC.
         t1.Text = editCO_DC.Text
     End Sub
+
+    ''' <summary>
+    ''' The dialog hands its result back with Hide. Windows then ends ShowDialog with Cancel and enables
+    ''' the caller's windows again; Mono does the latter only for a dialog closed with a DialogResult.
+    ''' </summary>
+    Private Sub nota_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible AndAlso Me.Modal AndAlso Me.DialogResult = DialogResult.None Then Me.DialogResult = DialogResult.Cancel
+    End Sub
 End Class

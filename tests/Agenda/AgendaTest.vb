@@ -25,17 +25,18 @@ Public Class AgendaTest
         Dim f As mnu_agenda.agenda = Agenda()
         Assert.Equal({"Selezionare profilo"}, Nuovo(f, 6, "10:30", "Visita", "Rossi"))
         f.editPROFILO.Text = "Mario"
-        Nuovo(f, 8, "10:15", "Telefonare")
+        Nuovo(f, 12, "11:15", "Telefonare")
         Nuovo(f, 6, "10:30", "Visita", "Rossi")
         Assert.Equal("Mario: Visita", f.grd_plan(0, 6).Value)
-        Assert.Equal("Mario: Telefonare", f.grd_plan(0, 8).Value)
+        Assert.Equal("Mario: Telefonare", f.grd_plan(0, 12).Value)
+        Assert.True(f.Enabled)
         f.fl_settimana.Checked = True
-        Assert.Equal("09:30 Visita" & vbCr & "10:00 Telefonare" & vbCr & vbCr, f.grd_plan(0, 1).Value)
+        Assert.Equal("09:30 Visita" & vbCr & "11:00 Telefonare" & vbCr & vbCr, f.grd_plan(0, 1).Value)
         f.fl_mese.Checked = True
-        Assert.Equal("09:30 Visita" & vbCr & "10:00 Telefonare" & vbCr & vbCr, f.grd_plan(4, 1).Value)
+        Assert.Equal("09:30 Visita" & vbCr & "11:00 Telefonare" & vbCr & vbCr, f.grd_plan(4, 1).Value)
         Dim r As DataTable = Rows(Crmdb, "SELECT CO_ID, CO_RICHI, CO_PROFILO, CO_INI2, CO_FIN2, PL_ID1, PL_BOOK2 FROM CONTATTI INNER JOIN PLAN ON PLAN.PL_ID = CONTATTI.id ORDER BY CO_ID")
         Assert.Equal(New Object() {"202403609:30", 5, 1, "09:30", "10:30", "2024020509:30", "2024020510:30"}, r.Rows(0).ItemArray)
-        Assert.Equal(New Object() {"202403610:00", 0, 1, "10:00", "10:15", "2024020510:00", "2024020510:15"}, r.Rows(1).ItemArray)
+        Assert.Equal(New Object() {"202403611:00", 0, 1, "11:00", "11:15", "2024020511:00", "2024020511:15"}, r.Rows(1).ItemArray)
     End Sub
 
     <Fact>
