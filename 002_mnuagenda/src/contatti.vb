@@ -94,8 +94,11 @@ Public Class contatti
         INDAGINITableAdapter.Update(Me.IndaginiDS.INDAGINI)
         IndaginiDS.AcceptChanges()
         ' Clear and Fill reload the grid so it shows what the database now holds.
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd_cont2.DataSource = Nothing
         IndaginiDS.Clear()
         INDAGINITableAdapter.Fill(Me.IndaginiDS.INDAGINI)
+        grd_cont2.DataSource = INDAGINIBindingSource
         grd_cont2.Refresh()
     End Sub
 

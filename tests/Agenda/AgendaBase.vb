@@ -36,7 +36,7 @@ Public MustInherit Class AgendaBase
     End Sub
 
     ''' <summary>Shows f as CRM does: AZI_codice "01", the user admin, an MDI child of a main window.</summary>
-    Protected Function Apri(Of T As Form)(ByVal f As T) As T
+    Protected Overloads Function Apri(Of T As Form)(ByVal f As T) As T
         Dim mdi As New Form With {.IsMdiContainer = True, .Width = 1200, .Height = 900}
         mdi.Show()
         CallByName(f, "AZI_codice", CallType.Let, "01")
@@ -54,7 +54,7 @@ Public MustInherit Class AgendaBase
 
     ''' <summary>Raises a control's event as the user's keys and mouse do (OnKeyDown, OnDoubleClick...).</summary>
     Protected Shared Sub Evento(ByVal c As Control, ByVal nome As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod("On" & nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
+        c.GetType().GetMethod("On" & nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
     End Sub
 
     ''' <summary>F3 on a field; the lookup that opens is answered by scelta (Nothing: closed, a cancelled pick).</summary>
