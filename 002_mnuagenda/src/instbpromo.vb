@@ -20,6 +20,7 @@ Public Class instbpromo
     ''' Closing from the title bar reports the same cancelled values as btn_annulla.
     ''' </summary>
     Private Sub instbpromo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        If Not Me.Visible Then Exit Sub ' hidden by Salva or Annulla, whose values stand
         P_codid = 0
         P_nome = "ANNULLA"
         P_descri = ""

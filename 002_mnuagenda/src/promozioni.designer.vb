@@ -706,7 +706,7 @@ Partial Class promozioni
         '
         Me.Id.DataPropertyName = "id"
         Me.Id.HeaderText = "id"
-        Me.Id.Name = "Id"
+        Me.Id.Name = "ID"
         Me.Id.ReadOnly = True
         Me.Id.Visible = False
         '

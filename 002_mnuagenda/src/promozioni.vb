@@ -290,12 +290,14 @@ Public Class promozioni
         Loop
         PROMOINVIATEBindingSource.EndEdit()
         grd_clienti.Refresh()
+        ' Mono's grid fails when its list grows under its new-record row: that row is off meanwhile.
+        grd_clienti.AllowUserToAddRows = False
         Dim sqlReader As System.Data.OleDb.OleDbDataReader = cmd.ExecuteReader()
         Try
             While (sqlReader.Read())
                 'se la ragione sociale è valida lo aggiungo come nuovo cliente
                 If IsDBNull(sqlReader("RAGCLI")) = False Then
-                    PROMOINVIATEBindingSource.AddNew()
+                    PROMOINVIATE_DS.PROMOINVIATE.Rows.Add(Trim(editCODPRO.Text) & Trim(sqlReader("CODCLI"))) ' as AddNew, which Mono's grid can't follow
                     ' The row key is the promotion code followed by the client code as text. For
                     ' example, code "12" and client 345 give "12345".
                     grd_clienti("ID", xRow).Value = Trim(editCODPRO.Text) & Trim(sqlReader("CODCLI"))
@@ -336,6 +338,7 @@ Public Class promozioni
             MessageBox.Show("Errore: " & Err.Description)
         End Try
 
+        grd_clienti.AllowUserToAddRows = True
         cmd.Dispose()
         sqlReader.Close()
         sqlReader.Dispose()
@@ -389,7 +392,10 @@ Public Class promozioni
             grd_clienti.EndEdit()
             ' One blank row is added for the new promotion. The search button does not count this
             ' single row as existing data.
+            grd_clienti.AllowUserToAddRows = False
             PROMOINVIATEBindingSource.AddNew()
+            PROMOINVIATEBindingSource.MoveLast() ' on Mono AddNew leaves the old row current
+            grd_clienti.AllowUserToAddRows = True
             G_promnew = True
             G_promvis = False
             Return
@@ -403,7 +409,10 @@ Public Class promozioni
         ' without asking for a name.
         If G_promvis Then
             azzera()
+            grd_clienti.AllowUserToAddRows = False
             PROMOINVIATEBindingSource.AddNew()
+            PROMOINVIATEBindingSource.MoveLast() ' on Mono AddNew leaves the old row current
+            grd_clienti.AllowUserToAddRows = True
             G_promnew = True
             G_promvis = False
             Return
@@ -522,12 +531,14 @@ Public Class promozioni
 
     Private Sub azzera()
         ' Rows are removed from the last one back to the first until the binding source is empty.
+        grd_clienti.AllowUserToAddRows = False ' Mono's grid fills its new-record row when the list shrinks under it
         PROMOINVIATEBindingSource.MoveLast()
         Do While PROMOINVIATEBindingSource.Count <> 0
             PROMOINVIATEBindingSource.RemoveCurrent()
             PROMOINVIATEBindingSource.MovePrevious()
         Loop
         PROMOINVIATEBindingSource.EndEdit()
+        grd_clienti.AllowUserToAddRows = True
         grd_clienti.Refresh()
         ' Only the header, city, province, sector and band boxes and the channel buttons are
         ' cleared. The type, services and satisfaction boxes, their codes and the Facebook and

@@ -2,7 +2,7 @@ Imports System.Reflection
 
 ''' <summary>Helpers of the 002 mnu_agenda tests: forms opened as CRM opens them, dialogs answered as a user would.</summary>
 Public MustInherit Class AgendaBase
-    Inherits CrmTest
+    Inherits EmailTest
     Implements IDisposable
 
     Protected Const Stampe As String = "c:\brinebex.net\arc\STFATTURE.MDB"
@@ -47,11 +47,6 @@ Public MustInherit Class AgendaBase
         Return f
     End Function
 
-    ''' <summary>A control or toolbar button of a form of another part (Friend there).</summary>
-    Protected Shared Function Campo(ByVal f As Object, ByVal nome As String) As Object
-        Return f.GetType().GetProperty(nome, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f, Nothing)
-    End Function
-
     ''' <summary>Raises a control's event as the user's keys and mouse do (OnKeyDown, OnDoubleClick...).</summary>
     Protected Shared Sub Evento(ByVal c As Control, ByVal nome As String, ByVal e As EventArgs)
         c.GetType().GetMethod("On" & nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
@@ -62,17 +57,18 @@ Public MustInherit Class AgendaBase
         Return Ui.Run(Sub() Evento(c, "KeyDown", New KeyEventArgs(Keys.F3)), onDialog:=scelta)
     End Function
 
-    ''' <summary>Double-clicks the row of the lookup's list with a cell that starts with testo (the first row if Nothing).</summary>
+    ''' <summary>Picks (OK or a double-click) the row of the lookup's list with a cell that starts with testo (the first row if Nothing).</summary>
     Protected Shared Function Riga(Optional ByVal testo As String = Nothing, Optional ByVal cerca As Boolean = False) As Action(Of Form)
         Return Sub(d)
                    If cerca Then
-                       CType(Campo(d, "editRAGCLI"), TextBox).Text = testo
-                       CType(Campo(d, "btn_cerca"), ToolStripButton).PerformClick()
+                       CType(Componente(d, "editRAGCLI"), TextBox).Text = testo
+                       CType(Componente(d, "btn_cerca"), ToolStripButton).PerformClick()
                    End If
                    Dim g As DataGridView = Griglia(d)
                    Dim r As DataGridViewRow = g.Rows.Cast(Of DataGridViewRow)().First(Function(x) testo Is Nothing OrElse x.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(If(TypeOf c.Value Is DBNull, "", c.Value)).StartsWith(testo)))
                    g.CurrentCell = r.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-                   Evento(g, "DoubleClick", EventArgs.Empty)
+                   Dim ok As Control() = d.Controls.Find("btn_ok", True)
+                   If ok.Length > 0 Then CType(ok(0), Button).PerformClick() Else Evento(g, "DoubleClick", EventArgs.Empty)
                End Sub
     End Function
 

@@ -14,9 +14,9 @@ Public Class AgendaTest
         Dim voce As ToolStripMenuItem = If(cliente Is Nothing, f.mnu_nota, f.Mnu_nuovoapp)
         Return Ui.Run(Sub() voce.PerformClick(), onDialog:=Sub(d)
                                                               If cliente IsNot Nothing Then F3(CType(d, mnu_agenda.appuntamenti).editCO_RICHI, Riga(cliente, True))
-                                                              CType(Campo(d, "editCO_FIN2"), ComboBox).Text = fine
-                                                              CType(Campo(d, "editCO_DESC"), TextBox).Text = desc
-                                                              Ui.Run(Sub() CType(Campo(d, "btn_salva"), ToolStripButton).PerformClick())
+                                                              CType(Componente(d, "editCO_FIN2"), ComboBox).Text = fine
+                                                              CType(Componente(d, "editCO_DESC"), TextBox).Text = desc
+                                                              Ui.Run(Sub() CType(Componente(d, "btn_salva"), ToolStripButton).PerformClick())
                                                           End Sub)
     End Function
 
