@@ -89,7 +89,10 @@ Public Class promozioni
                 ' This keeps the stored message id for the picked promotion, used when a row is
                 ' double-clicked.
                 G_idmail = dia_PROMO.P_promidmail
+                ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+                grd_clienti.DataSource = Nothing
                 PROMOINVIATETableAdapter.FillPROMO(PROMOINVIATE_DS.PROMOINVIATE, editPROMO.Text)
+                grd_clienti.DataSource = PROMOINVIATEBindingSource
                 If PROMOINVIATEBindingSource.Count <= 0 Then
                     MsgBox("Nessuna promomozione creata con questo nome")
                     Return
@@ -211,6 +214,14 @@ Public Class promozioni
                 xsel = xsel & " AND CLIENTI.SETTORE='" & Replace(Trim(editSETTORE.Text), "'", "''") + "'"
             End If
         End If
+        'soltanto la soddisfazione
+        If Trim(editSODDISF.Text) <> "" Then
+            If Trim(xsel) = "" Then
+                xsel = "CLIENTI.SODDISF=?"
+            Else
+                xsel = xsel & " AND CLIENTI.SODDISF=?"
+            End If
+        End If
         'soltanto la fascia
         If Trim(editFASCIA.Text) <> "" Then
             If Trim(xsel) = "" Then
@@ -277,6 +288,7 @@ Public Class promozioni
         End Try
 
         cmd = New System.Data.OleDb.OleDbCommand(strSQL, dataCN)
+        If Trim(editSODDISF.Text) <> "" Then cmd.Parameters.AddWithValue("SODDISF", Trim(editSODDISF.Text))
         Dim results As New ArrayList
         Dim data As New ArrayList()
 
