@@ -108,7 +108,9 @@ Public Class prospcli
         Catch ex As Exception
             cup = -1
         End Try
-        TABACQBindingSource.AddNew()
+        grd_propos.AllowUserToAddRows = False ' Mono's grid fails when its list grows under its new-record row
+        TabacqDS.TABACQ.Rows.Add() ' as AddNew, which Mono's grid can't follow
+        grd_propos.AllowUserToAddRows = True
         ' After AddNew the grid shows the new row plus the blank entry row at the bottom, so
         ' RowCount - 1 is the blank row and cup - 1 is the row just added. For example, with 3
         ' saved rows RowCount becomes 5, cup is 4 and row 3 gets the values.

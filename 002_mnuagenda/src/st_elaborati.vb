@@ -215,7 +215,7 @@ Public Class st_elaborati
                 P_sql = P_sql & "FROM (CLIENTI INNER JOIN SERPRO ON CLIENTI.CODCLI = SERPRO.SPCLI) INNER JOIN (PROMOINVIATE INNER JOIN TB_PROMO ON PROMOINVIATE.PR_NOME = TB_PROMO.PROM_DESCRI) ON SERPRO.SPCLI = PROMOINVIATE.PR_CLI "
             End If
             If Trim(serinuso.Text) = "" And Trim(serpro.Text) = "" Then
-                P_sql = P_sql & "FROM CLIENTI INNER JOIN (PROMOINVIATE INNER JOIN TB_PROMO ON PROMOINVIATE.PR_NOME = TB_PROMO.PROM_DESCRI) ON CLIENTI.CODCLI = PROMOINVIATE.PR_CLI "
+                P_sql = P_sql & "FROM CLIENTI INNER JOIN (PROMOINVIATE INNER JOIN TB_PROMO ON PROMOINVIATE.PR_NOME = TB_PROMO.PROM_NOME) ON CLIENTI.CODCLI = PROMOINVIATE.PR_CLI "
             End If
         End If
 
@@ -628,7 +628,7 @@ Public Class st_elaborati
                 ' & "" turns a null column into an empty string before Replace.
                 sqlstr = sqlstr & "'" & Replace(Lr1.Item("CO_PERSONA") & "", "'", "''") & "', "
                 sqlstr = sqlstr & "'" & Replace(Lr1.Item("CO_TIPOAPP") & "", "'", "''") & "', "
-                sqlstr = sqlstr & "#" & Lr1.Item("CO_RIC") & "#, "
+                sqlstr = sqlstr & "#" & Format(Lr1.Item("CO_RIC"), "MM\/dd\/yyyy") & "#, "
                 sqlstr = sqlstr & "'" & Replace(Lr1.Item("CO_INI2") & "", "'", "''") & "', "
                 sqlstr = sqlstr & "'" & Replace(Lr1.Item("CO_FIN2") & "", "'", "''") & "', "
                 sqlstr = sqlstr & "'" & Replace(Lr1.Item("CO_NOTE") & "", "'", "''") & "', "
@@ -839,7 +839,7 @@ Public Class st_elaborati
                 ' IN_CLOSE goes to ST_CONF and IN_DESC to ST_NOTE, so the contacts report reuses
                 ' the appointment columns of ST_CONTATTI.
                 sqlstr = sqlstr & "" & Lr1.Item("IN_CLOSE") & ", "
-                sqlstr = sqlstr & "#" & Lr1.Item("IN_DATA") & "#, "
+                sqlstr = sqlstr & "#" & Format(Lr1.Item("IN_DATA"), "MM\/dd\/yyyy") & "#, "
 
                 selstr = Lr1.Item("IN_DESC")
                 selstr = Replace(selstr, "'", "''")
