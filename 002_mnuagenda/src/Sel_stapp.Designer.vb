@@ -73,6 +73,7 @@ Partial Class Sel_stapp
         Me.StatusBarPanel1 = New System.Windows.Forms.StatusBarPanel
         Me.stb01 = New System.Windows.Forms.StatusBarPanel
         Me.StatusBarPanel2 = New System.Windows.Forms.StatusBarPanel
+        Me.stb02 = New System.Windows.Forms.StatusBarPanel
         Me.ToolStrip1.SuspendLayout()
         Me.GroupBox13.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
@@ -645,7 +646,7 @@ Partial Class Sel_stapp
         '
         Me.stb00.Location = New System.Drawing.Point(0, 465)
         Me.stb00.Name = "stb00"
-        Me.stb00.Panels.AddRange(New System.Windows.Forms.StatusBarPanel() {Me.StatusBarPanel1, Me.stb01, Me.StatusBarPanel2})
+        Me.stb00.Panels.AddRange(New System.Windows.Forms.StatusBarPanel() {Me.StatusBarPanel1, Me.stb01, Me.StatusBarPanel2, Me.stb02})
         Me.stb00.ShowPanels = True
         Me.stb00.Size = New System.Drawing.Size(724, 25)
         Me.stb00.SizingGrip = False
@@ -673,6 +674,7 @@ Partial Class Sel_stapp
         Me.StatusBarPanel2.Name = "StatusBarPanel2"
         Me.StatusBarPanel2.Text = "StatusBarPanel2"
         Me.StatusBarPanel2.Width = 5
+        Me.stb02.Name = "stb02"
         '
         'Sel_stapp
         '
@@ -749,4 +751,5 @@ Partial Class Sel_stapp
     Friend WithEvents StatusBarPanel1 As System.Windows.Forms.StatusBarPanel
     Friend WithEvents stb01 As System.Windows.Forms.StatusBarPanel
     Friend WithEvents StatusBarPanel2 As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents stb02 As System.Windows.Forms.StatusBarPanel
 End Class

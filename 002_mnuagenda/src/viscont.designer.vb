@@ -410,7 +410,7 @@ Partial Class viscont
         '
         Me.id.DataPropertyName = "id"
         Me.id.HeaderText = "id"
-        Me.id.Name = "id"
+        Me.id.Name = "ID"
         Me.id.Visible = False
         '
         'COINI1
