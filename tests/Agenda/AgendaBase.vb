@@ -17,22 +17,12 @@ Public MustInherit Class AgendaBase
         Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI, CITCLI, AGENTE, TELCASA, EMAIL, TIPO) VALUES (6, 'Bianchi Spa', 'MILANO', 7, '02456', 'bianchi@example.org', 'Privato')")
     End Sub
 
-    ''' <summary>
-    ''' The windows a test leaves are disposed, dialogs before the window that owns them: on Mono a form
-    ''' finalized after its owner fails and ends the run.
-    ''' </summary>
+    ''' <summary>The windows a test leaves are disposed: on Mono a form finalized at the end of the run can fail and end it.</summary>
     Public Shadows Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            Chiudi(f)
+            f.Dispose()
         Next
         MyBase.Dispose()
-    End Sub
-
-    Private Shared Sub Chiudi(ByVal f As Form)
-        For Each o As Form In f.OwnedForms
-            Chiudi(o)
-        Next
-        f.Dispose()
     End Sub
 
     ''' <summary>Shows f as CRM does: AZI_codice "01", the user admin, an MDI child of a main window.</summary>
