@@ -50,6 +50,7 @@ Partial Class CRM
     Friend WithEvents btn9 As System.Windows.Forms.Button
     Friend WithEvents btn8 As System.Windows.Forms.Button
     Friend WithEvents stb02 As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents init_gea As New System.Windows.Forms.PictureBox
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -277,6 +278,7 @@ Partial Class CRM
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(146, 25)
         Me.ToolStrip1.TabIndex = 0
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.azi, Me.stat, Me.marmo, Me.rif, Me.tabe, Me.ord, Me.vend, Me.mag, Me.conta, Me.FileToolStripMenuItem, Me.ToolStripMenuItem1})
         Me.ToolStrip1.Text = "ToolStrip1"
         '
         'azi

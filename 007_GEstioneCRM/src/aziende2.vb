@@ -539,4 +539,29 @@ Public Class aziende2
     End Sub
 
 
+
+    ''' <summary>
+    ''' Crea Archivi: the folder of the agency on screen (DIRFILE\AZCOD) and its database, as an install
+    ''' ships it, brought up to date by the same check that runs at every start.
+    ''' </summary>
+    Private Sub CreaArticoli()
+        Dim cartella As String = editDIRFILE.Text & "\" & editAZCOD.Text
+        If Trim(editDIRFILE.Text) = "" Or Trim(editAZCOD.Text) = "" Then
+            MsgBox("Indicare codice e cartella dell'agenzia")
+            Exit Sub
+        End If
+        Try
+            Dim db As Database = UpgradeSupport.DAODBEngine_definst.CreateDatabase(cartella & "\CRMDB.MDB", ";LANGID=0x0410;CP=1252;COUNTRY=0")
+            db.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        Dim dbmod As New Utility.mod_db
+        dbmod.Azi_cod = editAZCOD.Text
+        dbmod.Azi_dir = cartella
+        dbmod.Azi_percorso = editDIRFILE.Text
+        dbmod.verifica_db()
+        MsgBox("Archivi creati in " & cartella)
+    End Sub
 End Class

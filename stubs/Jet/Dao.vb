@@ -33,6 +33,12 @@ Namespace DAO
             Return New Database(Name)
         End Function
 
+        ''' <summary>A new database file, as an install ships it (from db/NAME.sql); an existing one is an error.</summary>
+        Public Function CreateDatabase(ByVal Name As String, ByVal Locale As String, Optional ByVal Options As Object = Nothing) As Database
+            If IO.File.Exists(JetEngine.MapPath(Name)) Then Throw New JetException("Il database '" & Name & "' esiste già.")
+            Return New Database(Name)
+        End Function
+
         ''' <summary>Writes a copy of a closed database to a new file.</summary>
         Public Sub CompactDatabase(ByVal SrcName As String, ByVal DstName As String, Optional ByVal DstLocale As Object = Nothing, Optional ByVal Options As Object = Nothing, Optional ByVal SrcLocale As Object = Nothing)
             JetEngine.Compact(SrcName, DstName)
