@@ -523,7 +523,7 @@ Public Class mod_db
             T.Fields.Append(CAMPO)
             CAMPO = T.CreateField("MB_DATA", DAO.DataTypeEnum.dbDate, DateFormat.ShortDate)
             T.Fields.Append(CAMPO)
-            CAMPO = T.CreateField("MB_ORA", DAO.DataTypeEnum.dbDate, DateFormat.ShortTime)
+            CAMPO = T.CreateField("MB_ORA", DAO.DataTypeEnum.dbText, 8) ' text, as MailboxDS and every writer have it
             T.Fields.Append(CAMPO)
             CAMPO = T.CreateField("MB_OGGETTO", DAO.DataTypeEnum.dbText, 100)
             CAMPO.AllowZeroLength = True
@@ -600,6 +600,8 @@ Public Class mod_db
             T.Fields.Append(CAMPO)
             CAMPO = T.CreateField("EM_INOUT", DAO.DataTypeEnum.dbText, 10)
             CAMPO.AllowZeroLength = True
+            T.Fields.Append(CAMPO)
+            CAMPO = T.CreateField("EM_ACCOUNT", DAO.DataTypeEnum.dbText, 50)
             T.Fields.Append(CAMPO)
             DB.TableDefs.Append(T)
             Try
