@@ -533,6 +533,9 @@ Public Class AziendeDS
             Me.columnAZCOD.AllowDBNull = false
             Me.columnAZCOD.Unique = true
             Me.columnAZCOD.MaxLength = 6
+            ' Yes/No fields are never Null in Jet: a new row starts with No (Mono's check box binding can't take Null).
+            Me.columnAZBARCODE.DefaultValue = False
+            Me.columnAZCONTFATT.DefaultValue = False
             Me.columnAZRAG.MaxLength = 40
             Me.columnAZIND.MaxLength = 30
             Me.columnAZCAP.MaxLength = 5

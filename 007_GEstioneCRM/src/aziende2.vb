@@ -471,6 +471,8 @@ Public Class aziende2
         ' AddNew creates the new row and makes it current, so the binding that follows shows that
         ' empty row.
         AZIENDEBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was; Windows moves it to the new row.
+        AZIENDEBindingSource.Position = AZIENDEBindingSource.Count - 1
 
         binda_campi()
 
@@ -484,6 +486,8 @@ Public Class aziende2
     ''' </summary>
     Private Sub btn_salva_Click(sender As System.Object, e As System.EventArgs) Handles btn_salva.Click
         If G_AZINew = True Then
+            ' Mono's EndEdit does not read the bound controls back, as Windows' does: each binding is written here.
+            For Each b As Binding In AZIENDEBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             AZIENDEBindingSource.EndEdit()
             Me.AZIENDETableAdapter.Update(Me.AziendeDS.AZIENDE)
             Me.AziendeDS.AcceptChanges()
@@ -491,6 +495,8 @@ Public Class aziende2
             azz_campi()
             G_AZINew = False
         ElseIf G_AZIVis = True Then
+            ' Mono's EndEdit does not read the bound controls back, as Windows' does: each binding is written here.
+            For Each b As Binding In AZIENDEBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             AZIENDEBindingSource.EndEdit()
             Me.AZIENDETableAdapter.Update(Me.AziendeDS.AZIENDE)
             Me.AziendeDS.AcceptChanges()
@@ -541,13 +547,14 @@ Public Class aziende2
 
 
     ''' <summary>
-    ''' Crea Archivi: the folder of the agency on screen (DIRFILE\AZCOD) and its database, as an install
-    ''' ships it, brought up to date by the same check that runs at every start.
+    ''' Crea Archivi: the database of the agency on screen in the folder where the program opens it
+    ''' (Percorso\AZCOD, as assegnadir), as an install ships it, brought up to date by the check that runs
+    ''' at every start.
     ''' </summary>
     Private Sub CreaArticoli()
-        Dim cartella As String = editDIRFILE.Text & "\" & editAZCOD.Text
-        If Trim(editDIRFILE.Text) = "" Or Trim(editAZCOD.Text) = "" Then
-            MsgBox("Indicare codice e cartella dell'agenzia")
+        Dim cartella As String = Percorso & "\" & Trim(editAZCOD.Text)
+        If Trim(editAZCOD.Text) = "" Then
+            MsgBox("Indicare il codice dell'agenzia")
             Exit Sub
         End If
         Try
@@ -558,9 +565,9 @@ Public Class aziende2
             Exit Sub
         End Try
         Dim dbmod As New Utility.mod_db
-        dbmod.Azi_cod = editAZCOD.Text
+        dbmod.Azi_cod = Trim(editAZCOD.Text)
         dbmod.Azi_dir = cartella
-        dbmod.Azi_percorso = editDIRFILE.Text
+        dbmod.Azi_percorso = Percorso
         dbmod.verifica_db()
         MsgBox("Archivi creati in " & cartella)
     End Sub
