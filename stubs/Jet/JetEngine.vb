@@ -32,7 +32,7 @@ Namespace JetStub
         Public Shared Function Open(ByVal windowsPath As String) As DbConnection
             Dim file As String = MapPath(windowsPath)
             SyncLock Lock
-                If Not IO.File.Exists(file) Then Create(file)
+                If Not IO.File.Exists(file) Then Create(file, windowsPath)
             End SyncLock
             Dim c As New SqliteConnection("Data Source=" & file & ";Version=3;")
             c.Open()
@@ -43,10 +43,14 @@ Namespace JetStub
             Return c
         End Function
 
-        Private Shared Sub Create(ByVal file As String)
+        ''' <summary>From db/&lt;top folder&gt;/NAME.sql when the top folder under c: ships its own copy, else db/NAME.sql.</summary>
+        Private Shared Sub Create(ByVal file As String, ByVal windowsPath As String)
             Dim dir As String = Path.GetDirectoryName(file)
             If dir <> "" Then Directory.CreateDirectory(dir)
-            Dim schema As String = SchemaFile(Path.GetFileNameWithoutExtension(file).ToUpperInvariant())
+            Dim name As String = Path.GetFileNameWithoutExtension(file).ToUpperInvariant()
+            Dim rest As String = Trim(windowsPath).Replace("/"c, "\"c)
+            Dim top As String = If(rest.ToLowerInvariant().StartsWith("c:\"), rest.Substring(3).Split("\"c)(0).ToLowerInvariant(), "")
+            Dim schema As String = If(SchemaFile(Path.Combine(top, name)), SchemaFile(name))
             Using c As New SqliteConnection("Data Source=" & file & ";Version=3;")
                 c.Open()
                 Using cmd As DbCommand = c.CreateCommand()

@@ -20,7 +20,8 @@ Public MustInherit Class AgendaBase
     ''' <summary>The windows a test leaves are disposed: on Mono a form finalized at the end of the run can fail and end it.</summary>
     Public Shadows Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
+            ' CRM, disposed, ends the program (MDIForm_Terminate_Renamed).
+            If f.GetType().Name <> "CRM" Then f.Dispose()
         Next
         MyBase.Dispose()
     End Sub
