@@ -188,5 +188,11 @@ Public Class sel_mail
 
     End Sub
 
-
+    ''' <summary>
+    ''' The dialog hands its choice back with Hide. Windows then ends ShowDialog with Cancel and enables
+    ''' the caller's windows again; Mono does the latter only for a dialog closed with a DialogResult.
+    ''' </summary>
+    Private Sub sel_mail_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible AndAlso Me.Modal AndAlso Me.DialogResult = DialogResult.None Then Me.DialogResult = DialogResult.Cancel
+    End Sub
 End Class

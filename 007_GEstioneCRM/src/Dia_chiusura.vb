@@ -118,5 +118,11 @@ Public Class Dia_chiusura
 
     End Sub
 
-
+    ''' <summary>
+    ''' The dialog hands its choice back with Hide. Windows then ends ShowDialog with Cancel and enables
+    ''' the caller's windows again; Mono does the latter only for a dialog closed with a DialogResult.
+    ''' </summary>
+    Private Sub Dia_chiusura_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible AndAlso Me.Modal AndAlso Me.DialogResult = DialogResult.None Then Me.DialogResult = DialogResult.Cancel
+    End Sub
 End Class

@@ -225,10 +225,12 @@ Public Class ProgrammaTest
             Return
         End If
         Avviato("admin", True)
-        Dim f As Form = CType(Activator.CreateInstance(Programma.GetType("GEstione_CRM.CRM"), True), Form)
+        Dim f As Form = Crm()
         Dim e As New FormClosingEventArgs(CloseReason.UserClosing, False)
         Ui.Run(Sub() Chiama(f, "GEAII_FormClosing", f, e), , Sub(d) CType(Ctl(d, "btn_backup"), Button).PerformClick())
         Assert.True(e.Cancel)
+        Assert.True(f.Enabled)
+        f.Hide()
 
         Dim out As String = Figlio(NameOf(ClosingOffersBackupWhichKeepsTheWindowAndTornaAWindowsWhichEnds))
         Assert.Contains("APERTO", out)
