@@ -141,6 +141,10 @@ Public Class Indagini_DS
 
         Private columnRAGCLI As Global.System.Data.DataColumn
 
+        Private columnCOGNOME As Global.System.Data.DataColumn
+
+        Private columnNOME As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "INDAGINI"
@@ -197,6 +201,18 @@ Public Class Indagini_DS
             End Get
         End Property
 
+        Public ReadOnly Property COGNOMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCOGNOME
+            End Get
+        End Property
+
+        Public ReadOnly Property NOMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNOME
+            End Get
+        End Property
+
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -222,9 +238,9 @@ Public Class Indagini_DS
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddINDAGINIRow(ByVal IN_DATA As Date, ByVal IN_DESC As String, ByVal IN_COD As Integer, ByVal IN_AGENTE As Integer, ByVal IN_SCAD As Date, ByVal IN_CLOSE As Boolean, ByVal RAGCLI As String) As INDAGINIRow
+        Public Overloads Function AddINDAGINIRow(ByVal IN_DATA As Date, ByVal IN_DESC As String, ByVal IN_COD As Integer, ByVal IN_AGENTE As Integer, ByVal IN_SCAD As Date, ByVal IN_CLOSE As Boolean, ByVal RAGCLI As String, ByVal COGNOME As String, ByVal NOME As String) As INDAGINIRow
             Dim rowINDAGINIRow As INDAGINIRow = CType(Me.NewRow,INDAGINIRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, IN_DATA, IN_DESC, IN_COD, IN_AGENTE, IN_SCAD, IN_CLOSE, RAGCLI}
+            Dim columnValuesArray() As Object = New Object() {Nothing, IN_DATA, IN_DESC, IN_COD, IN_AGENTE, IN_SCAD, IN_CLOSE, RAGCLI, COGNOME, NOME}
             rowINDAGINIRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowINDAGINIRow)
             Return rowINDAGINIRow
@@ -257,6 +273,8 @@ Public Class Indagini_DS
             Me.columnIN_SCAD = MyBase.Columns("IN_SCAD")
             Me.columnIN_CLOSE = MyBase.Columns("IN_CLOSE")
             Me.columnRAGCLI = MyBase.Columns("RAGCLI")
+            Me.columnCOGNOME = MyBase.Columns("COGNOME")
+            Me.columnNOME = MyBase.Columns("NOME")
         End Sub
 
         Private Sub InitClass()
@@ -276,6 +294,10 @@ Public Class Indagini_DS
             MyBase.Columns.Add(Me.columnIN_CLOSE)
             Me.columnRAGCLI = New Global.System.Data.DataColumn("RAGCLI", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRAGCLI)
+            Me.columnCOGNOME = New Global.System.Data.DataColumn("COGNOME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOGNOME)
+            Me.columnNOME = New Global.System.Data.DataColumn("NOME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNOME)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = -1
@@ -285,6 +307,10 @@ Public Class Indagini_DS
             Me.columnIN_DESC.MaxLength = 255
             Me.columnRAGCLI.ReadOnly = true
             Me.columnRAGCLI.MaxLength = 255
+            Me.columnCOGNOME.ReadOnly = true
+            Me.columnCOGNOME.MaxLength = 255
+            Me.columnNOME.ReadOnly = true
+            Me.columnNOME.MaxLength = 30
         End Sub
 
         Public Function NewINDAGINIRow() As INDAGINIRow
@@ -445,6 +471,32 @@ Public Class Indagini_DS
             End Set
         End Property
 
+        Public Property COGNOME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableINDAGINI.COGNOMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'COGNOME' nella tabella 'INDAGINI' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableINDAGINI.COGNOMEColumn) = value
+            End Set
+        End Property
+
+        Public Property NOME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableINDAGINI.NOMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'NOME' nella tabella 'INDAGINI' è DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableINDAGINI.NOMEColumn) = value
+            End Set
+        End Property
+
         Public Function IsIN_DATANull() As Boolean
             Return Me.IsNull(Me.tableINDAGINI.IN_DATAColumn)
         End Function
@@ -499,6 +551,22 @@ Public Class Indagini_DS
 
         Public Sub SetRAGCLINull()
             Me(Me.tableINDAGINI.RAGCLIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCOGNOMENull() As Boolean
+            Return Me.IsNull(Me.tableINDAGINI.COGNOMEColumn)
+        End Function
+
+        Public Sub SetCOGNOMENull()
+            Me(Me.tableINDAGINI.COGNOMEColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNOMENull() As Boolean
+            Return Me.IsNull(Me.tableINDAGINI.NOMEColumn)
+        End Function
+
+        Public Sub SetNOMENull()
+            Me(Me.tableINDAGINI.NOMEColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -626,6 +694,8 @@ Namespace Indagini_DSTableAdapters
             tableMapping.ColumnMappings.Add("IN_SCAD", "IN_SCAD")
             tableMapping.ColumnMappings.Add("IN_CLOSE", "IN_CLOSE")
             tableMapping.ColumnMappings.Add("RAGCLI", "RAGCLI")
+            tableMapping.ColumnMappings.Add("COGNOME", "COGNOME")
+            tableMapping.ColumnMappings.Add("NOME", "NOME")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -663,11 +733,11 @@ Namespace Indagini_DSTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT INDAGINI.ID, INDAGINI.IN_DATA, INDAGINI.IN_DESC, INDAGINI.IN_COD, INDAGINI.IN_AGENTE, INDAGINI.IN_SCAD, INDAGINI.IN_CLOSE, CLIENTI.RAGCLI FROM (INDAGINI LEFT OUTER JOIN CLIENTI ON INDAGINI.IN_COD = CLIENTI.CODCLI)"
+            Me._commandCollection(0).CommandText = "SELECT INDAGINI.ID, INDAGINI.IN_DATA, INDAGINI.IN_DESC, INDAGINI.IN_COD, INDAGINI.IN_AGENTE, INDAGINI.IN_SCAD, INDAGINI.IN_CLOSE, CLIENTI.RAGCLI, CLIENTI.COGNOME, CLIENTI.NOME FROM (INDAGINI LEFT OUTER JOIN CLIENTI ON INDAGINI.IN_COD = CLIENTI.CODCLI)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT INDAGINI.ID, INDAGINI.IN_DATA, INDAGINI.IN_DESC, INDAGINI.IN_COD, INDAGINI.IN_AGENTE, INDAGINI.IN_SCAD, INDAGINI.IN_CLOSE, CLIENTI.RAGCLI FROM (INDAGINI LEFT OUTER JOIN CLIENTI ON INDAGINI.IN_COD = CLIENTI.CODCLI) WHERE (INDAGINI.IN_COD = ?)"
+            Me._commandCollection(1).CommandText = "SELECT INDAGINI.ID, INDAGINI.IN_DATA, INDAGINI.IN_DESC, INDAGINI.IN_COD, INDAGINI.IN_AGENTE, INDAGINI.IN_SCAD, INDAGINI.IN_CLOSE, CLIENTI.RAGCLI, CLIENTI.COGNOME, CLIENTI.NOME FROM (INDAGINI LEFT OUTER JOIN CLIENTI ON INDAGINI.IN_COD = CLIENTI.CODCLI) WHERE (INDAGINI.IN_COD = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IN_COD", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "IN_COD", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
