@@ -16,9 +16,10 @@ Namespace JetStub
         Private Shared ReadOnly IsoFormat As String = "yyyy-MM-dd HH:mm:ss"
         Private Shared ReadOnly Lock As New Object
 
-        ''' <summary>c:\a\B.mdb -> $CRM_DRIVE_C/a/b.mdb (Windows paths are case-insensitive); other paths stay.</summary>
+        ''' <summary>c:\a\B.mdb (or \a\B.mdb, on the current drive C:) -> $CRM_DRIVE_C/a/b.mdb (Windows paths are case-insensitive); other paths stay.</summary>
         Public Shared Function MapPath(ByVal p As String) As String
             p = Trim(p)
+            If p.StartsWith("\") AndAlso Not p.StartsWith("\\") Then p = "c:" & p
             If p.Length >= 2 AndAlso p(1) = ":"c AndAlso Char.ToLowerInvariant(p(0)) = "c"c Then
                 Dim root As String = Environment.GetEnvironmentVariable("CRM_DRIVE_C")
                 If String.IsNullOrEmpty(root) Then root = Path.Combine(Directory.GetCurrentDirectory(), "c")

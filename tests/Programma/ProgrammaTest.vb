@@ -16,7 +16,8 @@ Public Class ProgrammaTest
     Shared Sub New()
         ' The installer's products key that every Windows machine has, which the licence check reads (as start.sh).
         Directory.CreateDirectory(Path.Combine(Registro, "LocalMachine/software/microsoft/windows/currentversion/installer/userdata/s-1-5-18/products"))
-        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Registro)
+        ' A child process (Figlio) keeps the registry that its parent hands it.
+        If Environment.GetEnvironmentVariable("CRM_CHILD") Is Nothing Then Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Registro)
     End Sub
 
     ''' <summary>Sets a global of the program's modules, as the start and CRM set them.</summary>
@@ -49,16 +50,20 @@ Public Class ProgrammaTest
         Return f
     End Function
 
-    ''' <summary>Runs this class's test `metodo` again in a process of its own, on this test's data, and returns what it printed.</summary>
-    Private Function Figlio(ByVal metodo As String) As String
+    ''' <summary>Runs this class's test `metodo` again in a process of its own, on this test's data (Mono's registry in
+    ''' `registro` when given), and returns what it printed; the process must end by itself.</summary>
+    Private Function Figlio(ByVal metodo As String, Optional ByVal registro As String = Nothing) As String
         Dim psi As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & GetType(ProgrammaTest).Assembly.Location & """ -noshadow -method Tests.ProgrammaTest." & metodo)
         psi.UseShellExecute = False
         psi.RedirectStandardOutput = True
         psi.EnvironmentVariables("CRM_CHILD") = Root
+        If registro IsNot Nothing Then psi.EnvironmentVariables("MONO_REGISTRY_PATH") = registro
         Dim p As Process = Process.Start(psi)
-        Dim out As String = p.StandardOutput.ReadToEnd()
-        Assert.True(p.WaitForExit(120000))
-        Return out
+        Dim out As Task(Of String) = p.StandardOutput.ReadToEndAsync()
+        Dim finito As Boolean = p.WaitForExit(120000)
+        If Not finito Then p.Kill()
+        Assert.True(finito, "still running: " & out.Result)
+        Return out.Result
     End Function
 
     ''' <summary>True in the process that Figlio starts, which then works on the data of the test that started it.</summary>
@@ -70,7 +75,7 @@ Public Class ProgrammaTest
         Return True
     End Function
 
-    ''' <summary>In the child: prints the main window and answers each message box, printing its text.</summary>
+    ''' <summary>In the child: prints the main window, answers each message box, printing its text, and types a key into the activation dialog.</summary>
     Private Shared Sub Osserva()
         Dim visti As New HashSet(Of Form)
         Dim t As New Timer With {.Interval = 50}
@@ -82,6 +87,10 @@ Public Class ProgrammaTest
                                    ElseIf f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso visti.Add(f) Then
                                        Console.WriteLine("MESSAGGIO " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                                        f.DialogResult = DialogResult.OK
+                                   ElseIf f.GetType().Name = "attivaprog" AndAlso f.Visible AndAlso visti.Add(f) Then
+                                       Console.WriteLine("DIALOGO attivaprog")
+                                       Ctl(f, "editCHIAVE").Text = "NON-VALIDA"
+                                       CType(Ctl(f, "btn_ok"), Button).PerformClick()
                                    End If
                                Next
                            End Sub
@@ -103,6 +112,16 @@ Public Class ProgrammaTest
         Assert.DoesNotContain("FINE", out)
         Assert.Equal(1, Rows(Crmdb, "SELECT * FROM TABCRM").Rows.Count)
         Assert.Equal(0, Rows(Crmdb, "SELECT * FROM QCOD").Rows.Count)
+
+        ' Without the installer's products key the check fails reading the registry: the error ends the program.
+        out = Figlio(NameOf(StartOpensCrmUpgradesTheDatabasesThenTheLicenceCheckRefusesAndEnds), Path.Combine(Root, "registro"))
+        Assert.Contains("MESSAGGIO Object reference not set to an instance of an object", out)
+        Assert.DoesNotContain("FINE", out)
+        ' The install id alone: the key typed into the activation dialog is checked, and the check's error ends the program.
+        File.WriteAllText(Path.Combine(Root, "gea.net", "arc", "progcrm.ini"), "[id]" & vbCrLf & "cid=1212AB" & vbCrLf)
+        out = Figlio(NameOf(StartOpensCrmUpgradesTheDatabasesThenTheLicenceCheckRefusesAndEnds))
+        Assert.True(out.Contains("MESSAGGIO Attivare programma" & vbLf & "DIALOGO attivaprog" & vbLf & "MESSAGGIO "), out)
+        Assert.DoesNotContain("FINE", out)
     End Sub
 
     <Fact>

@@ -9,6 +9,15 @@ Namespace My
 
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.GEstione_CRM.CRM
+            ' Until CRM's Load (the licence check among it) has run, an exception that escapes it ends the
+            ' program, as on Windows; Mono would hand it on and ask CRM to close, which the closing dialog can cancel.
+            AddHandler System.Windows.Forms.Application.ThreadException, AddressOf ErroreAvvio
+            AddHandler Me.MainForm.Load, Sub() RemoveHandler System.Windows.Forms.Application.ThreadException, AddressOf ErroreAvvio
+        End Sub
+
+        Private Sub ErroreAvvio(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
+            MsgBox(e.Exception.Message, MsgBoxStyle.Critical)
+            End
         End Sub
 
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As ApplicationServices.StartupEventArgs) Handles Me.Startup
