@@ -433,6 +433,8 @@ Friend Class CRM
         ListView1.Items.Add("1", "Progressivi", "gruppi.png")
 
         ListView1.Items.Add("1", "Anagrafica Agenti", "rubrica.png")
+        ListView1.Items.Add("1", "Configurazione dati", 0)
+        ListView1.Items.Add("1", "Tipologia Clienti", 0)
 
     End Sub
 

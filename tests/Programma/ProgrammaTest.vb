@@ -152,7 +152,7 @@ Public Class ProgrammaTest
         Dim voci As New Dictionary(Of String, String()) From {
             {"btn8", {"Agenda", "Anagrafica Clienti", "Appuntamenti", "Promozioni", "Contatti"}},
             {"btn7", {"Account", "GS_Email"}},
-            {"btn5", {"Fascia", "Settore", "Soddisfazione", "Servizi", "Profili Agenda", "Fonte", "Elenco promozioni", "Progressivi", "Anagrafica Agenti"}},
+            {"btn5", {"Fascia", "Settore", "Soddisfazione", "Servizi", "Profili Agenda", "Fonte", "Elenco promozioni", "Progressivi", "Anagrafica Agenti", "Configurazione dati", "Tipologia Clienti"}},
             {"btn3", {"Backup", "Amministratore", "File di log", "Password"}},
             {"btn2", {"Acquisisci cliente", "Statistiche", "Statistiche acquisizioni", "Ricerca Appuntamenti", "Contatti in scadenza", "Note in scadenza"}},
             {"btn1", {"Anagrafica Agenzia"}}}
