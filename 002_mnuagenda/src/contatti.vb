@@ -24,7 +24,9 @@ Public Class contatti
         ' or non-null rules.
         Me.IndaginiDS.EnforceConstraints = False
 
+        grd_cont2.DataSource = Nothing ' Mono's grid loses its rows when its list is filled while bound
         Me.INDAGINITableAdapter.Fill(Me.IndaginiDS.INDAGINI)
+        grd_cont2.DataSource = INDAGINIBindingSource
         stb00.Panels.Item("stb01").Text = "Utente : " & AZI_User
         stb00.Panels.Item("stb02").Text = Date.Now.Date
     End Sub
@@ -52,7 +54,9 @@ Public Class contatti
     Private Sub btn_azz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_azz.Click
         ' Reloading from the database discards unsaved grid edits. Clearing the two text boxes
         ' fires their TextChanged, which only removes the filter again.
+        grd_cont2.DataSource = Nothing ' Mono's grid loses its rows when its list is refilled while bound
         INDAGINITableAdapter.Fill(Me.IndaginiDS.INDAGINI)
+        grd_cont2.DataSource = INDAGINIBindingSource
         Me.INDAGINIBindingSource.RemoveFilter()
         grd_cont2.Refresh()
         Me.editDESCRI.Text = ""
@@ -110,7 +114,7 @@ Public Class contatti
         Dim p_nome As String
         Dim x As Integer
         Try
-            x = Me.grd_cont2.RowCount
+            x = Me.grd_cont2.RowCount - 1 ' the grid's empty new-record row is not printed
         Catch ex As Exception
             x = -1
         End Try

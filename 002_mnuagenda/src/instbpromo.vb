@@ -70,8 +70,8 @@ Public Class instbpromo
         testo = Replace(testo, "'", "''")
         stringa = stringa & "'" & testo & "', "
         ' editPROM_DATA is disabled and filled only by dt1_ValueChanged, so this holds the
-        ' picker's short-date text.
-        stringa = stringa & "#" & editPROM_DATA.Text & "#, "
+        ' picker's short-date text (dd/MM/yyyy), put month first as Jet reads #...#.
+        stringa = stringa & "#" & Mid(editPROM_DATA.Text, 4, 2) & "/" & Mid(editPROM_DATA.Text, 1, 2) & "/" & Mid(editPROM_DATA.Text, 7, 4) & "#, "
         If editPROM_TEL.Checked = True Then
             ' CStr(True) yields "True", which Jet SQL reads as a boolean literal.
             stringa = stringa & CStr(True) & ", "

@@ -119,7 +119,9 @@ Public Class promozioni
                     Else
                         fl_proposta.Checked = False
                     End If
+                    grd_clienti.DataSource = Nothing ' as above
                     PROMOINVIATETableAdapter.FillPROMO(PROMOINVIATE_DS.PROMOINVIATE, editPROMO.Text)
+                    grd_clienti.DataSource = PROMOINVIATEBindingSource
                     If PROMOINVIATEBindingSource.Count <= 0 Then
                         MsgBox("Nessuna promomozione creata con questo nome")
                         Return
@@ -452,7 +454,10 @@ Public Class promozioni
         End If
         ' The adapter is filled by the promotion name, not by the code in editCODPRO. The designer
         ' sets ClearBeforeFill, so earlier grid rows are replaced.
+        ' Mono's grid loses its rows when its list is refilled while bound: it is unbound meanwhile.
+        grd_clienti.DataSource = Nothing
         PROMOINVIATETableAdapter.FillPROMO(PROMOINVIATE_DS.PROMOINVIATE, editPROMO.Text)
+        grd_clienti.DataSource = PROMOINVIATEBindingSource
         If PROMOINVIATEBindingSource.Count <= 0 Then
             MsgBox("Nessuna promomozione creata con questo nome")
             Return

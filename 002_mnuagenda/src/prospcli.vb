@@ -49,7 +49,9 @@ Public Class prospcli
             editCODCLI.Text = cli.P_codcli
             ' ClearBeforeFill is set, so this replaces the grid with the rows of the chosen client
             ' only.
+            grd_propos.DataSource = Nothing ' Mono's grid loses its rows when its list is refilled while bound
             Me.TABACQTableAdapter.FillCODCLI(Me.TabacqDS.TABACQ, CInt(editCODCLI.Text))
+            grd_propos.DataSource = TABACQBindingSource
         End If
     End Sub
 

@@ -201,18 +201,18 @@ Public Class st_elaborati
         End If
 
         If fl_stpromo.Checked = True Then
-            ' PROMOINVIATE is matched to TB_PROMO by name text (PR_NOME = PROM_DESCRI). The inner
+            ' PROMOINVIATE is matched to TB_PROMO by name text (PR_NOME = PROM_NOME). The inner
             ' join drops sent promotions whose name has no TB_PROMO match, and repeats a row for
-            ' each TB_PROMO row that has the same description.
+            ' each TB_PROMO row that has the same name.
             P_sql = "SELECT CLIENTI.CODCLI, CLIENTI.RAGCLI, CLIENTI.CITCLI, CLIENTI.PR, CLIENTI.AGENTE, CLIENTI.TIPO, CLIENTI.SETTORE, CLIENTI.SODDISF, CLIENTI.PERSONA1, CLIENTI.TELUFF, CLIENTI.EMAIL, CLIENTI.NUMDIPE, CLIENTI.NOTE,  "
             P_sql = P_sql & "PROMOINVIATE.PR_CLI, PROMOINVIATE.PR_NOME, PROMOINVIATE.PR_NOTE, TB_PROMO.PROM_DATA "
             If Trim(serinuso.Text) <> "" Then
                 P_sql = P_sql & ", SERVIZI.SERDES, SERVIZI.SERCOD "
-                P_sql = P_sql & "FROM ((CLIENTI INNER JOIN SERVIZI ON CLIENTI.CODCLI = SERVIZI.SERCLI) INNER JOIN PROMOINVIATE ON SERVIZI.SERCLI = PROMOINVIATE.PR_CLI) INNER JOIN TB_PROMO ON PROMOINVIATE.PR_NOME = TB_PROMO.PROM_DESCRI "
+                P_sql = P_sql & "FROM ((CLIENTI INNER JOIN SERVIZI ON CLIENTI.CODCLI = SERVIZI.SERCLI) INNER JOIN PROMOINVIATE ON SERVIZI.SERCLI = PROMOINVIATE.PR_CLI) INNER JOIN TB_PROMO ON PROMOINVIATE.PR_NOME = TB_PROMO.PROM_NOME "
             End If
             If Trim(serpro.Text) <> "" Then
                 P_sql = P_sql & ", SERPRO.SPDES, SERPRO.SPCOD "
-                P_sql = P_sql & "FROM (CLIENTI INNER JOIN SERPRO ON CLIENTI.CODCLI = SERPRO.SPCLI) INNER JOIN (PROMOINVIATE INNER JOIN TB_PROMO ON PROMOINVIATE.PR_NOME = TB_PROMO.PROM_DESCRI) ON SERPRO.SPCLI = PROMOINVIATE.PR_CLI "
+                P_sql = P_sql & "FROM (CLIENTI INNER JOIN SERPRO ON CLIENTI.CODCLI = SERPRO.SPCLI) INNER JOIN (PROMOINVIATE INNER JOIN TB_PROMO ON PROMOINVIATE.PR_NOME = TB_PROMO.PROM_NOME) ON SERPRO.SPCLI = PROMOINVIATE.PR_CLI "
             End If
             If Trim(serinuso.Text) = "" And Trim(serpro.Text) = "" Then
                 P_sql = P_sql & "FROM CLIENTI INNER JOIN (PROMOINVIATE INNER JOIN TB_PROMO ON PROMOINVIATE.PR_NOME = TB_PROMO.PROM_NOME) ON CLIENTI.CODCLI = PROMOINVIATE.PR_CLI "
@@ -417,7 +417,7 @@ Public Class st_elaborati
                 ' id numbers the rows 0, 1, 2... in the order the query returns them, so it
                 ' records the chosen ORDER BY.
                 sqlstr = sqlstr & "(" & indice & ", "
-                sqlstr = sqlstr & "#" & Lr1.Item("PROM_DATA") & "#, "
+                sqlstr = sqlstr & "#" & Format(Lr1.Item("PROM_DATA"), "MM\/dd\/yyyy") & "#, "
                 ' The name is cut to 60 characters before quotes are doubled. The other order
                 ' could split a doubled quote and leave a lone quote that closes the literal. A
                 ' 70-character name keeps its first 60.
@@ -862,7 +862,7 @@ Public Class st_elaborati
                     End Try
                     If appo_rag <> "" Then
                         appo_rag = Replace(appo_rag, "'", "''")
-                        sqlstr = sqlstr & ", '" & appo_rag & "'"
+                        sqlstr = sqlstr & "'', '" & appo_rag & "',"
                     End If
                 End If
 
@@ -874,7 +874,7 @@ Public Class st_elaborati
                     End Try
                     If appo_rag <> "" Then
                         appo_rag = Replace(appo_rag, "'", "''")
-                        sqlstr = sqlstr & ", '" & appo_rag & "',"
+                        sqlstr = sqlstr & "'', '" & appo_rag & "',"
                     End If
                 End If
                 ' Without a service filter, the two empty strings fill ST_PROP and ST_SERVIZIO.

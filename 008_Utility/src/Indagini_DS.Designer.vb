@@ -305,7 +305,6 @@ Public Class Indagini_DS
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnIN_DESC.MaxLength = 255
-            Me.columnRAGCLI.ReadOnly = true
             Me.columnRAGCLI.MaxLength = 255
             Me.columnCOGNOME.ReadOnly = true
             Me.columnCOGNOME.MaxLength = 255

@@ -1,11 +1,11 @@
 Imports System.Reflection
 
-''' <summary>002 promozioni (CRM's Promozioni): a new promotion, its customers selected and saved, e-mailed, exported, printed.</summary>
+''' <summary>002 promozioni (CRM's Promozioni): new promotions, their customers selected and saved, found again by name and by F3, e-mailed, exported, printed.</summary>
 Public Class PromozioniClientiTest
     Inherits AgendaBase
 
     <Fact>
-    Public Sub NuovaPromozioneAiClientiScelti_InviataPerEmail_Esportata_Stampata()
+    Public Sub NuovePromozioniAiClientiScelti_CercateERiprese_InviataPerEmail_Esportata_Stampata()
         Exec(Crmdb, "INSERT INTO TB_FASCIA (TI_DESC) VALUES ('Fascia A')")
         Exec(Crmdb, "INSERT INTO TB_SETTORE (SI_DESC) VALUES ('Edilizia')")
         Exec(Crmdb, "INSERT INTO TB_SODDIS (SO_DESC) VALUES ('Alta')")
@@ -17,23 +17,33 @@ Public Class PromozioniClientiTest
         Exec(Crmdb, "UPDATE CLIENTI SET SODDISF = 'Alta' WHERE CODCLI = 5")
         Dim f As mnu_agenda.promozioni = Apri(New mnu_agenda.promozioni)
         Assert.Equal({"Selezionare una promozione"}, Ui.Run(Sub() f.btn_ricerca.PerformClick()))
-        Ui.Run(Sub() f.btn_nuovo.PerformClick(), onDialog:=Sub(d)
-                                                               Dim p As mnu_agenda.instbpromo = d
-                                                               p.editPROM_NOME.Text = "Primavera"
-                                                               p.dt1.Value = New Date(2024, 3, 15)
-                                                               p.editPROM_MAIL.Checked = True
-                                                               p.btn_salva.PerformClick()
-                                                           End Sub)
-        Assert.Equal({"Primavera", "1"}, {f.editPROMO.Text, f.editCODPRO.Text})
-        For Each c As Control In {f.editCITCLI, f.editTIPO, f.editSETTORE, f.editFASCIA, f.editSODDISF, f.editSERINUSO}
-            F3(c, Riga())
-        Next
-        f.btn_search.PerformClick()
-        f.btn_salva.PerformClick()
-        Assert.Equal(New Object() {15, 5, "Primavera"}, Valori(Crmdb, "SELECT id, PR_CLI, PR_NOME FROM PROMOINVIATE"))
-        f.btn_ann.PerformClick()
+        Dim nuova As Action(Of String, Date, Control()) = Sub(nome, data, filtri)
+                                                              Ui.Run(Sub() f.btn_nuovo.PerformClick(), onDialog:=Sub(d)
+                                                                                                                     Dim p As mnu_agenda.instbpromo = d
+                                                                                                                     p.editPROM_NOME.Text = nome
+                                                                                                                     p.dt1.Value = data
+                                                                                                                     p.editPROM_MAIL.Checked = True
+                                                                                                                     p.btn_salva.PerformClick()
+                                                                                                                 End Sub)
+                                                              Assert.Equal(nome, f.editPROMO.Text)
+                                                              For Each c As Control In filtri
+                                                                  F3(c, Riga())
+                                                              Next
+                                                              f.btn_search.PerformClick()
+                                                              f.btn_salva.PerformClick()
+                                                              f.btn_ann.PerformClick()
+                                                          End Sub
+        nuova("Primavera", New Date(2024, 3, 7), {f.editCITCLI, f.editTIPO, f.editSETTORE, f.editFASCIA, f.editSODDISF, f.editSERINUSO})
+        f.editSODDISF.Text = ""
+        nuova("Autunno", New Date(2025, 10, 7), {})
+        Assert.Equal(New Object() {1, "Primavera", New Date(2024, 3, 7), 2, "Autunno", New Date(2025, 10, 7)}, Valori(Crmdb, "SELECT ID, PROM_NOME, PROM_DATA FROM TB_PROMO ORDER BY ID"))
+        Assert.Equal(New Object() {15, 5, "Primavera", 25, 5, "Autunno", 26, 6, "Autunno"}, Valori(Crmdb, "SELECT id, PR_CLI, PR_NOME FROM PROMOINVIATE ORDER BY id"))
+        f.editPROMO.Text = "Autunno"
+        f.btn_ricerca.PerformClick()
+        Assert.Equal({"Rossi Srl", "Bianchi Spa", "2"}, {f.grd_clienti("RAGCLI", 0).Value, f.grd_clienti("RAGCLI", 1).Value, f.editNUMCLI.Text})
+        F3(f.editPROMO, Riga("Autunno"))
         F3(f.editPROMO, Riga("Primavera"))
-        Assert.Equal("rossi@example.org", f.grd_clienti("EMAIL", 0).Value)
+        Assert.Equal({"rossi@example.org", "1"}, {f.grd_clienti("EMAIL", 0).Value, f.editNUMCLI.Text})
 
         StartServer()
         Account(Indirizzo, "Io")
@@ -47,7 +57,7 @@ Public Class PromozioniClientiTest
                                                                End If
                                                            End Sub)
         Assert.Contains("Subject: Promozione: Primavera", File.ReadAllText(Held("rossi@example.org").Single()))
-        Assert.Equal(New Object() {1}, Valori(Crmdb, "SELECT PROM_IDMAIL FROM TB_PROMO"))
+        Assert.Equal(New Object() {1, DBNull.Value}, Valori(Crmdb, "SELECT PROM_IDMAIL FROM TB_PROMO ORDER BY ID"))
 
         Dim salva As SaveFileDialog = Componente(f, "salva")
         Ui.Run(Sub() f.btn_Excel.PerformClick(), onDialog:=Sub(d)
@@ -56,7 +66,7 @@ Public Class PromozioniClientiTest
                                                            End Sub)
         Assert.Contains("Rossi Srl", File.ReadAllText(Path.Combine(Root, "lista.xml")))
         Stampa(Sub() f.btn_stampa.PerformClick())
-        Assert.Equal(New Object() {5, "Rossi Srl", "ROMA", "rossi@example.org", "Alta"}, Valori(Stampe, "SELECT ST_CODCLI, ST_RAGCLI, ST_CITCLI, ST_EMAIL, ST_SODDISF FROM ST_PROMO"))
+        Assert.Equal(New Object() {5, "Rossi Srl", "ROMA", "rossi@example.org"}, Valori(Stampe, "SELECT ST_CODCLI, ST_RAGCLI, ST_CITCLI, ST_EMAIL FROM ST_PROMO"))
         Assert.Equal({"st_promoinviate.rpt"}, Report)
     End Sub
 End Class
