@@ -222,6 +222,7 @@ Public Class nota
 
     Private Sub contatti_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim scelta As Integer
+        e.Cancel = False ' on Mono a field that fails validation (an empty Data Scadenza) cancels the close
         If G_contnuo = True Then
             ' MsgBox returns 6 for Yes. Any other answer cancels the close while an insert is
             ' pending.
@@ -379,7 +380,7 @@ Public Class nota
                 D1 = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
                 D2 = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_FIN2.Text, 1, 2) & ":" & Mid(editCO_FIN2.Text, 4, 2)
 
-                PLANTableAdapter.FillPLID2(Me.PlanDS.PLAN, D1, D2)
+                PLANTableAdapter.FillPLID2(Me.PlanDS.PLAN, Mid(D1, 1, 4) & JD & Mid(D1, 9), Mid(D2, 1, 4) & JD & Mid(D2, 9))
                 ' With more than one PLAN row in range, the slot is treated as overlapping and
                 ' nothing is saved.
                 If Me.PLANBindingSource.Count > 1 Then
@@ -523,7 +524,7 @@ Public Class nota
 
 
                 'verifica se vi e gia appuntamento nella data scelta
-                PLANTableAdapter.FillPLID2(Me.PlanDS.PLAN, D1, D2)
+                PLANTableAdapter.FillPLID2(Me.PlanDS.PLAN, Mid(D1, 1, 4) & JD & Mid(D1, 9), Mid(D2, 1, 4) & JD & Mid(D2, 9))
                 If Me.PLANBindingSource.Count > 1 Then
                     MsgBox("Verificare orario per sovrapposizione appuntamento")
 

@@ -1191,6 +1191,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
         cind = Mid(cind, 7, 4) & Mid(cind, 4, 2) & Mid(cind, 1, 2) & grd_plan.Rows(criga).HeaderCell.Value
 
         PLANBindingSource.RemoveFilter()
+        PLANBindingSource.MoveFirst() ' on Mono the filter below keeps the old position
         ' The filter runs on the PLAN rows already loaded by the last fill, not on the database.
         ' It only finds the clicked slot if the day view has just been filled for the selected
         ' date.
@@ -1678,6 +1679,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
         cind = Mid(cind, 7, 4) & Mid(cind, 4, 2) & Mid(cind, 1, 2) & grd_plan.Rows(criga).HeaderCell.Value
 
         PLANBindingSource.RemoveFilter()
+        PLANBindingSource.MoveFirst() ' on Mono the filter below keeps the old position
         PLANBindingSource.Filter = "(PL_ID1 = '" & cind & "')"
 
         If PLANBindingSource.Count < 1 Then
@@ -1787,6 +1789,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
         cind = Mid(cind, 7, 4) & Mid(cind, 4, 2) & Mid(cind, 1, 2) & grd_plan.Rows(criga).HeaderCell.Value
 
         PLANBindingSource.RemoveFilter()
+        PLANBindingSource.MoveFirst() ' on Mono the filter below keeps the old position
         PLANBindingSource.Filter = "(PL_ID1 = '" & cind & "')"
 
         If PLANBindingSource.Count < 1 Then
@@ -1964,6 +1967,7 @@ False, False, ";PWD=YOUR_DB_PASSWORD")
         cind = Mid(cind, 7, 4) & Mid(cind, 4, 2) & Mid(cind, 1, 2) & grd_plan.Rows(criga).HeaderCell.Value
 
         PLANBindingSource.RemoveFilter()
+        PLANBindingSource.MoveFirst() ' on Mono the filter below keeps the old position
         PLANBindingSource.Filter = "(PL_ID1 = '" & cind & "')"
 
         If PLANBindingSource.Count < 1 Then

@@ -248,6 +248,10 @@ Partial Public Class appuntamenti
         stb00.Panels(1).Text = Date.Now.Date
     End Sub
 
+    Private Sub profilo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles profilo.TextChanged
+
+    End Sub
+
     Private Sub editCO_TEL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles editCO_TEL.Enter
         editCO_TEL.BackColor = Color.Yellow
 

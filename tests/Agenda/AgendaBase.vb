@@ -81,11 +81,11 @@ Public MustInherit Class AgendaBase
         Return Rows(db, sql, args).Rows.Cast(Of DataRow)().SelectMany(Function(r) r.ItemArray).ToArray()
     End Function
 
-    ''' <summary>Two bookings of PLAN/CONTATTI at 09:30 of 05/02/2024 (Rossi and Bianchi) and one at 11:00 of the next day.</summary>
-    Protected Sub Prenotazioni()
+    ''' <summary>Two bookings of PLAN/CONTATTI at 09:30 of 05/02/2024 (Rossi and Bianchi) and one at 11:00 of the next day, then altre (id, CO_ID, CO_RICHI, PL_ID1, PL_BOOK2, CO_DESC).</summary>
+    Protected Sub Prenotazioni(ByVal ParamArray altre()() As Object)
         For Each p As Object() In {New Object() {1, "202403609:30", 5, "2024020509:30", "2024020510:00", "Visita"},
                                    New Object() {2, "202403609:30", 6, "2024020509:30", "2024020510:30", "Corso"},
-                                   New Object() {3, "202403711:00", 6, "2024020611:00", "2024020612:00", "Demo"}}
+                                   New Object() {3, "202403711:00", 6, "2024020611:00", "2024020612:00", "Demo"}}.Concat(altre)
             Exec(Crmdb, "INSERT INTO CONTATTI (id, CO_ID, CO_RICHI, CO_RIC, CO_INI2, CO_FIN2, CO_DESC, CO_PROFILO, CO_TIPOAPP) VALUES (?, ?, ?, ?, ?, ?, ?, 1, 'App. Vendita')",
                  p(0), p(1), p(2), New Date(2024, 2, CInt(Mid(CStr(p(3)), 7, 2))), Mid(CStr(p(3)), 9), Mid(CStr(p(4)), 9), p(5))
             Exec(Crmdb, "INSERT INTO PLAN (PL_ID, PL_ID1, PL_ID2, PL_BOOK1, PL_BOOK2) VALUES (?, ?, ?, ?, ?)", CStr(p(0)), p(3), p(1), p(3), p(4))

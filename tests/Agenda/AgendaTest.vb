@@ -12,12 +12,15 @@ Public Class AgendaTest
     Private Function Nuovo(ByVal f As mnu_agenda.agenda, ByVal r As Integer, ByVal fine As String, ByVal desc As String, Optional ByVal cliente As String = Nothing) As List(Of String)
         f.grd_plan.CurrentCell = f.grd_plan(0, r)
         Dim voce As ToolStripMenuItem = If(cliente Is Nothing, f.mnu_nota, f.Mnu_nuovoapp)
+        Dim salva As New List(Of String)
         Return Ui.Run(Sub() voce.PerformClick(), onDialog:=Sub(d)
                                                               If cliente IsNot Nothing Then F3(CType(d, mnu_agenda.appuntamenti).editCO_RICHI, Riga(cliente, True))
                                                               CType(Componente(d, "editCO_FIN2"), ComboBox).Text = fine
                                                               CType(Componente(d, "editCO_DESC"), TextBox).Text = desc
-                                                              Ui.Run(Sub() CType(Componente(d, "btn_salva"), ToolStripButton).PerformClick())
-                                                          End Sub)
+                                                              salva = Ui.Run(Sub() CType(Componente(d, "btn_salva"), ToolStripButton).PerformClick())
+                                                              ' A refused save is given up with Annulla.
+                                                              If d.Visible Then CType(Componente(d, "btn_annulla"), Button).PerformClick()
+                                                          End Sub).Concat(salva).ToList()
     End Function
 
     <Fact>
@@ -25,8 +28,9 @@ Public Class AgendaTest
         Dim f As mnu_agenda.agenda = Agenda()
         Assert.Equal({"Selezionare profilo"}, Nuovo(f, 6, "10:30", "Visita", "Rossi"))
         f.editPROFILO.Text = "Mario"
-        Nuovo(f, 12, "11:15", "Telefonare")
         Nuovo(f, 6, "10:30", "Visita", "Rossi")
+        Assert.Equal({"Esiste già un appuntamento questa data"}, Nuovo(f, 6, "10:00", "Sopra"))
+        Assert.Equal({"Nuovo nota inserita"}, Nuovo(f, 12, "11:15", "Telefonare"))
         Assert.Equal("Mario: Visita", f.grd_plan(0, 6).Value)
         Assert.Equal("Mario: Telefonare", f.grd_plan(0, 12).Value)
         Assert.True(f.Enabled)
@@ -55,5 +59,42 @@ Public Class AgendaTest
         Stampa(Sub() f.btn_stampa.PerformClick())
         Assert.Equal(New Object() {"Visita", "Corso", "Demo"}, Valori(Stampe, "SELECT ST_PROP FROM ST_CONTATTI ORDER BY id"))
         Assert.Equal({"st_appgio2.rpt", "st_appset2.rpt"}, Report)
+    End Sub
+
+    ''' <summary>Prenotazioni, and on 05/02/2024 a note at 08:00 and appointments at 10:00 and 12:00: the day view, profile Mario.</summary>
+    Private Function Giorno() As mnu_agenda.agenda
+        Prenotazioni({4, "202403608:00", 0, "2024020508:00", "2024020508:15", "Richiamare"},
+                     {5, "202403610:00", 5, "2024020510:00", "2024020510:30", "Firma"},
+                     {6, "202403612:00", 6, "2024020512:00", "2024020512:30", "Consegna"})
+        Dim f As mnu_agenda.agenda = Agenda()
+        f.editPROFILO.Text = "Mario"
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub DoppioClicApreLaPrenotazioneDellaRiga()
+        Dim f As mnu_agenda.agenda = Giorno()
+        Dim aperti As New List(Of String)
+        For Each r As Integer In {0, 8, 6}
+            f.grd_plan.CurrentCell = f.grd_plan(0, r)
+            Ui.Run(Sub() Evento(f.grd_plan, "DoubleClick", EventArgs.Empty), onDialog:=Sub(d)
+                                                                                          aperti.Add(d.GetType().Name & " " & If(TypeOf d Is mnu_agenda.Dia_giorno, Griglia(d).RowCount, CType(Componente(d, "editCO_DESC"), TextBox).Text))
+                                                                                          If TypeOf d Is mnu_agenda.Dia_giorno Then Riga("Corso")(d)
+                                                                                      End Sub)
+        Next
+        Assert.Equal({"nota Richiamare", "appuntamenti Firma", "Dia_giorno 2", "appuntamenti Corso"}, aperti)
+    End Sub
+
+    <Fact>
+    Public Sub ConfermaSvoltoEAnnullaCambianoLaSolaPrenotazioneDellaRiga()
+        Dim f As mnu_agenda.agenda = Giorno()
+        For Each a As Object() In {New Object() {8, f.Mnu_Conf}, New Object() {0, f.Mnu_Svolto}, New Object() {8, f.mnu_annulla}}
+            f.btn_agg.PerformClick()
+            f.grd_plan.CurrentCell = f.grd_plan(0, CInt(a(0)))
+            Ui.Run(Sub() CType(a(1), ToolStripMenuItem).PerformClick(), DialogResult.Yes)
+        Next
+        ' CO_CONFAPP, CO_SVOLTO, CO_ANNULLATO of ids 1 to 6: the note (4) done, the 10:00 appointment (5) confirmed and cancelled.
+        Assert.Equal(New Object() {False, False, False, False, False, False, False, False, False, False, True, False, True, False, True, False, False, False},
+                     Valori(Crmdb, "SELECT CO_CONFAPP, CO_SVOLTO, CO_ANNULLATO FROM CONTATTI ORDER BY id"))
     End Sub
 End Class
