@@ -46,31 +46,54 @@ Public MustInherit Class CrmTest
         Return f
     End Function
     ''' <summary>
-    ''' Adds rows as the grid hands typed rows to its BindingSource (AddNew, the values, EndEdit). Mono's grid adds
-    ''' rows of its own when its list grows while it shows it, so it is unbound meanwhile; the cursor is left on the
-    ''' last row, as after typing it.
+    ''' Types rows into the grid's empty last row as a user does: the current cell goes into that row, each value is
+    ''' typed into its cell's editing box (a check box is set), and the next row starts in the empty row below; the
+    ''' cursor stays in the last row.
     ''' </summary>
-    Protected Shared Sub Aggiungi(ByVal f As Form, ByVal ParamArray righe()() As Object)
-        Dim grd As DataGridView = Ctl(f, "grd"), bs As BindingSource = grd.DataSource
-        grd.DataSource = Nothing
+    Protected Shared Sub Aggiungi(ByVal grd As DataGridView, ByVal ParamArray righe()() As Object)
         For Each riga In righe
-            Dim r As DataRowView = bs.AddNew()
+            Application.DoEvents()
+            grd.CurrentCell = grd(grd.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.Visible).Index, grd.RowCount - 1)
             For i As Integer = 0 To riga.Length - 1 Step 2
-                r(riga(i)) = riga(i + 1)
+                Dim c As DataGridViewCell = grd.CurrentRow.Cells.Cast(Of DataGridViewCell)().First(Function(x) x.OwningColumn.DataPropertyName = riga(i))
+                If TypeOf c Is DataGridViewCheckBoxCell Then
+                    c.Value = riga(i + 1)
+                Else
+                    Cambia(grd, c.RowIndex, c.OwningColumn.Name, riga(i + 1))
+                End If
             Next
-            bs.EndEdit()
         Next
-        grd.DataSource = bs
-        bs.MoveLast()
+        Application.DoEvents()
     End Sub
 
     ''' <summary>Types a value over a cell of a row of the grid, as a user does.</summary>
-    Protected Shared Sub Cambia(ByVal f As Form, ByVal riga As Integer, ByVal colonna As String, ByVal valore As String)
-        Dim grd As DataGridView = Ctl(f, "grd")
+    Protected Shared Sub Cambia(ByVal grd As DataGridView, ByVal riga As Integer, ByVal colonna As String, ByVal valore As String)
         grd.CurrentCell = grd.Rows(riga).Cells(colonna)
         grd.BeginEdit(True)
         grd.EditingControl.Text = valore
         grd.EndEdit()
+    End Sub
+
+    ''' <summary>A key pressed in a control: the events that the key raises before the control acts on it.</summary>
+    Protected Shared Sub Tasto(ByVal c As Control, ByVal k As Keys)
+        GetType(Control).GetMethod("OnPreviewKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New PreviewKeyDownEventArgs(k)})
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ''' <summary>Deletes a row of the grid as a user does: the row selected, the Delete key.</summary>
+    Protected Shared Sub Elimina(ByVal grd As DataGridView, ByVal riga As Integer)
+        grd.CurrentCell = grd.Rows(riga).Cells(grd.CurrentCell.ColumnIndex)
+        grd.Rows(riga).Selected = True
+        Tasto(grd, Keys.Delete)
+    End Sub
+
+    ''' <summary>A click on a cell as the mouse gives it: the left button pressed and released over the cell.</summary>
+    Protected Shared Sub Clic(ByVal grd As DataGridView, ByVal riga As Integer, ByVal colonna As String)
+        Dim r As Drawing.Rectangle = grd.GetCellDisplayRectangle(grd.Columns(colonna).Index, riga, False)
+        For Each m As Integer In {&H201, &H202}
+            Dim msg As Message = Message.Create(grd.Handle, m, New IntPtr(1), New IntPtr((r.Y + r.Height \ 2) << 16 Or (r.X + r.Width \ 2)))
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grd, {msg})
+        Next
     End Sub
 
     ''' <summary>A control of a form by its designer name.</summary>

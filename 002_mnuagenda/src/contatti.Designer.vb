@@ -353,6 +353,7 @@ Partial Class contatti
         Me.INCLOSE.DataPropertyName = "IN_CLOSE"
         Me.INCLOSE.HeaderText = "Chiuso"
         Me.INCLOSE.Name = "INCLOSE"
+        Me.INCLOSE.ReadOnly = True
         '
         'IDDataGridViewTextBoxColumn
         '

@@ -27,6 +27,7 @@ Public Class contatti
         Me.INDAGINITableAdapter.Fill(Me.IndaginiDS.INDAGINI)
         stb00.Panels.Item("stb01").Text = "Utente : " & AZI_User
         stb00.Panels.Item("stb02").Text = Date.Now.Date
+        riga_nuova.aggancia(grd_cont2)
     End Sub
 
     Private Sub dt1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -390,8 +391,8 @@ Public Class contatti
 
     Private Sub grd_cont2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles grd_cont2.MouseLeave
         ' Commits a pending cell edit when the pointer leaves the grid, so toolbar and menu
-        ' actions see the value.
-        Me.grd_cont2.EndEdit()
+        ' actions see the value. Mono raises it also when a cell's editing box opens under the pointer.
+        If Not grd_cont2.ClientRectangle.Contains(grd_cont2.PointToClient(MousePosition)) Then Me.grd_cont2.EndEdit()
     End Sub
 
     Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click

@@ -73,6 +73,8 @@ Partial Class clienti2
         editSTR.Items.Add("Via")
         editSTR.Items.Add("Vicolo")
         leggicrm()
+        Utility.riga_nuova.aggancia(grd_uso)
+        Utility.riga_nuova.aggancia(grd_propos)
 
 
     End Sub

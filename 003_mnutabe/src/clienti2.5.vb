@@ -577,6 +577,8 @@ Partial Public Class clienti2
             ' The new service is written into the last grid row (the new-row line), whichever row
             ' was selected.
             ri = Me.grd_uso.RowCount - 1
+            ' Made current, the new-row line gets the SERVIZIBindingSource row that the values go to.
+            If ri = Me.grd_uso.NewRowIndex Then Me.grd_uso.CurrentCell = Me.grd_uso("SER", ri)
         End If
 
         If G_clinuo = True Then

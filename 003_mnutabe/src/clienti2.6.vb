@@ -90,6 +90,8 @@ Partial Public Class clienti2
             SERPROBindingSource.AddNew()
         Else
             n_pro = grd_propos.RowCount - 1
+            ' Made current, the new-row line gets the SERPROBindingSource row that the values go to.
+            If n_pro = grd_propos.NewRowIndex Then grd_propos.CurrentCell = grd_propos("SPSER", n_pro)
         End If
         If G_clinuo Then
             grd_propos.Item("SPCLI", n_pro).Value = "0"

@@ -17,6 +17,7 @@ Public Class tb_tipocli
         grd_tipo.DataSource = Nothing
         Me.TB_TIPOCLITableAdapter.Fill(Me.TIPOCLIDataSet1.TB_TIPOCLI)
         grd_tipo.DataSource = TBTIPOCLIBindingSource
+        Utility.riga_nuova.aggancia(grd_tipo)
     End Sub
     Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_salva.Click
         Me.TBTIPOCLIBindingSource.EndEdit()

@@ -11,6 +11,7 @@ Public Class tb_fascia
         grd.DataSource = Nothing
         Me.TB_FASCIATableAdapter.Fill(Me.TB_fascia_DS.TB_FASCIA)
         grd.DataSource = TBFASCIABindingSource
+        Utility.riga_nuova.aggancia(grd)
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click

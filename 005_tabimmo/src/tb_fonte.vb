@@ -14,6 +14,7 @@ Public Class tb_fonte
         grd.DataSource = Nothing
         Me.TB_FONTETableAdapter.Fill(Me.TBfonte_DS.TB_FONTE)
         grd.DataSource = TBFONTEBindingSource
+        Utility.riga_nuova.aggancia(grd)
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles btn_salva.Click

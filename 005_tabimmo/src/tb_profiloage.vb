@@ -13,6 +13,7 @@ Public Class tb_profiloage
         grd.DataSource = Nothing
         Me.PROFILOAGTableAdapter.Fill(Me.ProfiloagDS.PROFILOAG)
         grd.DataSource = PROFILOAGBindingSource
+        Utility.riga_nuova.aggancia(grd)
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles btn_salva.Click

@@ -108,6 +108,7 @@ Partial Class tb_promozioni
         Me.PROMTEL.DataPropertyName = "PROM_TEL"
         Me.PROMTEL.HeaderText = "Telefono"
         Me.PROMTEL.Name = "PROMTEL"
+        Me.PROMTEL.ReadOnly = True
         Me.PROMTEL.Width = 60
         '
         'PROMMAIL
@@ -115,6 +116,7 @@ Partial Class tb_promozioni
         Me.PROMMAIL.DataPropertyName = "PROM_MAIL"
         Me.PROMMAIL.HeaderText = "Mailing"
         Me.PROMMAIL.Name = "PROMMAIL"
+        Me.PROMMAIL.ReadOnly = True
         Me.PROMMAIL.Width = 60
         '
         'PROMPOSTA
@@ -122,6 +124,7 @@ Partial Class tb_promozioni
         Me.PROMPOSTA.DataPropertyName = "PROM_POSTA"
         Me.PROMPOSTA.HeaderText = "Posta"
         Me.PROMPOSTA.Name = "PROMPOSTA"
+        Me.PROMPOSTA.ReadOnly = True
         Me.PROMPOSTA.Width = 60
         '
         'PROMIDMAIL

@@ -14,6 +14,7 @@ Public Class tb_promozioni
         grd.DataSource = Nothing
         TB_PROMOTableAdapter.Fill(TBpromo_DS.TB_PROMO)
         grd.DataSource = TBPROMOBindingSource
+        Utility.riga_nuova.aggancia(grd)
     End Sub
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles btn_salva.Click
         Dim conta As Integer

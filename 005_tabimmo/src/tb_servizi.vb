@@ -12,6 +12,7 @@ Public Class tb_servizi
         grd.DataSource = Nothing
         Me.TB_SERVIZITableAdapter.Fill(Me.TBservizi_DS.TB_SERVIZI)
         grd.DataSource = TBSERVIZIBindingSource
+        Utility.riga_nuova.aggancia(grd)
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click

@@ -11,6 +11,7 @@ Public Class tb_settore
         grd.DataSource = Nothing
         Me.TB_SETTORETableAdapter.Fill(Me.Settore_DS.TB_SETTORE)
         grd.DataSource = TBSETTOREBindingSource
+        Utility.riga_nuova.aggancia(grd)
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click

@@ -19,6 +19,7 @@ Public Class tb_soddis
         grd.DataSource = Nothing
         Me.TB_SODDISTableAdapter.Fill(Me.TB_soddis_DS.TB_SODDIS)
         grd.DataSource = TBSODDISBindingSource
+        Utility.riga_nuova.aggancia(grd)
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click

@@ -14,6 +14,7 @@ Public Class amministratore
         grd.DataSource = Nothing
         UTENTITableAdapter.Fill(Me.UtentiDS.UTENTI)
         grd.DataSource = UTENTIBindingSource
+        Utility.riga_nuova.aggancia(grd)
     End Sub
 
     Private Sub btn_SALVA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SALVA.Click

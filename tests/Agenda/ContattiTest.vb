@@ -2,37 +2,21 @@
 Public Class ContattiTest
     Inherits AgendaBase
 
-    ''' <summary>
-    ''' A row typed into the grid: AddNew, the values, EndEdit on its BindingSource (Mono's grid adds rows
-    ''' of its own when its list grows while it shows it, so it is unbound meanwhile).
-    ''' </summary>
-    Private Shared Sub Aggiungi(ByVal g As DataGridView, ByVal ParamArray campi() As Object)
-        Dim bs As BindingSource = g.DataSource
-        g.DataSource = Nothing
-        Dim r As DataRowView = bs.AddNew()
-        For i As Integer = 0 To campi.Length - 1 Step 2
-            r(campi(i)) = campi(i + 1)
-        Next
-        bs.EndEdit()
-        g.DataSource = bs
-        g.CurrentCell = g.Rows(bs.Count - 1).Cells("INDESC")
-    End Sub
-
     <Fact>
     Public Sub NuovoContattoConScadenzaChiusoStampatoESchedaCliente()
         Exec(Crmdb, "UPDATE CLIENTI SET COGNOME = 'Rossi', NOME = 'Paolo' WHERE CODCLI = 5")
         Dim f As mnu_agenda.contatti = Apri(New mnu_agenda.contatti)
         Dim g As DataGridView = f.grd_cont2
-        Aggiungi(g, "IN_DATA", New Date(2024, 2, 5), "IN_DESC", "Richiesta preventivo", "IN_SCAD", New Date(2024, 2, 20))
+        Aggiungi(g, {"IN_DATA", New Date(2024, 2, 5), "IN_DESC", "Richiesta preventivo", "IN_SCAD", New Date(2024, 2, 20)})
         Assert.Equal({"Inserire prospect prima di fissare appuntamento"}, Ui.Run(Sub() f.mnu_app.PerformClick()))
         Ui.Run(Sub() f.mnu_ricpro.PerformClick(), onDialog:=Riga("Rossi", True))
         f.btn_salva.PerformClick()
         Assert.Equal(New Object() {New Date(2024, 2, 5), "Richiesta preventivo", 5, New Date(2024, 2, 20), False}, Valori(Crmdb, "SELECT IN_DATA, IN_DESC, IN_COD, IN_SCAD, IN_CLOSE FROM INDAGINI"))
         Assert.Equal("Rossi Srl", g("RAGCLI", 0).Value)
-        Evento(g, "CellClick", New DataGridViewCellEventArgs(g.Columns("INCLOSE").Index, 0))
+        Clic(g, 0, "INCLOSE")
         f.btn_salva.PerformClick()
         Assert.Equal(New Object() {True}, Valori(Crmdb, "SELECT IN_CLOSE FROM INDAGINI"))
-        Aggiungi(g, "IN_DATA", New Date(2024, 2, 6), "IN_DESC", "Fiera")
+        Aggiungi(g, {"IN_DATA", New Date(2024, 2, 6), "IN_DESC", "Fiera"})
         Ui.Run(Sub() f.mnu_prospect.PerformClick(), onDialog:=Sub(d)
                                                                    CType(d, mnu_agenda.Ins_cli).editRAGCLI.Text = "Verdi Snc"
                                                                    CType(d, mnu_agenda.Ins_cli).btn_salva.PerformClick()

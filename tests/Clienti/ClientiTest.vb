@@ -14,10 +14,10 @@ Public Class ClientiTest
         GetType(Control).GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
     End Sub
 
-    ''' <summary>Clicks the first row of a lookup dialog's list, then its OK button.</summary>
-    Private Shared Sub Pick(ByVal d As Form, ByVal ok As String)
+    ''' <summary>Clicks a row (the first) of a lookup dialog's list, then its OK button.</summary>
+    Private Shared Sub Pick(ByVal d As Form, ByVal ok As String, Optional ByVal row As Integer = 0)
         Dim g As DataGridView = Grid(d)
-        g.CurrentCell = g.Rows(0).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        g.CurrentCell = g.Rows(row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
         CType(Ctl(d, ok), Button).PerformClick()
     End Sub
 
@@ -135,25 +135,40 @@ Public Class ClientiTest
         Assert.Equal("ROMA", f.cit1.Text)
     End Sub
 
+    ''' <summary>
+    ''' Services in use and proposed of a new customer: the empty last row of each grid clicked, Inserisci elemento
+    ''' fills it from the service table; saved with the customer and shown again by Visualizza, where Modifica
+    ''' elemento replaces each and Inserisci, with a saved row selected, adds one more.
+    ''' </summary>
     <Fact>
     Public Sub ServicesInUseAndProposedAreSavedWithTheCustomer()
         VerificaDb()
         Dim f = Apri(Of mnu_tabe.clienti2)()
-        Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI) VALUES (1, 'Rossi Srl')")
-        Exec(Crmdb, "INSERT INTO SERVIZI (SER, SERDES, SERCOD, SERCLI) VALUES ('Mail', 'Posta', 1, 1)")
-        Exec(Crmdb, "INSERT INTO SERPRO (SPSER, SPDES, SPCOD, SPCLI) VALUES ('Mail', 'Posta', 1, 1)")
+        Exec(Crmdb, "INSERT INTO TB_SERVIZI (TS_SERVIZIO, TS_DESCRI) VALUES ('Mail', 'Posta')")
         Exec(Crmdb, "INSERT INTO TB_SERVIZI (TS_SERVIZIO, TS_DESCRI) VALUES ('Web', 'Sito web')")
-        f.btn_load.PerformClick()
+        f.btn_nuovo.PerformClick()
+        f.editRAGCLI.Text = "Rossi Srl"
         f.TabControl1.SelectedIndex = 2
         Application.DoEvents()
-        Assert.Equal(2, f.grd_uso.RowCount)
+        f.grd_uso.CurrentCell = f.grd_uso(0, 0)
+        Ui.Run(Sub() f.mnu_insser.PerformClick(), onDialog:=Sub(d) Pick(d, "btn_ok"))
+        f.grd_propos.CurrentCell = f.grd_propos(0, 0)
+        Ui.Run(Sub() f.mnu_inspro.PerformClick(), onDialog:=Sub(d) Pick(d, "btn_ok"))
+        Application.DoEvents()
+        Assert.Equal({"Cliente inserito"}, Ui.Run(Sub() f.btn_salva.PerformClick()))
+        Assert.Equal({"Mail|Posta|1|1"}, Column(Crmdb, "SELECT SER, SERDES, SERCOD, SERCLI FROM SERVIZI"))
+        Assert.Equal({"Mail|Posta|1|1"}, Column(Crmdb, "SELECT SPSER, SPDES, SPCOD, SPCLI FROM SERPRO"))
+        f.btn_load.PerformClick()
+        Assert.Equal({2, 2}, {f.grd_uso.RowCount, f.grd_propos.RowCount})
         f.grd_uso.CurrentCell = f.grd_uso.Rows(0).Cells("SER")
-        Ui.Run(Sub() f.mnu_modser.PerformClick(), onDialog:=Sub(d) Pick(d, "btn_ok"))
+        Ui.Run(Sub() f.mnu_modser.PerformClick(), onDialog:=Sub(d) Pick(d, "btn_ok", 1))
+        Ui.Run(Sub() f.mnu_insser.PerformClick(), onDialog:=Sub(d) Pick(d, "btn_ok"))
         f.grd_propos.CurrentCell = f.grd_propos.Rows(0).Cells("SPSER")
-        Ui.Run(Sub() f.mnu_modpro.PerformClick(), onDialog:=Sub(d) Pick(d, "btn_ok"))
+        Ui.Run(Sub() f.mnu_modpro.PerformClick(), onDialog:=Sub(d) Pick(d, "btn_ok", 1))
+        Application.DoEvents()
         Assert.Equal({"Cliente aggiornato"}, Ui.Run(Sub() f.btn_salva.PerformClick()))
-        Assert.Equal({"Web|Sito web|1|1"}, Column(Crmdb, "SELECT SER, SERDES, SERCOD, SERCLI FROM SERVIZI"))
-        Assert.Equal({"Web|Sito web|1|1"}, Column(Crmdb, "SELECT SPSER, SPDES, SPCOD, SPCLI FROM SERPRO"))
+        Assert.Equal({"Web|Sito web|2|1", "Mail|Posta|1|1"}, Column(Crmdb, "SELECT SER, SERDES, SERCOD, SERCLI FROM SERVIZI"))
+        Assert.Equal({"Web|Sito web|2|1"}, Column(Crmdb, "SELECT SPSER, SPDES, SPCOD, SPCLI FROM SERPRO"))
     End Sub
 
     Private Sub Contacts()
@@ -226,17 +241,13 @@ Public Class ClientiTest
         Dim f = Apri(Of mnu_tabe.tb_tipocli)()
         Dim g = f.grd_tipo
         Assert.Equal(3, g.RowCount)
-        g.CurrentCell = g.Rows(g.NewRowIndex).Cells("TCDESC")
-        g.CurrentCell.Value = "Ente"
+        Aggiungi(g, {"TC_DESC", "Ente"})
         Ui.Run(Sub() f.btn_salva.PerformClick())
-        g.CurrentCell = g.Rows(0).Cells("TCDESC")
-        g.CurrentCell.Value = "Società"
+        Cambia(g, 0, "TCDESC", "Società")
         Ui.Run(Sub() f.btn_salva.PerformClick())
         Assert.Equal({"1|Società", "2|Privato", "3|Ente"}, Column(Crmdb, "SELECT TC_ID, TC_DESC FROM TB_TIPOCLI ORDER BY TC_ID"))
-        ' The Delete key removes the selected row; Mono raises no UserDeletedRow, so Save writes it.
-        g.CurrentCell = g.Rows(1).Cells("TCDESC")
-        g.Rows(1).Selected = True
-        Raise(g, "KeyDown", New KeyEventArgs(Keys.Delete))
+        ' Mono raises no UserDeletedRow for the Delete key, so Save writes the deletion.
+        Elimina(g, 1)
         Ui.Run(Sub() f.btn_salva.PerformClick())
         Assert.Equal({"1|Società", "3|Ente"}, Column(Crmdb, "SELECT TC_ID, TC_DESC FROM TB_TIPOCLI ORDER BY TC_ID"))
     End Sub

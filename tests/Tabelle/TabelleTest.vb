@@ -6,9 +6,9 @@ Public Class TabelleTest
 
     ''' <summary>
     ''' The job of a table editor over one description column (campo, grid column colonna): saving the empty grid
-    ''' does nothing; three rows typed and a blank row left where the cursor stands are saved without the blank one;
-    ''' after reopening one row is changed and one deleted (the grid removes it from its BindingSource); reopened, the
-    ''' editor, the table and the lookup dialog of Utility (opened as its callers open it) list what was saved.
+    ''' does nothing; three rows typed into the grid's empty row and the cursor left in the next empty row are saved
+    ''' without a blank one; after reopening one row is changed and one deleted (Delete key); reopened, the editor, the
+    ''' table and the lookup dialog of Utility (opened as its callers open it) list what was saved.
     ''' </summary>
     Private Sub Giro(Of T As {Form, New})(ByVal tabella As String, ByVal campo As String, ByVal colonna As String, ByVal dialogo As Form, Optional ByVal altri() As Object = Nothing)
         VerificaDb()
@@ -17,14 +17,14 @@ Public Class TabelleTest
         Assert.Equal(0, Rows(Crmdb, "SELECT * FROM " & tabella).Rows.Count)
         Dim uno As New List(Of Object)({campo, "Uno"})
         If altri IsNot Nothing Then uno.AddRange(altri)
-        Aggiungi(f, uno.ToArray(), {campo, "Due"}, {campo, "Tre"}, {})
+        Aggiungi(Ctl(f, "grd"), uno.ToArray(), {campo, "Due"}, {campo, "Tre"}, {})
         Premi(f, "btn_salva")
         f.Close()
         Assert.Equal({"Uno", "Due", "Tre"}, Elenco(Apri(Of T)(), campo))
 
         f = Apri(Of T)()
-        Cambia(f, 0, colonna, "Primo")
-        CType(CType(Ctl(f, "grd"), DataGridView).DataSource, BindingSource).RemoveAt(1)
+        Cambia(Ctl(f, "grd"), 0, colonna, "Primo")
+        Elimina(Ctl(f, "grd"), 1)
         Premi(f, "btn_salva")
         f.Close()
         Assert.Equal({"Primo", "Tre"}, Elenco(Apri(Of T)(), campo))
@@ -73,8 +73,8 @@ Public Class TabelleTest
     End Sub
 
     ''' <summary>
-    ''' Elenco promozioni: the rows as above, then the flags of the first row: a click on Telefono, and two on Mailing,
-    ''' raise CellClick, which flips them (Facebook is typed with the row).
+    ''' Elenco promozioni: the rows as above, then the flags of the first row: one click on Telefono flips it once, and
+    ''' two on Mailing leave it as it was (Facebook is set with the row).
     ''' </summary>
     <Fact>
     Public Sub ElencoPromozioni()
@@ -82,8 +82,7 @@ Public Class TabelleTest
         Dim f = Apri(Of tb_promozioni)()
         Dim grd As DataGridView = Ctl(f, "grd")
         For Each c In {"PROMTEL", "PROMMAIL", "PROMMAIL"}
-            grd.CurrentCell = grd.Rows(0).Cells(c)
-            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grd, {New DataGridViewCellEventArgs(grd.Columns(c).Index, 0)})
+            Clic(grd, 0, c)
         Next
         Premi(f, "btn_salva")
         Dim r As DataRow = Rows(Crmdb, "SELECT PROM_TEL, PROM_MAIL, PROM_POSTA, PROM_FB, PROM_DATA FROM TB_PROMO WHERE PROM_NOME='Primo'").Rows(0)

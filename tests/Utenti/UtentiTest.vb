@@ -30,20 +30,26 @@ Public Class UtentiTest
         Assert.Equal("Errore", Ctl(f, "lbl_image").Text)
     End Sub
 
-    ''' <summary>Two users added (one an administrator), one changed, one deleted; the list after reopening shows it.</summary>
+    ''' <summary>
+    ''' Two users typed into the grid (one an administrator); reopened, the empty row entered and left untouched adds
+    ''' nothing, one user is changed and the last deleted; the list after reopening shows it.
+    ''' </summary>
     <Fact>
     Public Sub Amministratore()
         VerificaDb()
         Dim f = Apri(Of amministratore)()
-        Aggiungi(f, {"UT_NOME", "mario", "UT_PASSWORD", "m1", "UT_ATTIVO", True, "UT_AMMINISTRATORE", False},
-                    {"UT_NOME", "anna", "UT_PASSWORD", "a1", "UT_ATTIVO", True, "UT_AMMINISTRATORE", True})
+        Aggiungi(Ctl(f, "grd"), {"UT_NOME", "mario", "UT_PASSWORD", "m1", "UT_ATTIVO", True, "UT_AMMINISTRATORE", False},
+                                {"UT_NOME", "anna", "UT_PASSWORD", "a1", "UT_ATTIVO", True, "UT_AMMINISTRATORE", True})
         Premi(f, "btn_SALVA")
         f.Close()
         Assert.Equal(True, Rows(Crmdb, "SELECT UT_AMMINISTRATORE FROM UTENTI WHERE UT_NOME='anna'").Rows(0)(0))
         f = Apri(Of amministratore)()
+        Dim grd As DataGridView = Ctl(f, "grd")
         Assert.Equal({"admin", "mario", "anna"}, Elenco(f, "UT_NOME"))
-        Cambia(f, 1, "UTPASSWORD", "m2")
-        CType(CType(Ctl(f, "grd"), DataGridView).DataSource, BindingSource).RemoveAt(2)
+        Aggiungi(grd, New Object() {})
+        Tasto(grd, Keys.Up)
+        Cambia(grd, 1, "UTPASSWORD", "m2")
+        Elimina(grd, 2)
         Premi(f, "btn_SALVA")
         f.Close()
         f = Apri(Of amministratore)()
