@@ -46,14 +46,14 @@ Public MustInherit Class CrmTest
         Return f
     End Function
     ''' <summary>
-    ''' Types rows into the grid's empty last row as a user does: the current cell goes into that row, each value is
-    ''' typed into its cell's editing box (a check box is set), and the next row starts in the empty row below; the
-    ''' cursor stays in the last row.
+    ''' Types rows into the grid's empty last row as a user does: a click (not on a check box) puts the current cell
+    ''' into that row, each value is typed into its cell's editing box (a check box is set), and the next row starts in
+    ''' the empty row below; the cursor stays in the last row.
     ''' </summary>
     Protected Shared Sub Aggiungi(ByVal grd As DataGridView, ByVal ParamArray righe()() As Object)
         For Each riga In righe
             Application.DoEvents()
-            grd.CurrentCell = grd(grd.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.Visible).Index, grd.RowCount - 1)
+            Clic(grd, grd.RowCount - 1, grd.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.Visible AndAlso TypeOf x IsNot DataGridViewCheckBoxColumn).Name)
             For i As Integer = 0 To riga.Length - 1 Step 2
                 Dim c As DataGridViewCell = grd.CurrentRow.Cells.Cast(Of DataGridViewCell)().First(Function(x) x.OwningColumn.DataPropertyName = riga(i))
                 If TypeOf c Is DataGridViewCheckBoxCell Then

@@ -7,9 +7,10 @@
 Public Class riga_nuova
     Private WithEvents grd As DataGridView
     Private WithEvents testo As Control
-    Private WithEvents lista As System.ComponentModel.IBindingList
+    Private WithEvents lista As BindingSource
+    Private WithEvents tabella As DataTable
     Private riga As DataRowView
-    Private scritta, occupata, entra As Boolean
+    Private scritta, occupata, entra, tolta As Boolean
     Private colonna As Integer
     Private tasto As Keys
 
@@ -17,6 +18,8 @@ Public Class riga_nuova
         If Type.GetType("Mono.Runtime") IsNot Nothing Then
             Dim r As New riga_nuova
             r.grd = grd
+            r.lista = grd.DataSource
+            r.tabella = CType(r.lista.List, DataView).Table
         End If
     End Sub
 
@@ -81,19 +84,17 @@ Public Class riga_nuova
 
     ''' <summary>
     ''' The last event before Mono's own code for the empty row: the row is added here instead, unless a row
-    ''' deleted by the Delete key has moved the cursor here.
+    ''' removed from the list (the Delete key, the form's code) has moved the cursor here.
     ''' </summary>
     Private Sub grd_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles grd.CurrentCellChanged
-        Dim k As Keys = tasto
         tasto = Keys.None
         If Not entra Then Return
         entra = False
         occupata = True
         grd.AllowUserToAddRows = False
-        If k = Keys.Delete AndAlso Control.MouseButtons = MouseButtons.None Then
+        If tolta Then
             grd.BeginInvoke(New MethodInvoker(AddressOf ripristina))
         Else
-            lista = cm().List
             cm().AddNew()
             riga = cm().Current
             scritta = False
@@ -101,6 +102,14 @@ Public Class riga_nuova
             If colonna >= 0 AndAlso cm().Position >= 0 AndAlso cm().Position < grd.RowCount Then grd.CurrentCell = grd(colonna, cm().Position)
         End If
         occupata = False
+    End Sub
+
+    Private Sub tabella_RowDeleting(ByVal sender As Object, ByVal e As DataRowChangeEventArgs) Handles tabella.RowDeleting
+        tolta = True
+    End Sub
+
+    Private Sub tabella_RowDeleted(ByVal sender As Object, ByVal e As DataRowChangeEventArgs) Handles tabella.RowDeleted
+        tolta = False
     End Sub
 
     ''' <summary>The form's own code has added the row to the list (EndEdit): Mono's grid shows it twice till it is redrawn.</summary>
