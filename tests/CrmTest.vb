@@ -74,10 +74,15 @@ Public MustInherit Class CrmTest
         grd.EndEdit()
     End Sub
 
+    ''' <summary>Raises a control's event as the user's keys and mouse do (OnKeyDown, OnDoubleClick...).</summary>
+    Protected Shared Sub Evento(ByVal c As Control, ByVal nome As String, ByVal e As EventArgs)
+        c.GetType().GetMethod("On" & nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {e})
+    End Sub
+
     ''' <summary>A key pressed in a control: the events that the key raises before the control acts on it.</summary>
     Protected Shared Sub Tasto(ByVal c As Control, ByVal k As Keys)
-        GetType(Control).GetMethod("OnPreviewKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New PreviewKeyDownEventArgs(k)})
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        Evento(c, "PreviewKeyDown", New PreviewKeyDownEventArgs(k))
+        Evento(c, "KeyDown", New KeyEventArgs(k))
     End Sub
 
     ''' <summary>Deletes a row of the grid as a user does: the row selected, the Delete key.</summary>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Helpers of the 002 mnu_agenda tests: forms opened as CRM opens them, dialogs answered as a user would.</summary>
 Public MustInherit Class AgendaBase
     Inherits EmailTest
@@ -37,11 +35,6 @@ Public MustInherit Class AgendaBase
         Application.DoEvents()
         Return f
     End Function
-
-    ''' <summary>Raises a control's event as the user's keys and mouse do (OnKeyDown, OnDoubleClick...).</summary>
-    Protected Shared Sub Evento(ByVal c As Control, ByVal nome As String, ByVal e As EventArgs)
-        c.GetType().GetMethod("On" & nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
 
     ''' <summary>F3 on a field; the lookup that opens is answered by scelta (Nothing: closed, a cancelled pick).</summary>
     Protected Shared Function F3(ByVal c As Control, ByVal scelta As Action(Of Form)) As List(Of String)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' 003 mnu_tabe: Anagrafica Clienti (clienti2), Configurazione dati (tabcrm), Tipologia Clienti
 ''' (tb_tipocli) and the customer card Dia_cli, opened as CRM (or 002's contatti) opens them.
@@ -8,11 +6,6 @@ Public Class ClientiTest
     Inherits CrmTest
 
     Private Const StBrinebex As String = "c:\brinebex.net\arc\STFATTURE.MDB"
-
-    ''' <summary>Raises a control's event as the keyboard and the focus do (Enter, Leave, KeyDown).</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
 
     ''' <summary>Clicks a row (the first) of a lookup dialog's list, then its OK button.</summary>
     Private Shared Sub Pick(ByVal d As Form, ByVal ok As String, Optional ByVal row As Integer = 0)
@@ -31,7 +24,7 @@ Public Class ClientiTest
 
     ''' <summary>F3 in a field opens its lookup; the first row is chosen.</summary>
     Private Shared Sub F3(ByVal c As Control, Optional ByVal ok As String = "btn_ok")
-        Ui.Run(Sub() Raise(c, "KeyDown", New KeyEventArgs(Keys.F3)), onDialog:=Sub(d) Pick(d, ok))
+        Ui.Run(Sub() Evento(c, "KeyDown", New KeyEventArgs(Keys.F3)), onDialog:=Sub(d) Pick(d, ok))
     End Sub
 
     ''' <summary>Runs a print button; returns the report windows that opened (type and report name).</summary>
@@ -88,18 +81,18 @@ Public Class ClientiTest
         Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI, PIVA, CODFIS) VALUES (1, 'Rossi Srl', '12345678903', 'RSSMRA80A01H501U')")
         f.btn_nuovo.PerformClick()
         f.editPIVA.Text = "12345678901"
-        Assert.Equal({"Partita iva errata"}, Ui.Run(Sub() Raise(f.editPIVA, "Leave", EventArgs.Empty)))
+        Assert.Equal({"Partita iva errata"}, Ui.Run(Sub() Evento(f.editPIVA, "Leave", EventArgs.Empty)))
         f.editPIVA.Text = "1234567890"
-        Assert.Equal({"Caratteri insufficienti"}, Ui.Run(Sub() Raise(f.editPIVA, "Leave", EventArgs.Empty)))
+        Assert.Equal({"Caratteri insufficienti"}, Ui.Run(Sub() Evento(f.editPIVA, "Leave", EventArgs.Empty)))
         f.editPIVA.Text = "12345678903"
-        Assert.Equal({"Partita IVA già inserita con codice cliente n.:1"}, Ui.Run(Sub() Raise(f.editPIVA, "Leave", EventArgs.Empty)))
+        Assert.Equal({"Partita IVA già inserita con codice cliente n.:1"}, Ui.Run(Sub() Evento(f.editPIVA, "Leave", EventArgs.Empty)))
         f.editCODFIS.Text = "RSSMRA80A01H501U"
-        Assert.Equal({"Codice Fiscale IVA già inserito con codice cliente n.:1"}, Ui.Run(Sub() Raise(f.editCODFIS, "Leave", EventArgs.Empty)))
+        Assert.Equal({"Codice Fiscale IVA già inserito con codice cliente n.:1"}, Ui.Run(Sub() Evento(f.editCODFIS, "Leave", EventArgs.Empty)))
         ' The customer's own numbers are no duplicate.
         f.btnCancel.PerformClick()
         f.btn_load.PerformClick()
-        Assert.Empty(Ui.Run(Sub() Raise(f.editPIVA, "Leave", EventArgs.Empty)))
-        Assert.Empty(Ui.Run(Sub() Raise(f.editCODFIS, "Leave", EventArgs.Empty)))
+        Assert.Empty(Ui.Run(Sub() Evento(f.editPIVA, "Leave", EventArgs.Empty)))
+        Assert.Empty(Ui.Run(Sub() Evento(f.editCODFIS, "Leave", EventArgs.Empty)))
     End Sub
 
     <Fact>
@@ -116,8 +109,8 @@ Public Class ClientiTest
         f.btn_nuovo.PerformClick()
         f.editRAGCLI.Text = "Rossi Srl"
         ' Entering the blank city field opens the city list by itself; the nation list likewise.
-        Ui.Run(Sub() Raise(f.editCITCLI, "Enter", EventArgs.Empty), onDialog:=Sub(d) Pick(d, "btn_ok"))
-        Ui.Run(Sub() Raise(f.editNAZIONE, "Enter", EventArgs.Empty), onDialog:=Sub(d) Pick(d, "OK_Button"))
+        Ui.Run(Sub() Evento(f.editCITCLI, "Enter", EventArgs.Empty), onDialog:=Sub(d) Pick(d, "btn_ok"))
+        Ui.Run(Sub() Evento(f.editNAZIONE, "Enter", EventArgs.Empty), onDialog:=Sub(d) Pick(d, "OK_Button"))
         F3(f.editTIPO)
         f.TabControl1.SelectedTab = f.CRM
         Application.DoEvents()
