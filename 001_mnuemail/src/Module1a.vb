@@ -38,7 +38,9 @@ Module Module1a
         G_dir = "c:\gea.net\arc\" + G_azi
         Percorso = "c:\gea.net\arc"
         Dim db As DAO.Database = UpgradeSupport.DAODBEngine_definst.OpenDatabase(Percorso & "\AZIENDE.MDB")
-        Dim rs As DAO.Recordset = db.OpenRecordset("AZIENDE")
+        Dim rs As DAO.Recordset = Nothing
+        Try
+        rs = db.OpenRecordset("AZIENDE")
         rs.MoveFirst()
         Do While Not (rs.NoMatch Or rs.EOF)
             If rs.Fields("AZCOD").Value = G_azi Then
@@ -63,8 +65,10 @@ Module Module1a
             End If
             rs.MoveNext()
         Loop
-        rs.Close()
-        db.Close()
+        Finally
+            If rs IsNot Nothing Then rs.Close()
+            db.Close()
+        End Try
     End Sub
 
 End Module
