@@ -163,6 +163,12 @@ Public Class frmAccount
 
     Private Sub btn_salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_salva.Click
 
+        If Not G_emlnew And Not G_emlvis Then
+            MsgBox("Fare Nuovo o Visualizza prima di salvare", MsgBoxStyle.Exclamation, "Attenzione")
+            Exit Sub
+        End If
+
+        Dim salvato As Boolean = False
         Try
             ' Val returns 0 for text that is not a number, so "abc" is rejected; "587x" gives 587
             ' and passes.
@@ -202,6 +208,7 @@ Public Class frmAccount
                 da.Update(ds, "AccountUt")
 
                 MsgBox("Account aggiornato!", , "Esito aggiornamento")
+                salvato = True
             Else
                 MsgBox("L'e-mail, il server SMTP e la porta SMTP sono obbligatori!", MsgBoxStyle.Exclamation, "Attenzione")
             End If
@@ -209,9 +216,9 @@ Public Class frmAccount
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore")
         End Try
 
-        ' This runs after every save attempt, including a failed check or an exception. New-record
-        ' mode always ends here, and ds.Clear drops an unsaved new row.
-        If G_emlnew Then
+        ' This runs only after a successful save. New-record mode ends here; after a failed check
+        ' or an exception the new row stays so it can be corrected and saved again.
+        If G_emlnew And salvato Then
             G_emlnew = False
             libera_campi()
             azzera_campi()
@@ -233,7 +240,7 @@ Public Class frmAccount
         End If
 
         Try
-            If bs.Count > 0 Then
+            If G_emlvis And bs.Count > 0 Then
                 Dim result As Integer
                 result = MsgBox("Eliminare l'account corrente?", _
                            MsgBoxStyle.Question Or MsgBoxStyle.YesNo, _
