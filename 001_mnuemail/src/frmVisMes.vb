@@ -47,11 +47,13 @@ Public Class frmVisMes
 
         While i <= Pa.Count - 1
 
-            it = New ListViewItem
-            it.Text = Pa(i)
-            it.SubItems.Add(Pa(i))
-            it.ImageIndex = 0
-            lsvAll.Items.Add(it)
+            If Trim(Pa(i)) <> "" Then
+                it = New ListViewItem
+                it.Text = Pa(i)
+                it.SubItems.Add(Pa(i))
+                it.ImageIndex = 0
+                lsvAll.Items.Add(it)
+            End If
 
             i = i + 1
         End While
