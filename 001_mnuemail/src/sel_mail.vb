@@ -128,9 +128,9 @@ Public Class sel_mail
         Try
             Do While RIGA.Read()
 
-                ' A column is copied only when it is not null, so a null field keeps the value
-                ' shown for the previously selected account. If several rows match, the last one
-                ' wins.
+                ' A null server, port or password clears its field; other columns are copied only
+                ' when not null, so a null field keeps the value shown for the previously selected
+                ' account. If several rows match, the last one wins.
                 If Not IsDBNull(RIGA.Item("AccountC")) Then
                     Me.Email.Text = RIGA.Item("AccountC")
                 End If
@@ -142,12 +142,18 @@ Public Class sel_mail
                 End If
                 If Not IsDBNull(RIGA.Item("SMTP1")) Then
                     Me.ServerSMTP.Text = RIGA.Item("SMTP1")
+                Else
+                    Me.ServerSMTP.Text = ""
                 End If
                 If Not IsDBNull(RIGA.Item("Psmtp")) Then
                     Me.txtPsmtp.Text = RIGA.Item("Psmtp")
+                Else
+                    Me.txtPsmtp.Text = ""
                 End If
                 If Not IsDBNull(RIGA.Item("Password1")) Then
                     Me.Passw.Text = RIGA.Item("Password1")
+                Else
+                    Me.Passw.Text = ""
                 End If
                 If Not IsDBNull(RIGA.Item("NomeVis")) Then
                     Me.editNOMEVIS.Text = RIGA.Item("NomeVis")
@@ -175,9 +181,12 @@ Public Class sel_mail
         P_account = Me.emaillist.Text
         P_password = Me.Passw.Text
         P_Smtp = Me.ServerSMTP.Text
-        ' The port text is converted to Integer here; empty or non-numeric text throws, and the
-        ' form then stays open.
-        P_PSmtp = Me.txtPsmtp.Text
+        ' The port text is converted to Integer here; empty or non-numeric text shows a message
+        ' and the form then stays open.
+        If Not Integer.TryParse(Me.txtPsmtp.Text, P_PSmtp) Then
+            MessageBox.Show("Porta SMTP non valida")
+            Exit Sub
+        End If
         P_nomevis = Me.editNOMEVIS.Text
         P_pwdserver = False
 
