@@ -332,6 +332,7 @@ Public Class nota
         dbcoms.Dispose()
         dbread.Close()
         dbread.Dispose()
+        dbconne.Close()
         Return descr
     End Function
     Private Sub btn_nuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_nuovo.Click
@@ -546,6 +547,7 @@ Public Class nota
                 Me.ContattiDS.AcceptChanges()
             Catch ex As Exception
                 MsgBox(Err.Description)
+                Exit Sub
             End Try
             ' t1 mirrors editCO_DC. When it is not a valid date, CO_DC is set to Null in the
             ' database after the update above has run.
@@ -619,12 +621,13 @@ Public Class nota
 
     Private Sub btn_annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_annulla.Click
         ' Bindings are removed before the fields are cleared, so the cleared text does not reach
-        ' the row that CancelEdit discards. G_contvis is left unchanged.
+        ' the row that CancelEdit discards. View mode ends as well.
         libera_campi()
         azz_campi()
         CONTATTIBindingSource.CancelEdit()
         disable_campi()
         G_contnuo = False
+        G_contvis = False
     End Sub
 
     Private Sub btn_load_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_load.Click
