@@ -71,7 +71,9 @@ Public Class Sel_stapp
                 Exit Sub
             End If
             ' Single quotes are doubled so the text stays inside the SQL string literal.
-            comando = "(CLIENTI.RAGCLI >='" & Replace(Cod1.Text, "'", "''") & "' AND CLIENTI.RAGCLI <='" & Replace(Cod2.Text, "'", "''") & "')"
+            If Trim(Cod1.Text) <> "" Or Trim(Cod2.Text) <> "" Then
+                comando = "(CLIENTI.RAGCLI >='" & Replace(Cod1.Text, "'", "''") & "' AND CLIENTI.RAGCLI <='" & Replace(Cod2.Text, "'", "''") & "')"
+            End If
         End If
 
         ' Each filter opens with "(" when it is the first one and is joined with " AND "
@@ -139,6 +141,10 @@ Public Class Sel_stapp
         ' The check is on the serpro description, but the value comes from codserpro. That code is
         ' set only by the F3 lookup.
         If Trim(serpro.Text) <> "" Then
+            If Trim(codserpro.Text) = "" Then
+                MsgBox("Selezionare 'Servizi richiesti' con F3", MsgBoxStyle.Critical, "A T T E N Z I O N E")
+                Exit Sub
+            End If
             If Trim(comando) = "" Then
                 comando = "(SERPRO.SPCOD =" & codserpro.Text & ")"
             Else
@@ -149,6 +155,10 @@ Public Class Sel_stapp
         ' The check is on the serinuso description, but the value comes from codserinuso, set by
         ' its F3 lookup.
         If Trim(serinuso.Text) <> "" Then
+            If Trim(codserinuso.Text) = "" Then
+                MsgBox("Selezionare 'Servizi in uso' con F3", MsgBoxStyle.Critical, "A T T E N Z I O N E")
+                Exit Sub
+            End If
             If Trim(comando) = "" Then
                 comando = "(SERVIZI.SERCOD =" & codserinuso.Text & ")"
             Else
@@ -379,6 +389,7 @@ Public Class Sel_stapp
                 fascia.Text = P_NewForm.P_fascia
                 editCODF.Text = CStr(P_NewForm.P_codfas)
             End If
+            P_NewForm.Dispose()
         End If
     End Sub
 
@@ -447,6 +458,7 @@ Public Class Sel_stapp
             P_NewForm.AZI_user = AZI_User
             P_NewForm.ShowDialog()
             destipo.Text = P_NewForm.G_tipocli
+            P_NewForm.Dispose()
         End If
     End Sub
 
@@ -459,6 +471,7 @@ Public Class Sel_stapp
             P_NewForm.AZI_User = AZI_User
             P_NewForm.ShowDialog()
             cit1.Text = P_NewForm.P_incomune
+            P_NewForm.Dispose()
         End If
     End Sub
 
@@ -475,6 +488,7 @@ Public Class Sel_stapp
             Else
                 settore.Text = P_NewForm.P_settore
             End If
+            P_NewForm.Dispose()
         End If
     End Sub
 
@@ -491,6 +505,7 @@ Public Class Sel_stapp
             Else
                 soddisfazione.Text = P_NewForm.P_soddis
             End If
+            P_NewForm.Dispose()
         End If
     End Sub
 
@@ -510,6 +525,7 @@ Public Class Sel_stapp
                 serinuso.Text = P_NewForm.P_tsdescri
                 codserinuso.Text = CStr(P_NewForm.P_codid)
             End If
+            P_NewForm.Dispose()
         End If
     End Sub
 
@@ -529,6 +545,7 @@ Public Class Sel_stapp
                 serpro.Text = P_NewForm.P_tsdescri
                 codserpro.Text = CStr(P_NewForm.P_codid)
             End If
+            P_NewForm.Dispose()
         End If
     End Sub
 
