@@ -379,6 +379,8 @@ Partial Public Class appuntamenti
         OleDbCmd2.Dispose()
         drd.Close()
         drd.Dispose()
+        OleDbConn2.Close()
+        OleDbConn2.Dispose()
         Return prod
     End Function
     Private Sub visdati()
