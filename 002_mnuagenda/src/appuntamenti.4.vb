@@ -29,6 +29,10 @@ Partial Public Class appuntamenti
         End If
         If G_contnuo = True Then
             If IsDate(editCO_RIC.Text) Then
+                If Trim(editCO_INI2.Text) = "" Then
+                    MsgBox("Ora inizio non inserita")
+                    Exit Sub
+                End If
                 wRic = editCO_RIC.Text
                 ' The day of year is padded to three digits by keeping the last three characters,
                 ' so day 36 becomes "00036" and then "036". Day 5 gives "005".
@@ -155,6 +159,9 @@ Partial Public Class appuntamenti
                         Exit Sub
                     End If
                 End If
+                ' An appointment saved without a date has no CO_ID: it takes the key a new one gets,
+                ' which its booking's PLID2 repeats below.
+                If Trim(editCO_ID.Text) = "" Then editCO_ID.Text = Mid(editCO_RIC.Text, 7, 4) & wggric & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
             End If
             ' A failed contact update is only reported. The PLAN update and the log entry still
             ' run.
@@ -169,6 +176,12 @@ Partial Public Class appuntamenti
             ' The booking is reloaded by the contact's ID, and its range is rewritten from the
             ' edited date and times.
             Me.PLANTableAdapter.FillPLID(Me.PlanDS.PLAN, P_COID)
+            If Me.PLANBindingSource.Count = 0 And wpla <> "" Then
+                Me.PLANBindingSource.AddNew()
+                editPLID.Text = Trim(Str(P_COID))
+                editPLID1.Text = wpla
+                editPLID2.Text = editCO_ID.Text
+            End If
             editPLBOOK1.Text = wpla
             editPLBOOK2.Text = wid
             scrivi_campi(Me.PLANBindingSource)
@@ -401,6 +414,8 @@ Partial Public Class appuntamenti
         cnMyCommand.Dispose()
         dtrQuery.Close()
         dtrQuery.Dispose()
+        cn.Close()
+        cn.Dispose()
         editCOAGENTE.Text = wchch
 
     End Sub
@@ -501,9 +516,11 @@ Partial Public Class appuntamenti
             Case 7
                 Exit Sub
         End Select
-        ' This builds the same start key that was stored in PLID1, so the booking is removed
-        ' before the contact.
+        ' This builds the start key, or takes the stored PLID1 when the booking is found, so the
+        ' booking is removed before the contact.
         co_RIC = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
+        Me.PLANTableAdapter.FillPLID(Me.PlanDS.PLAN, P_COID)
+        If Me.PLANBindingSource.Count > 0 Then co_RIC = editPLID1.Text
         Me.PLANTableAdapter.DeletePLID1(co_RIC)
         ' Filtering on ID makes the contact with this ID the current row for RemoveCurrent.
         Me.CONTATTIBindingSource.Filter = "(ID=" & coid.Text & ")"
