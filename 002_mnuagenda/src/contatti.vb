@@ -91,8 +91,8 @@ Public Class contatti
         Catch ex As Exception
             p_val = ""
         End Try
-        ' A last row with no description is dropped before Update, so it is never written.
-        If p_val = "" Then
+        ' A new last row with no description is dropped before Update, so it is never written.
+        If p_val = "" AndAlso TypeOf Me.INDAGINIBindingSource.Current Is System.Data.DataRowView AndAlso DirectCast(Me.INDAGINIBindingSource.Current, System.Data.DataRowView).Row.RowState = System.Data.DataRowState.Added Then
             Me.INDAGINIBindingSource.RemoveCurrent()
             Me.INDAGINIBindingSource.EndEdit()
         End If
@@ -268,7 +268,7 @@ Public Class contatti
             Me.INDAGINIBindingSource.RemoveFilter()
             ' Single quotes are doubled for the filter syntax. For example, l'auto becomes IN_DESC
             ' like '%l''auto%'. Empty text removes the filter, but fl_filtro stays checked.
-            Me.INDAGINIBindingSource.Filter = "(IN_DESC like '%" & Replace(Trim(Me.editDESCRI.Text), "'", "''") & "%')"
+            Me.INDAGINIBindingSource.Filter = "(IN_DESC like '%" & escLike(Trim(Me.editDESCRI.Text)) & "%')"
             Me.fl_filtro.Enabled = True
             Me.fl_filtro.Checked = True
         Else
@@ -279,13 +279,17 @@ Public Class contatti
     Private Sub editRS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editRS.TextChanged
         If Trim(Me.editRS.Text) <> "" Then
             Me.INDAGINIBindingSource.RemoveFilter()
-            Me.INDAGINIBindingSource.Filter = "(RAGCLI like '%" & Replace(Trim(Me.editRS.Text), "'", "''") & "%')"
+            Me.INDAGINIBindingSource.Filter = "(RAGCLI like '%" & escLike(Trim(Me.editRS.Text)) & "%')"
             Me.fl_filtro.Enabled = True
             Me.fl_filtro.Checked = True
         Else
             Me.INDAGINIBindingSource.RemoveFilter()
         End If
     End Sub
+
+    Private Function escLike(ByVal s As String) As String
+        Return Replace(System.Text.RegularExpressions.Regex.Replace(s, "[\[\]\*%]", "[$0]"), "'", "''")
+    End Function
 
     Private Sub mnu_prospect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_prospect.Click
         Dim dia_cli As Ins_cli
@@ -326,6 +330,9 @@ Public Class contatti
         dia_cli.ShowDialog()
         D_ragsoc = dia_cli.P_ragsoc
         D_codcli = dia_cli.P_codcli
+        If dia_cli.P_codcli = 0 Then
+            Exit Sub
+        End If
         Me.grd_cont2.Item("INCOD", x).Value = dia_cli.P_codcli
         Me.grd_cont2.Item("RAGCLI", x).Value = dia_cli.P_ragsoc
     End Sub
