@@ -146,7 +146,7 @@ Public Class prospcli
             MsgBox("Selezionare riga valida")
             Exit Sub
         End Try
-        If cup = Me.grd_propos.RowCount() Then
+        If Me.grd_propos.Rows(cup).IsNewRow Then
             MsgBox("Selezionare riga valida")
             Exit Sub
         End If
@@ -162,7 +162,7 @@ Public Class prospcli
             Exit Sub
         End If
 
-        If IsNumeric(dial_serv.P_codid) = False AndAlso dial_serv.P_codid <= 0 Then
+        If IsNumeric(dial_serv.P_codid) = False OrElse CDbl(dial_serv.P_codid) <= 0 Then
             MsgBox("Servizio non selezionato")
             Exit Sub
         End If
@@ -211,6 +211,7 @@ Public Class prospcli
             Exit Sub
         End Try
         sqlc.Connection = dbc
+        Try
         ' RowCount counts the blank entry row, so codciv is the number of real rows. For example,
         ' 3 rows plus the blank one give RowCount 4 and i runs from 0 to 2.
         codciv = grd_propos.RowCount - 1
@@ -270,6 +271,9 @@ Public Class prospcli
 
 
         Next
+        Finally
+            dbc.Close()
+        End Try
         Exit Sub
     End Sub
     Private Function servizio(ByVal codice As Integer) As String
