@@ -126,9 +126,9 @@ Public Class ricapp
     ' The value goes into the filter without quotes, so it is added only when numeric.
     If IsNumeric(editCO_RICHI.Text) Then
       If Trim(strfind) = "" Then
-        strfind = "(CO_RICHI = " & editCO_RICHI.Text & ")"
+        strfind = "(CO_RICHI = " & CDec(editCO_RICHI.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ")"
       Else
-        strfind = strfind & " AND (CO_RICHI = " & editCO_RICHI.Text & ")"
+        strfind = strfind & " AND (CO_RICHI = " & CDec(editCO_RICHI.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ")"
       End If
     End If
 
