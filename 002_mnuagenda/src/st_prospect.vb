@@ -243,10 +243,10 @@ Public Class st_prospect
 
                 ric = "SELECT CLIENTI.RAGCLI,CLIENTI.FASCIA, CLIENTI.PR, SERVIZI.SER, SERVIZI.SERDES,  TB_FASCIA.TI_DESC, SERVIZI.SERCOD "
                 ric = ric + "FROM (CLIENTI INNER JOIN SERVIZI ON CLIENTI.CODCLI = SERVIZI.SERCLI) INNER JOIN TB_FASCIA ON CLIENTI.FASCIA = TB_FASCIA.ID "
-                ric = ric & "WHERE (((CLIENTI.FASCIA)=" & G_fascia(list_fascia.SelectedIndex) & ")" & appo & cit & pro & ");"
+                ric = ric & "WHERE (((CLIENTI.FASCIA)=" & G_fascia(list_fascia.CheckedIndices(0)) & ")" & appo & cit & pro & ");"
 
                 ''//Stampa per fascia servizio
-                stampa(ric, "Fascia di selezione: " + list_fascia.SelectedItem.ToString(), 1)
+                stampa(ric, "Fascia di selezione: " + list_fascia.CheckedItems(0).ToString(), 1)
             End If
 
             ''''SELEZIONE SOLO SERVIZIO
@@ -268,10 +268,10 @@ Public Class st_prospect
 
                 ric = "SELECT CLIENTI.RAGCLI, CLIENTI.FASCIA, CLIENTI.PR, SERVIZI.SER, SERVIZI.SERDES,  TB_FASCIA.TI_DESC, SERVIZI.SERCOD "
                 ric = ric + "FROM (CLIENTI INNER JOIN SERVIZI ON CLIENTI.CODCLI = SERVIZI.SERCLI) INNER JOIN TB_FASCIA ON CLIENTI.FASCIA = TB_FASCIA.ID "
-                ric = ric & "WHERE (" & appo & " AND ((SERVIZI.SERCOD)=" & G_serpro(list_serpro.SelectedIndex) & cit & pro & "));"
+                ric = ric & "WHERE (" & appo & " AND ((SERVIZI.SERCOD)=" & G_serpro(list_serpro.CheckedIndices(0)) & cit & pro & "));"
 
                 ''//Stampa per servizio
-                stampa(ric, "Servizi in uso: " + list_serpro.SelectedItem.ToString(), 2)
+                stampa(ric, "Servizi in uso: " + list_serpro.CheckedItems(0).ToString(), 2)
             End If
 
 
@@ -299,11 +299,11 @@ Public Class st_prospect
                 ric = ric + "FROM (CLIENTI INNER JOIN SERPRO ON CLIENTI.CODCLI = SERPRO.SPCLI) INNER JOIN TB_FASCIA ON CLIENTI.FASCIA = TB_FASCIA.ID "
                 ' Proposed services are the SERPRO rows with no DATACON. Rows that have a contact
                 ' date are reported only by the acquired-prospect branch, through its date range.
-                ric = ric & "WHERE (((CLIENTI.FASCIA)=" & G_fascia(list_fascia.SelectedIndex) & ")" & appo & " AND SERPRO.DATACON IS NULL" & cit & pro & ");"
+                ric = ric & "WHERE (((CLIENTI.FASCIA)=" & G_fascia(list_fascia.CheckedIndices(0)) & ")" & appo & " AND SERPRO.DATACON IS NULL" & cit & pro & ");"
 
 
                 ''//Stampa per fascia servizio
-                stampa(ric, "Fascia di selezione: " + list_fascia.SelectedItem.ToString() + " per servizi proposti", 1)
+                stampa(ric, "Fascia di selezione: " + list_fascia.CheckedItems(0).ToString() + " per servizi proposti", 1)
             End If
 
             ''''SELEZIONE SOLO SERVIZIO
@@ -322,10 +322,10 @@ Public Class st_prospect
 
                 ric = "SELECT CLIENTI.RAGCLI, CLIENTI.FASCIA, CLIENTI.PR, SERPRO.SPSER, SERPRO.SPDES,  TB_FASCIA.TI_DESC, SERPRO.SPCOD, SERPRO.DATACON "
                 ric = ric + "FROM (CLIENTI INNER JOIN SERPRO ON CLIENTI.CODCLI = SERPRO.SPCLI) INNER JOIN TB_FASCIA ON CLIENTI.FASCIA = TB_FASCIA.ID "
-                ric = ric & "WHERE (" & appo & " AND ((SERPRO.SPCOD)=" & G_serpro(list_serpro.SelectedIndex) & ") AND SERPRO.DATACON IS NULL" & cit & pro & ");"
+                ric = ric & "WHERE (" & appo & " AND ((SERPRO.SPCOD)=" & G_serpro(list_serpro.CheckedIndices(0)) & ") AND SERPRO.DATACON IS NULL" & cit & pro & ");"
 
                 ''//Stampa per servizi proposti
-                stampa(ric, "Servizi proposti: " + list_serpro.SelectedItem.ToString(), 2)
+                stampa(ric, "Servizi proposti: " + list_serpro.CheckedItems(0).ToString(), 2)
             End If
         End If
 
@@ -357,10 +357,10 @@ Public Class st_prospect
                 ric = "SELECT CLIENTI.RAGCLI, CLIENTI.FASCIA, CLIENTI.PR, SERPRO.SPSER, SERPRO.SPDES,  TB_FASCIA.TI_DESC, SERPRO.SPCOD, SERPRO.DATACON "
                 ric = ric + "FROM (CLIENTI INNER JOIN SERPRO ON CLIENTI.CODCLI = SERPRO.SPCLI) INNER JOIN TB_FASCIA ON CLIENTI.FASCIA = TB_FASCIA.ID "
                 ' Both date bounds are inclusive.
-                ric = ric & "WHERE (((CLIENTI.FASCIA)=" & G_fascia(list_fascia.SelectedIndex) & ")" & appo & " AND (SERPRO.DATACON >= #" & n1 & "# AND SERPRO.DATACON <= #" & n2 & "#)" & cit & pro & ");"
+                ric = ric & "WHERE (((CLIENTI.FASCIA)=" & G_fascia(list_fascia.CheckedIndices(0)) & ")" & appo & " AND (SERPRO.DATACON >= #" & n1 & "# AND SERPRO.DATACON <= #" & n2 & "#)" & cit & pro & ");"
 
                 ''//Stampa per fascia servizio
-                stampa(ric, "Fascia di selezione: " + list_fascia.SelectedItem.ToString() + " per servizi proposti", 1)
+                stampa(ric, "Fascia di selezione: " + list_fascia.CheckedItems(0).ToString() + " per servizi proposti", 1)
 
             End If
 
@@ -380,10 +380,10 @@ Public Class st_prospect
 
                 ric = "SELECT CLIENTI.RAGCLI, CLIENTI.FASCIA, CLIENTI.PR, SERPRO.SPSER, SERPRO.SPDES,  TB_FASCIA.TI_DESC, SERPRO.SPCOD, SERPRO.DATACON "
                 ric = ric + "FROM (CLIENTI INNER JOIN SERPRO ON CLIENTI.CODCLI = SERPRO.SPCLI) INNER JOIN TB_FASCIA ON CLIENTI.FASCIA = TB_FASCIA.ID "
-                ric = ric & "WHERE (" & appo & " AND ((SERPRO.SPCOD)=" & G_serpro(list_serpro.SelectedIndex) & ") AND (SERPRO.DATACON >= #" & n1 & "# AND SERPRO.DATACON <= #" & n2 & "#)" & cit & pro & ");"
+                ric = ric & "WHERE (" & appo & " AND ((SERPRO.SPCOD)=" & G_serpro(list_serpro.CheckedIndices(0)) & ") AND (SERPRO.DATACON >= #" & n1 & "# AND SERPRO.DATACON <= #" & n2 & "#)" & cit & pro & ");"
 
                 ''//Stampa per servizi proposti
-                stampa(ric, "Servizi proposti: " + list_serpro.SelectedItem.ToString(), 2)
+                stampa(ric, "Servizi proposti: " + list_serpro.CheckedItems(0).ToString(), 2)
             End If
         End If
 
