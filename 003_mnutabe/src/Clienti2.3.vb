@@ -363,7 +363,7 @@ Partial Public Class clienti2
         Dim cerca As Utility.st_documento
 
 
-        Stringa = "SELECT ALL * FROM CLIENTI ORDER BY RAGCLI"
+        Stringa = "SELECT ALL * FROM CLIENTI WHERE (1=1)"
         If CodRag1.Checked = True Then
             If IsNumeric(Cod1.Text) = False Or IsNumeric(Cod2.Text) = False Then
                 MsgBox("Valore errato nella selezione codice")
@@ -388,7 +388,7 @@ Partial Public Class clienti2
         End If
 
 
-        ' The AND clauses below extend the WHERE built by one of the range options.
+        ' The AND clauses below extend the WHERE built above.
         If Check_Citta.Checked = True Then
 
             ' CITCLI is trimmed on both sides so that padded stored values still match.
