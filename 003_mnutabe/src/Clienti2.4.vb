@@ -120,6 +120,7 @@ Partial Public Class clienti2
             parametri.Add(soddisfazione.Text)
         End If
         Env = "SELECT CLIENTI.CODCLI, CLIENTI.RAGCLI, CLIENTI.CITCLI, CLIENTI.PR, CLIENTI.AGENTE, CLIENTI.TIPO, CLIENTI.SETTORE, CLIENTI.SODDISF, "
+        Env += "CLIENTI.INDCLI, CLIENTI.TELCASA, CLIENTI.TELUFF, CLIENTI.CELL, CLIENTI.CELLUFF, "
         Env += "CONTATTI.CO_RIC, CONTATTI.CO_INI2, CONTATTI.CO_FIN2, CONTATTI.CO_DESC, CONTATTI.CO_SVOLTO, CONTATTI.CO_INTERLC, CONTATTI.CO_NOTE, CONTATTI.CO_CONFAPP, CONTATTI.CO_TIPOAPP, CONTATTI.CO_PERSONA, CONTATTI.CO_RICHI "
         ' An inner join lists only customers with at least one contact, one row per contact.
         Env += "FROM CLIENTI INNER JOIN CONTATTI ON CLIENTI.CODCLI = CONTATTI.CO_RICHI "
@@ -158,17 +159,17 @@ Partial Public Class clienti2
         semaforo = 0
         '---- controllo
 
-        Sel = "SELECT ALL * FROM ST_CONTATTI"
+        Sel = "SELECT ALL * FROM ST_IMMOCLI"
         oCmd.CommandText = Sel
         oCmd.ExecuteNonQuery()
         Drd2 = oCmd.ExecuteReader
         Drd2.Read()
-        ' ST_CONTATTI is emptied only when it already has rows. The reader must be closed before
+        ' ST_IMMOCLI is emptied only when it already has rows. The reader must be closed before
         ' the DELETE runs on the same connection.
         rowsaff = Drd2.HasRows
         If rowsaff Then
             Drd2.Close()
-            Sel = "DELETE FROM ST_CONTATTI"
+            Sel = "DELETE FROM ST_IMMOCLI"
             oCmd.CommandText = Sel
             oCmd.ExecuteNonQuery()
             Drd2 = oCmd.ExecuteReader
@@ -214,6 +215,7 @@ Partial Public Class clienti2
         oCmd.Dispose()
 
         con2.Close()
+        con1.Close()
 
         ' The report is opened after con2 is closed, with its title and report file set before
         ' ShowDialog.
@@ -530,12 +532,12 @@ Partial Public Class clienti2
                 Dim rec As DAO.Recordset
                 MyDb = DAODBEngine_definst.OpenDatabase(G_dir & "\CRMDB.MDB", False, False, ";PWD=YOUR_DB_PASSWORD")
                 rec = MyDb.OpenRecordset("CODCLIENTI")
-                rec.MoveFirst()
+                If Not (rec.BOF And rec.EOF) Then rec.MoveFirst()
                 ' An empty counter table is seeded here with a single row keyed CLI.
                 If rec.NoMatch = True Or rec.EOF = True Then
                     rec.AddNew()
                     rec.Fields("KEY01").Value = "CLI"
-                    rec.Fields("NUMCLI").Value = 1
+                    rec.Fields("NUMCLI").Value = 2
                     rec.Update()
                     Me.editCODCLI.Text = 1
                     rec.Close()
@@ -625,7 +627,7 @@ Partial Public Class clienti2
             Next
             Me.CLIENTIBindingSource.EndEdit()
             ' Any exception while saving is reported as a change by another user. The log entry
-            ' and confirmation below run whether or not this block failed.
+            ' and confirmation below run only when this block succeeds.
             Try
                 Me.CLIENTITableAdapter.Update(Me.Clienti2DS.CLIENTI)
                 Me.Clienti2DS.AcceptChanges()
@@ -641,6 +643,7 @@ Partial Public Class clienti2
                 End If
             Catch ex As Exception
                 MsgBox("Dati variati da altro utente. Chiudere e riaprire il Cliente")
+                Exit Sub
             End Try
             agg_log("Agg.Cli.:" & Mid(editRAGCLI.Text, 1, 40) & " " & editCODCLI.Text)
             Me.btn_load.Enabled = True
