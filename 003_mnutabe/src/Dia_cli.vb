@@ -366,6 +366,8 @@ Public Class Dia_cli
         cmdoledb.Dispose()
         reader.Close()
         reader.Dispose()
+        conoledb.Close()
+        conoledb.Dispose()
     End Sub
    
    
