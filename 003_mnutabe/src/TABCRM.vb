@@ -6,26 +6,28 @@ Public Class tabcrm
     Public AZI_codice As String
     Sub agg_log(ByVal descri As String)
         Dim wrkDB As DAO.Database
-        Dim wrkRS1 As DAO.Recordset
+        Dim wrkRS1 As DAO.Recordset = Nothing
 
         ' Each call opens and closes its own DAO connection to the same file the form's adapter
         ' uses, so G_dir must already hold the folder.
         wrkDB = DAODBEngine_definst.OpenDatabase(G_dir & "\CRMDB.MDB", False, False, ";PWD=DB_PASSWORD_PLACEHOLDER")
 
-
-        wrkRS1 = wrkDB.OpenRecordset("LOG")
-        wrkRS1.AddNew()
-        wrkRS1.Fields("LOG_UTENTE").Value = AZI_user
-        ' Date and time are stored as text in the current culture's short formats, not as date
-        ' values.
-        wrkRS1.Fields("LOG_DATA").Value = FormatDateTime(Date.Today, DateFormat.ShortDate)
-        wrkRS1.Fields("LOG_ORA").Value = FormatDateTime(TimeOfDay, DateFormat.ShortTime)
-        ' The description is cut to its first 50 characters; an 80-character text keeps only 50,
-        ' and shorter text passes unchanged.
-        wrkRS1.Fields("LOG_DES").Value = Mid(descri, 1, 50)
-        wrkRS1.Update()
-        wrkRS1.Close()
-        wrkDB.Close()
+        Try
+            wrkRS1 = wrkDB.OpenRecordset("LOG")
+            wrkRS1.AddNew()
+            wrkRS1.Fields("LOG_UTENTE").Value = AZI_user
+            ' Date and time are stored as text in the current culture's short formats, not as date
+            ' values.
+            wrkRS1.Fields("LOG_DATA").Value = FormatDateTime(Date.Today, DateFormat.ShortDate)
+            wrkRS1.Fields("LOG_ORA").Value = FormatDateTime(TimeOfDay, DateFormat.ShortTime)
+            ' The description is cut to its first 50 characters; an 80-character text keeps only 50,
+            ' and shorter text passes unchanged.
+            wrkRS1.Fields("LOG_DES").Value = Mid(descri, 1, 50)
+            wrkRS1.Update()
+        Finally
+            If wrkRS1 IsNot Nothing Then wrkRS1.Close()
+            wrkDB.Close()
+        End Try
 
     End Sub
 
