@@ -84,6 +84,7 @@ Partial Public Class clienti2
         comando_codlis.Dispose()
         READRIGA.Close()
         READRIGA.Dispose()
+        CONNECT.Close()
     End Sub
 
     Private Sub editFASCIA_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editFASCIA.Enter
