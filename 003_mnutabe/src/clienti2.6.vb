@@ -15,7 +15,7 @@ Partial Public Class clienti2
             MsgBox("Selezionare riga valida")
             Exit Sub
         End Try
-        If n_ser = grd_uso.RowCount Then
+        If grd_uso.Rows(n_ser).IsNewRow Then
 
             MsgBox("Selezionare riga valida", , )
 
@@ -33,12 +33,9 @@ Partial Public Class clienti2
         ' The dialog reports a cancel by returning "ANNULLA" in P_tsservizi.
         If dia_ser.P_tsservizi = "ANNULLA" Then Exit Sub
 
-        If IsNumeric(dia_ser.P_codid) = False Then
-            If dia_ser.P_codid <= 0 Then
-                MsgBox("Servizio non selezionato")
-                Exit Sub
-
-            End If
+        If IsNumeric(dia_ser.P_codid) = False OrElse CDbl(dia_ser.P_codid) <= 0 Then
+            MsgBox("Servizio non selezionato")
+            Exit Sub
         End If
         ' While G_clinuo is set the row is stored with client code "0" instead of the code shown
         ' in editCODCLI.
@@ -121,7 +118,7 @@ Partial Public Class clienti2
             MsgBox("Selezionare riga valida")
             Exit Sub
         End Try
-        If n_ser = grd_propos.RowCount Then
+        If grd_propos.Rows(n_ser).IsNewRow Then
 
             MsgBox("Selezionare riga valida", , )
 
@@ -138,12 +135,9 @@ Partial Public Class clienti2
 
         If dia_ser.P_tsservizi = "ANNULLA" Then Exit Sub
 
-        If IsNumeric(dia_ser.P_codid) = False Then
-            If dia_ser.P_codid <= 0 Then
-                MsgBox("Servizio non selezionato")
-                Exit Sub
-
-            End If
+        If IsNumeric(dia_ser.P_codid) = False OrElse CDbl(dia_ser.P_codid) <= 0 Then
+            MsgBox("Servizio non selezionato")
+            Exit Sub
         End If
         If G_clinuo Then
             grd_propos.Item("SPCLI", n_ser).Value = "0"
@@ -442,6 +436,7 @@ Partial Public Class clienti2
             conn1.Close()
             Exit Sub
         End Try
+        Try
         cmd = New OleDb.OleDbCommand(tsqlc1, conn1)
         ' Values go in par_where order, which follows the left-to-right order of "?" in the WHERE
         ' text.
@@ -500,6 +495,12 @@ Partial Public Class clienti2
         End If
         ' The client reader is opened only after both report tables have been emptied.
         rs_cl = cmd.ExecuteReader
+        Catch ex As Exception
+            MsgBox(">>> " + Err.Description)
+            conn2.Close()
+            conn1.Close()
+            Exit Sub
+        End Try
 
 
 
