@@ -223,6 +223,7 @@ Partial Public Class clienti2
 
         ' The filtered query runs only after ST_CONTATTI has been emptied.
         rs_promo = cmd_promo.ExecuteReader
+        btn_promo.Enabled = False
         Try
 
             While rs_promo.Read
@@ -232,11 +233,10 @@ Partial Public Class clienti2
                 ' freshly emptied table.
                 cmd_insert.Parameters.AddWithValue("?", conta_rec)
                 cmd_insert.Parameters.AddWithValue("?", rs_promo("PROM_DATA"))
-                ' Assigning DBNull to a String throws. The Catch below then ends the loop, and
-                ' rows already inserted stay in the table.
-                w_appo = rs_promo("PR_NOME")
+                ' A null value is copied as an empty string, so the loop goes on to the next row.
+                w_appo = rs_promo("PR_NOME").ToString()
                 cmd_insert.Parameters.AddWithValue("?", w_appo)
-                w_appo = rs_promo("RAGCLI")
+                w_appo = rs_promo("RAGCLI").ToString()
                 ' ST_PROP receives the promotion name and ST_NOTE receives the client name, cut to
                 ' its first 60 characters. A 75-character name keeps characters 1 to 60.
                 cmd_insert.Parameters.AddWithValue("?", Mid(w_appo, 1, 60))
@@ -251,11 +251,13 @@ Partial Public Class clienti2
         Catch ex As Exception
             MessageBox.Show("Errore: " & Err.Description)
         End Try
+        btn_promo.Enabled = True
         cmd_promo.Dispose()
         rs_promo.Close()
         rs_promo.Dispose()
         cmd_insert.Dispose()
         conn_arc.Close()
+        conn.Close()
         ritorno = New st_documento
         ritorno.P_titrep = "Elenco promozioni"
         ritorno.P_nomerep = "st_promoagenzia.rpt"
@@ -306,6 +308,7 @@ Partial Public Class clienti2
         sqlComm.Dispose()
         promo_scad.Close()
         promo_scad.Dispose()
+        conn.Close()
     End Sub
 
     Private Sub fascia_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fascia.Enter
