@@ -197,7 +197,9 @@ Partial Public Class clienti2
             messaggio = messaggio & "FROM CLIENTI "
         End If
 
-        messaggio = messaggio & " WHERE " & redi
+        If Trim(redi) <> "" Then
+            messaggio = messaggio & " WHERE " & redi
+        End If
 
         CON.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & G_dir & "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_PASSWORD"
         CON.Open()
@@ -434,7 +436,7 @@ Partial Public Class clienti2
         OleDbDataReader.Dispose()
 
         olecontr.Dispose()
-        CON2.Close()
+        CON.Close()
 
         ' The report is shown modally, after both print tables are filled.
         utilita = New Utility.st_documento
@@ -448,8 +450,13 @@ Partial Public Class clienti2
         ' Clearing first keeps contacts from a previous search out of the grid.
         grd_cont.DataSource = Nothing
         Me.IndaginiDS.Clear()
-        ' An empty or non-numeric code makes CInt throw.
-        Me.INDAGINITableAdapter.FillCODCLI(Me.IndaginiDS.INDAGINI, CInt(editCODCLI.Text))
+        ' An empty or non-numeric code leaves the grid empty.
+        Dim codcli As Integer
+        If Not Integer.TryParse(editCODCLI.Text, codcli) Then
+            MsgBox("Selezione codice errata")
+            Exit Sub
+        End If
+        Me.INDAGINITableAdapter.FillCODCLI(Me.IndaginiDS.INDAGINI, codcli)
         grd_cont.DataSource = INDAGINIBindingSource
         Me.grd_cont.Refresh()
     End Sub
