@@ -263,7 +263,7 @@ Partial Public Class clienti2
                 campoval = campoval & "(" & t_cli1 & ", "
                 campoval = campoval & dataread("IN_CLOSE") & ", "
                 ' Jet date literals are delimited by #.
-                campoval = campoval & "#" & dataread("IN_DATA") & "#, "
+                campoval = campoval & "#" & CDate(dataread("IN_DATA")).ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#, "
                 appstring = dataread("IN_DESC")
                 ' Single quotes are doubled so the text stays inside its quoted SQL literal. For
                 ' example, dell'arte becomes 'dell''arte'.
@@ -285,8 +285,8 @@ Partial Public Class clienti2
                     End Try
                     If appstring <> "" Then
                         appstring = Replace(appstring, "'", "''")
-                        campoval = campoval & ", '" & appstring & "'"
                     End If
+                    campoval = campoval & ", '','" & appstring & "',"
                 End If
                 If Trim(serpro.Text) <> "" Then
                     Try
@@ -296,9 +296,9 @@ Partial Public Class clienti2
                     End Try
                     If appstring <> "" Then
                         appstring = Replace(appstring, "'", "''")
-                        campoval = campoval & ", '" & appstring & "',"
 
                     End If
+                    campoval = campoval & ", '','" & appstring & "',"
                 End If
                 ' With no service filter, the two empty strings fill ST_PROP and ST_SERVIZIO. The
                 ' trailing comma leaves room for the email value, giving eight values for eight
@@ -370,7 +370,7 @@ Partial Public Class clienti2
         dataread.Close()
         dataread.Dispose()
         cm2.Dispose()
-        cn2.Close()
+        cn.Close()
         ' The report dialog is modal, so this handler returns only after it is closed.
         Dim st_documento As New st_documento
         st_documento.P_titrep = "Elenco contatti"
