@@ -103,6 +103,7 @@ Public Class st_clienti2
         Dim rsst2 As DAO.Recordset
         Dim occorrenza As Boolean = False
         orig = flag_pr.Checked
+        Try
         dbst = UpgradeSupport.DAODBEngine_definst.OpenDatabase("C:\GEA.NET\arc\ST_MASTRINI")
         rsst1 = dbst.OpenRecordset("ST_MASTRINI")
         rsst2 = dbst.OpenRecordset("ST_MASTDATI")
@@ -148,6 +149,7 @@ Public Class st_clienti2
             If rs1.Fields("PNT_DATAREG").Value >= t1.Text And rs1.Fields("PNT_DATAREG").Value <= t2.Text Then
 
                 If IsDBNull(rs1.Fields("PNT_CF").Value) = False Then
+                    occorrenza = True
                     If rs1.Fields("PNT_CF").Value = "C" Then
                     End If
 
@@ -225,7 +227,6 @@ Public Class st_clienti2
 
                         End If
                         ind = ind + 1
-                        rs1.MoveNext()
                     End If
                 Else
 
@@ -281,8 +282,9 @@ Public Class st_clienti2
                                 Loop
 
                                 ind = ind + 1
-                                rs1.MoveNext()
                             End If
+                            rs1.MoveNext()
+                            occorrenza = False
 
                         Loop
 
@@ -302,13 +304,15 @@ Public Class st_clienti2
 
 
         ' The temporary database is closed after its recordsets, then PRINOTA after its own.
-        rsst2.Close()
-        rsst1.Close()
-        dbst.Close()
-        rs1.Close()
-        rsiva.Close()
-        rsd.Close()
-        dbprimaNota.Close()
+        Finally
+        If Not rsst2 Is Nothing Then rsst2.Close()
+        If Not rsst1 Is Nothing Then rsst1.Close()
+        If Not dbst Is Nothing Then dbst.Close()
+        If Not rs1 Is Nothing Then rs1.Close()
+        If Not rsiva Is Nothing Then rsiva.Close()
+        If Not rsd Is Nothing Then rsd.Close()
+        If Not dbprimaNota Is Nothing Then dbprimaNota.Close()
+        End Try
     End Sub
 
 
