@@ -24,8 +24,10 @@ Public Class tb_tipocli
         ' Makes the last item current, so RemoveCurrent drops that row.
         Me.TBTIPOCLIBindingSource.MoveLast()
         ' Only the last row is checked, so a blank description elsewhere is saved as is. When the
-        ' last row is blank, it is removed, and the save and reload below run before leaving.
-        If TBTIPOCLIBindingSource.Count > 0 AndAlso IsDBNull(Me.grd_tipo.Item("TCDESC", TBTIPOCLIBindingSource.Count - 1).Value) Then
+        ' last row is a new blank row, it is removed, and the save and reload below run before leaving;
+        ' an existing record left blank is saved as is.
+        If TBTIPOCLIBindingSource.Count > 0 AndAlso IsDBNull(Me.grd_tipo.Item("TCDESC", TBTIPOCLIBindingSource.Count - 1).Value) _
+            AndAlso CType(Me.TBTIPOCLIBindingSource.Current, System.Data.DataRowView).Row.RowState = System.Data.DataRowState.Added Then
             Me.TBTIPOCLIBindingSource.RemoveCurrent()
             Me.TBTIPOCLIBindingSource.EndEdit()
             Me.TB_TIPOCLITableAdapter.Update(Me.TIPOCLIDataSet1)  '' DICHIAR IL DB GRAF ALTER TABLE
