@@ -47,7 +47,7 @@ Partial Class tb_fonte
         Me.grd.AutoGenerateColumns = False
         Me.grd.BackgroundColor = System.Drawing.Color.Gainsboro
         Me.grd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.grd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.FONTEDES, Me.IDDataGridViewTextBoxColumn, Me.FONTEDESDataGridViewTextBoxColumn})
+        Me.grd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.FONTEDES})
         Me.grd.DataSource = Me.TBFONTEBindingSource
         Me.grd.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grd.Location = New System.Drawing.Point(0, 37)
