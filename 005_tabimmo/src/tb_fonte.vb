@@ -32,9 +32,9 @@ Public Class tb_fonte
         End If
         ' With no rows i becomes -1; the check is skipped but Update still runs.
         i = i - 1
-        ' A last row with a negative ID is removed before saving.
-        If i >= 0 AndAlso grd("ID", i).Value < 0 Then
-            TBFONTEBindingSource.RemoveCurrent()
+        ' A last row with a negative ID is removed before saving when it is the current row: the grid's empty row.
+        If i >= 0 AndAlso TBFONTEBindingSource.Position = i AndAlso grd("ID", i).Value < 0 Then
+            TBFONTEBindingSource.RemoveAt(i)
             TBFONTEBindingSource.EndEdit()
         End If
 
