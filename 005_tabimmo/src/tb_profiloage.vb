@@ -31,9 +31,9 @@ Public Class tb_profiloage
         End If
         ' With no rows i becomes -1; the check is skipped but Update still runs.
         i = i - 1
-        ' A last row whose ID is negative is removed before saving.
-        If i >= 0 AndAlso grd("ID", i).Value < 0 Then
-            PROFILOAGBindingSource.RemoveCurrent()
+        ' A last row whose ID is negative is removed before saving when it is the current row: the grid's empty row.
+        If i >= 0 AndAlso PROFILOAGBindingSource.Position = i AndAlso grd("ID", i).Value < 0 Then
+            PROFILOAGBindingSource.RemoveAt(i)
             PROFILOAGBindingSource.EndEdit()
         End If
 
