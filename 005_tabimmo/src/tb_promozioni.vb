@@ -34,7 +34,7 @@ Public Class tb_promozioni
         conta = conta - 1    ' conta l'ultima riga
         'se è vuota la rimuove
         If conta >= 0 AndAlso IsDBNull(grd.Item("PROMNOME", conta).Value) Then
-            TBPROMOBindingSource.RemoveCurrent()
+            TBPROMOBindingSource.RemoveAt(conta)
             TBPROMOBindingSource.EndEdit()
         End If
 
