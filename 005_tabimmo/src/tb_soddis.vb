@@ -36,9 +36,9 @@ Public Class tb_soddis
         End If
         max = max - 1
         ' A negative ID marks a row the database has not numbered yet. Only the last grid row is
-        ' checked.
-        If max >= 0 AndAlso grd.Item("ID", max).Value < 0 Then
-            TBSODDISBindingSource.RemoveCurrent()
+        ' checked, and removed when it is the current row: the grid's empty row.
+        If max >= 0 AndAlso TBSODDISBindingSource.Position = max AndAlso grd.Item("ID", max).Value < 0 Then
+            TBSODDISBindingSource.RemoveAt(max)
             TBSODDISBindingSource.EndEdit()
         End If
         Me.TB_SODDISTableAdapter.Update(Me.TB_soddis_DS)
