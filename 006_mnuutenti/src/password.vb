@@ -12,6 +12,15 @@ Public Class password
     End Sub
 
     Private Sub btn_SALVA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SALVA.Click
+        If editUTPASSWORD.Text <> confpass.Text Then
+            lbl_image.Text = "Errore"
+            lbl_image.ForeColor = Color.Red
+            Exit Sub
+        End If
+        ' Mono's EndEdit, unlike .NET's, doesn't first write the bound controls into the row.
+        For Each b As Binding In UTENTIBindingSource1.CurrencyManager.Bindings
+            b.WriteValue()
+        Next
         UTENTIBindingSource1.EndEdit()
         UTENTITableAdapter.Update(Me.UtentiDS.UTENTI)
         UtentiDS.AcceptChanges()
