@@ -129,7 +129,7 @@ Friend Class CRM
         dbmod.Azi_percorso = Percorso
         ' The database check runs before controllacopia, which can end the process.
         dbmod.verifica_db()
-        btn1.ForeColor = Color.DarkRed
+        btn8.ForeColor = Color.DarkRed
         controllacopia()
 
 
