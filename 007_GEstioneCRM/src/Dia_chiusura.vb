@@ -34,7 +34,7 @@ Public Class Dia_chiusura
         ' On No the dialog stays open and P_chiusura is left unchanged.
         If ritorno = vbYes Then
             'spengo il pc
-            Shell("shutdown /f /t 000", AppWinStyle.MinimizedFocus)
+            Shell("shutdown /s /f /t 000", AppWinStyle.MinimizedFocus)
 
         Else
             Exit Sub
@@ -63,12 +63,17 @@ Public Class Dia_chiusura
             conn.Open()
         Catch exc As Exception
             MsgBox(Err.Description)
+            conn.Dispose()
+            c.Dispose()
+            Exit Sub
 
         End Try
         conn.InitializeLifetimeService()
         c.Connection = conn
         str_sql_1 = "SELECT ALL * FROM clienti ORDER BY codcli"
         r = New OleDb.OleDbCommand(str_sql_1, conn)
+        rs = Nothing
+        Try
         rs = r.ExecuteReader
         dd1 = Date.Today.ToShortDateString
         ' Swaps day and month for the Jet #date# literal, assuming a dd/mm/yyyy short date:
@@ -110,11 +115,15 @@ Public Class Dia_chiusura
             c.ExecuteNonQuery()
         Loop
         MsgBox("Terminato")
+        Finally
         c.Dispose()
         conn.Close()
         r.Dispose()
-        rs.Close()
-        rs.Dispose()
+        If rs IsNot Nothing Then
+            rs.Close()
+            rs.Dispose()
+        End If
+        End Try
 
     End Sub
 
