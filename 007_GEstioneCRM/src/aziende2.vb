@@ -184,10 +184,11 @@ Public Class aziende2
 
         G_azi = editAZCOD.Text
 
-        Dim db As Database
-        Dim db1 As Database
-        Dim r As Recordset
-        Dim r1 As Recordset
+        Dim db As Database = Nothing
+        Dim db1 As Database = Nothing
+        Dim r As Recordset = Nothing
+        Dim r1 As Recordset = Nothing
+        Try
         db1 = UpgradeSupport.DAODBEngine_definst.OpenDatabase("c:\gea.net\arc\PATH.MDB", False, False, ";PWD=<DB_PASSWORD>")
         r = db1.OpenRecordset("PATH")
         ' The folder comes from editDIRFILE, which binda_campi binds to the DIRFILE column, so it
@@ -206,6 +207,10 @@ Public Class aziende2
             End If
             r1.MoveNext()
         End While
+        If r1.EOF Then
+            MsgBox("Azienda non trovata")
+            Exit Sub
+        End If
 
         ' PATH is used as a single settings record. Its first record is edited in place, so each
         ' confirmation overwrites the previous working company instead of adding a row.
@@ -226,11 +231,13 @@ Public Class aziende2
         r.Update(1)
         ' r1 and db close only after every field of r1 has been copied into r. Closing them
         ' earlier would leave nothing to read.
-        r1.Close()
-        db.Close()
+        Finally
+            If Not r1 Is Nothing Then r1.Close()
+            If Not db Is Nothing Then db.Close()
 
-        r.Close()
-        db1.Close()
+            If Not r Is Nothing Then r.Close()
+            If Not db1 Is Nothing Then db1.Close()
+        End Try
     End Sub
 
     Private Sub aziende_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -467,6 +474,7 @@ Public Class aziende2
             MsgBox("Fase nuovo inserimento iniziata") : Exit Sub
         G_AZINew = True
 
+        If G_AZIVis = True Then libera_campi() : btnLoad.Text = "Visualizza"
         G_AZIVis = False
         ' AddNew creates the new row and makes it current, so the binding that follows shows that
         ' empty row.
