@@ -43,6 +43,7 @@ Public Class Dia_agenti
 
         ' Read from the hidden AGCODICE column, which stays bound though not shown.
         P_codage = grd_agenti("AGCODICE", indice).Value
+        P_agente = ""
         If Not IsDBNull(grd_agenti("AGCOGNOME", indice).Value) Then P_agente = Trim(grd_agenti("AGCOGNOME", indice).Value)
         If Not IsDBNull(grd_agenti("AGNOME", indice).Value) Then P_agente = P_agente & " " & Trim(grd_agenti("AGNOME", indice).Value)
         Me.Close()
@@ -69,6 +70,7 @@ Public Class Dia_agenti
         End If
 
         P_codage = grd_agenti("AGCODICE", indice).Value
+        P_agente = ""
         If Not IsDBNull(grd_agenti("AGCOGNOME", indice).Value) Then P_agente = Trim(grd_agenti("AGCOGNOME", indice).Value)
         If Not IsDBNull(grd_agenti("AGNOME", indice).Value) Then P_agente = P_agente & " " & Trim(grd_agenti("AGNOME", indice).Value)
         Me.Close()
