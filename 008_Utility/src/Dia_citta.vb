@@ -53,8 +53,9 @@ Public Class Dia_citta
         ' expression.
         K = Replace(K, "'", "''")
 
-        ' Range filter on town name: typing "Ro" keeps rows with COMUNE from "Ro" up to "Roz".
-        Me.GEOCOMUNIBindingSource.Filter = "(COMUNE >='" & K & "' AND COMUNE <='" + Trim(K + "z") & "')"
+        ' Prefix filter on town name: typing "Ro" keeps rows whose COMUNE starts with "Ro".
+        K = System.Text.RegularExpressions.Regex.Replace(K, "[\[\]\*%]", "[$0]")
+        Me.GEOCOMUNIBindingSource.Filter = "(COMUNE LIKE '" & K & "*')"
         grd_citta.Refresh()
     End Sub
 
