@@ -122,9 +122,9 @@ Public Class Dia_citta3
         ' Doubling apostrophes keeps names like "SANT'ANGELO" from ending the filter's string
         ' literal early.
         P_citta = Replace(P_citta, "'", "''")
-        ' Prefix match as a range. Typing "ROMA" keeps names from "ROMA" up to "ROMAz", so
-        ' "ROMANO" is listed. Empty text keeps every name up to "z".
-        GEOCOMUNICFBindingSource.Filter = "(COMUNE >='" & P_citta & "' AND COMUNE <='" & Trim(P_citta & "z") & "')"
+        ' Prefix match. Typing "ROMA" keeps every name that starts with "ROMA", so
+        ' "ROMANO" is listed. Empty text keeps every name.
+        GEOCOMUNICFBindingSource.Filter = "(COMUNE LIKE '" & System.Text.RegularExpressions.Regex.Replace(P_citta, "[\[\]\*%]", "[$0]") & "*')"
         grd_citta.Refresh()
 
 
