@@ -34,10 +34,12 @@ Public Class Dia_fascia
             Exit Sub
         End If
         P_codfas = grd_agenti.Item("ID", riga).Value
-        ' A null description leaves P_fascia at its previous value, which is "ANNULLA" after load,
-        ' while P_codfas still takes the row's ID.
+        ' A null description sets P_fascia to an empty string, so the confirmed row is not
+        ' mistaken for the cancel marker, while P_codfas still takes the row's ID.
         If Not IsDBNull(grd_agenti.Item("TIDESC", riga).Value) Then
             P_fascia = Trim(grd_agenti.Item("TIDESC", riga).Value)
+        Else
+            P_fascia = ""
         End If
         Me.Close()
     End Sub
@@ -60,6 +62,8 @@ Public Class Dia_fascia
         P_codfas = grd_agenti.Item("ID", riga).Value
         If Not IsDBNull(grd_agenti.Item("TIDESC", riga).Value) Then
             P_fascia = Trim(grd_agenti.Item("TIDESC", riga).Value)
+        Else
+            P_fascia = ""
         End If
         Me.Close()
     End Sub
