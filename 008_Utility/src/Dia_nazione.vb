@@ -6,6 +6,7 @@ Imports System.Data.OleDb
 Public Class Dia_nazione
     Public P_nazione As String, AZI_User As String, AZI_Codice As String
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        If DataGrid1.CurrentRow Is Nothing Then Exit Sub
         Dim riga As Integer = DataGrid1.CurrentRow.Index
         'PER sicurezza se $ la prima volta che entro in dia_aziende.vb
         If Not IsNumeric(riga) Then riga = 0
