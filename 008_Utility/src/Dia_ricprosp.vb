@@ -104,7 +104,7 @@ Public Class Dia_ricprosp
                 PROSPECTTableAdapter.ClearBeforeFill = True
                 ' Web mode queries the database on every keystroke with "%text%", so the name
                 ' matches anywhere.
-                PROSPECTTableAdapter.FillRICWEB(Me.ProspectDS.CLIENTI, "%" & Trim(stringa) & "%")
+                PROSPECTTableAdapter.FillRICWEB(Me.ProspectDS.CLIENTI, "%" & Trim(editRAGCLI.Text) & "%")
                 ' The rows that the query found are the list: the filter of Load or of an alphabetic search goes.
                 PROSPECTBindingSource.RemoveFilter()
                 grd_clienti.Refresh()
