@@ -323,8 +323,9 @@ Public Class gs_mail_file
 
     ''' <summary>
     ''' Loads one account's settings into the G_ fields used for POP3 download and by the composer.
-    ''' A field is overwritten only when its column is not null. A null column, or no matching row
-    ''' at all, keeps the value from the account read before.
+    ''' A null server, port or password clears its field; another field is overwritten only when
+    ''' its column is not null. A null column, or no matching row at all, keeps the value from the
+    ''' account read before.
     ''' </summary>
     Private Sub leggi_param(ByVal nome As String)
 
@@ -354,18 +355,28 @@ Public Class gs_mail_file
                 End If
                 If Not IsDBNull(emailr("Pop3")) Then
                     G_ServerPop3 = emailr("Pop3")
+                Else
+                    G_ServerPop3 = ""
                 End If
                 If Not IsDBNull(emailr("Ppop3")) Then
                     G_PPop3 = emailr("Ppop3")
+                Else
+                    G_PPop3 = 0
                 End If
                 If Not IsDBNull(emailr("SMTP1")) Then
                     G_ServerSMTP = emailr("SMTP1")
+                Else
+                    G_ServerSMTP = ""
                 End If
                 If Not IsDBNull(emailr("Psmtp")) Then
                     G_PSmtp = emailr("Psmtp")
+                Else
+                    G_PSmtp = 0
                 End If
                 If Not IsDBNull(emailr("Password1")) Then
                     G_Password = emailr("Password1")
+                Else
+                    G_Password = ""
                 End If
                 If Not IsDBNull(emailr("NomeVis")) Then
                     G_Nomevis = emailr("NomeVis")
@@ -376,6 +387,8 @@ Public Class gs_mail_file
                 End If
                 If Not IsDBNull(emailr("PASSWORD2")) Then
                     G_Password2 = emailr("PASSWORD2")
+                Else
+                    G_Password2 = ""
                 End If
                 If Not IsDBNull(emailr("UTMAIL")) Then
                     G_utmail = emailr("UTMAIL")
