@@ -513,8 +513,9 @@ Public Class aziende2
     Private Sub btnDelete_Click(ByVal sender As Object, _
  ByVal e As System.EventArgs) Handles btnDelete.Click
         ' RemoveCurrent throws on an empty list, hence the guard. It only marks the row as deleted
-        ' in the dataset, and the database changes when btn_salva runs Update in view mode.
-        If Me.AZIENDEBindingSource.Count > 0 Then
+        ' in the dataset, and the database changes when btn_salva runs Update in view mode. Before
+        ' Visualizza or Nuovo no row is shown, and none is deleted.
+        If (G_AZIVis Or G_AZINew) And Me.AZIENDEBindingSource.Count > 0 Then
             AZIENDEBindingSource.RemoveCurrent()
         End If
     End Sub
