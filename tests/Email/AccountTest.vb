@@ -52,4 +52,23 @@ Public Class AccountTest
         Assert.Equal({"L'e-mail, il server SMTP e la porta SMTP sono obbligatori!"}, Add(f, "a@example.com", "pa", "Anna", "", "25"))
         Assert.Equal(0, Rows(Crmdb, "SELECT * FROM AccountUt").Rows.Count)
     End Sub
+
+    ''' <summary>A refused new account keeps what was typed; Salva and Elimina act only on an account shown by Nuovo or Visualizza.</summary>
+    <Fact>
+    Public Sub KeepsARefusedAccountAndActsOnlyOnTheOneShown()
+        Dim f As mnu_email.frmAccount = Open()
+        Assert.Equal({"L'e-mail, il server SMTP e la porta SMTP sono obbligatori!"}, Add(f, "a@example.com", "pa", "Anna", "", "25", "pop.a", "110"))
+        Ctl(f, "txtsmtp").Text = "smtp.a"
+        Assert.Equal({"Account aggiornato!"}, Ui.Run(Sub() Premi(f, "btn_salva")))
+        Assert.Equal(New Object() {"a@example.com", "Anna", "smtp.a"}, Rows(Crmdb, "SELECT AccountC, NomeVis, SMTP1 FROM AccountUt").Rows(0).ItemArray)
+        f.Close()
+
+        f = Open()
+        Assert.Empty(Ui.Run(Sub() Premi(f, "btn_elimina"), DialogResult.Yes))
+        Ctl(f, "txtEmail").Text = "b@example.com"
+        Ctl(f, "txtsmtp").Text = "smtp.b"
+        Ctl(f, "txtPsmtp").Text = "25"
+        Assert.Equal({"Fare Nuovo o Visualizza prima di salvare"}, Ui.Run(Sub() Premi(f, "btn_salva")))
+        Assert.Equal({"a@example.com"}, Rows(Crmdb, "SELECT AccountC FROM AccountUt").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
 End Class

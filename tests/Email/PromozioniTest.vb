@@ -23,6 +23,16 @@ Public Class PromozioniTest
     End Sub
 
     <Fact>
+    Public Sub SelMailStaysOpenWhenConfirmedWithoutAnAccount()
+        VerificaDb()
+        Dim sel As New mnu_email.sel_mail With {.AZI_Codice = "01", .AZI_User = "admin"}
+        sel.Show()
+        Assert.Equal({"Porta SMTP non valida"}, Ui.Run(Sub() CType(Ctl(sel, "btnsalva2"), Button).PerformClick()))
+        Assert.True(sel.Visible)
+        sel.Close()
+    End Sub
+
+    <Fact>
     Public Sub VisMesShowsASentMessage()
         VerificaDb()
         Account(Indirizzo, "Io")

@@ -224,6 +224,30 @@ Public Class ProgrammaTest
         Assert.Equal({"01"}, Rows("c:\gea.net\arc\AZIENDE.MDB", "SELECT AZCOD FROM AZIENDE").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
+    ''' <summary>Elimina before Visualizza or Nuovo deletes no agency, Nuovo works while viewing, Conferma refuses a code its folder lacks.</summary>
+    <Fact>
+    Public Sub CompanyRegistryDeletesNoUnshownAgencyAddsOneWhileViewingAndConfirmsNoUnknownOne()
+        VerificaDb()
+        Avviato("admin", True)
+        Dim a As Form = Apri(Of GEstione_CRM.aziende2)()
+        Dim clic = Function(nome As String) Ui.Run(Sub() CType(Ctl(a, nome), Button).PerformClick())
+        Dim nuova = Sub(codice As String)
+                        Premi(a, "btn_nuovo")
+                        Ctl(a, "editAZCOD").Text = codice
+                        Ctl(a, "editAZRAG").Text = "Agenzia " & codice
+                        Premi(a, "btn_salva")
+                    End Sub
+        clic("btnDelete")
+        nuova("02")
+        clic("btnLoad")
+        nuova("03")
+        Assert.Equal({"01", "02", "03"}, Rows("c:\gea.net\arc\AZIENDE.MDB", "SELECT AZCOD FROM AZIENDE ORDER BY AZCOD").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        ' Its folder (DIRFILE) is left empty: the AZIENDE.MDB found there lacks it.
+        clic("btnLoad")
+        clic("btnLast")
+        Assert.Equal({"Azienda non trovata"}, clic("Button3"))
+    End Sub
+
     <Fact>
     Public Sub InfoShowsTheProgramAndItsInstalledVersion()
         Dim i As New GEstione_CRM.info

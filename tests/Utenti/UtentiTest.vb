@@ -30,6 +30,25 @@ Public Class UtentiTest
         Assert.Equal("Errore", Ctl(f, "lbl_image").Text)
     End Sub
 
+    <Fact>
+    Public Sub PasswordIsSavedOnlyWhenTheConfirmationMatches()
+        VerificaDb()
+        Dim f = Apri(Of password)()
+        f.Activate()
+        Dim salvata = Function() Rows(Crmdb, "SELECT UT_PASSWORD FROM UTENTI WHERE UT_NOME='admin'").Rows(0)(0)
+        Digita(f, "editUTPASSWORD", "nuova1")
+        Digita(f, "confpass", "nuova2")
+        Premi(f, "btn_SALVA")
+        Assert.Equal({"nuova1", "nuova2", "Errore"}, {Ctl(f, "editUTPASSWORD").Text, Ctl(f, "confpass").Text, Ctl(f, "lbl_image").Text})
+        Assert.Equal("admin", salvata())
+        ' The password corrected, the cursor left in its box, Salva clicked on the tool bar.
+        Ctl(f, "editUTPASSWORD").Focus()
+        Ctl(f, "editUTPASSWORD").Text = "nuova2"
+        Premi(f, "btn_SALVA")
+        Assert.Equal("nuova2", salvata())
+        f.Close()
+    End Sub
+
     ''' <summary>
     ''' Two users typed into the grid (one an administrator); reopened, the empty row entered and left untouched adds
     ''' nothing, one user is changed and the last deleted; the list after reopening shows it.
