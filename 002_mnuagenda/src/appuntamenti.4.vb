@@ -163,8 +163,8 @@ Partial Public Class appuntamenti
                 ' which its booking's PLID2 repeats below.
                 If Trim(editCO_ID.Text) = "" Then editCO_ID.Text = Mid(editCO_RIC.Text, 7, 4) & wggric & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
             End If
-            ' A failed contact update is only reported. The PLAN update and the log entry still
-            ' run.
+            ' A failed contact update is reported and ends the save, before the PLAN update and
+            ' the log entry.
             Try
                 scrivi_campi(Me.CONTATTIBindingSource)
                 Me.CONTATTIBindingSource.EndEdit()
@@ -172,6 +172,7 @@ Partial Public Class appuntamenti
                 Me.ContattiDS.AcceptChanges()
             Catch ex As Exception
                 MsgBox(Err.Description)
+                Exit Sub
             End Try
             ' The booking is reloaded by the contact's ID, and its range is rewritten from the
             ' edited date and times.
