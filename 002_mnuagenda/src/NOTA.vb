@@ -661,8 +661,10 @@ Public Class nota
             Exit Sub
         End If
         ' The delete key has the same layout as PL_ID1. It is taken from the displayed date and
-        ' start time, so it matches only if neither changed since insert.
+        ' start time, or from the stored PL_ID1 when the booking is found, as a save keeps it.
         tempo = Mid(editCO_RIC.Text, 7, 4) & Mid(editCO_RIC.Text, 4, 2) & Mid(editCO_RIC.Text, 1, 2) & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
+        PLANTableAdapter.FillPLID(Me.PlanDS.PLAN, P_COID)
+        If Me.PLANBindingSource.Count > 0 Then tempo = editPLID1.Text
         PLANTableAdapter.DeletePLID1(tempo)
         ' The filter makes the viewed row current before removal. coid must hold a numeric id for
         ' the filter expression to parse. The filter stays set afterwards.
