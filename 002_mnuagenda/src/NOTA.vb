@@ -368,6 +368,10 @@ Public Class nota
         If G_contnuo = True Then
             Dim codapp As String
             If IsDate(editCO_RIC.Text) Then
+                If Trim(editCO_INI2.Text) = "" Then
+                    MsgBox("Ora inizio non inserita")
+                    Exit Sub
+                End If
                 Dim dataric As Date = editCO_RIC.Text
                 ' The day of year is zero-padded to three digits. For example, day 32 becomes
                 ' "00032", and the slice below keeps "032".
