@@ -307,7 +307,11 @@ Public Class contatti
         dia_cli.AZI_codice = Me.AZI_codice
         dia_cli.AZI_user = Me.AZI_User
         dia_cli.ShowDialog()
-        ' Only the grid row changes here. Nothing is stored until Salva.
+        ' Only the grid row changes here. Nothing is stored until Salva. A cancelled dialog
+        ' leaves the row's prospect as it was.
+        If dia_cli.P_codcli = 0 Then
+            Exit Sub
+        End If
         grd_cont2.Item("INCOD", x).Value = dia_cli.P_codcli
         grd_cont2.Item("RAGCLI", x).Value = dia_cli.P_ragsoc
     End Sub
