@@ -112,6 +112,10 @@ Public Class st_elaborati
         ' in WHERE only when FROM joins it. The value used is codserpro, unquoted, so it must hold
         ' the numeric code written by the F3 lookup.
         If Trim(serpro.Text) <> "" Then
+            If Trim(codserpro.Text) = "" Then
+                MsgBox("Selezionare 'Servizi richiesti' con F3", MsgBoxStyle.Critical, "A T T E N Z I O N E")
+                Exit Sub
+            End If
             If Trim(selstr) = "" Then
                 selstr = "(SERPRO.SPCOD =" & codserpro.Text & ")"
             Else
@@ -122,6 +126,10 @@ Public Class st_elaborati
         ' Same pairing as above: serinuso.Text decides whether the filter is added, and
         ' codserinuso supplies the unquoted SERVIZI.SERCOD value.
         If Trim(serinuso.Text) <> "" Then
+            If Trim(codserinuso.Text) = "" Then
+                MsgBox("Selezionare 'Servizi in uso' con F3", MsgBoxStyle.Critical, "A T T E N Z I O N E")
+                Exit Sub
+            End If
             If Trim(selstr) = "" Then
                 selstr = "(SERVIZI.SERCOD =" & codserinuso.Text & ")"
             Else
