@@ -97,4 +97,34 @@ Public Class AgendaTest
         Assert.Equal(New Object() {False, False, False, False, False, False, False, False, False, False, True, False, True, False, True, False, False, False},
                      Valori(Crmdb, "SELECT CO_CONFAPP, CO_SVOLTO, CO_ANNULLATO FROM CONTATTI ORDER BY id"))
     End Sub
+
+    ''' <summary>The note of 08:00 opened from the agenda (VISUALPLAN), azione done in it.</summary>
+    Private Function Nota(ByVal azione As Action(Of mnu_agenda.nota)) As List(Of String)
+        Dim n As New mnu_agenda.nota With {.P_stato = "VISUALPLAN", .P_COID = "4", .AZI_codice = "01", .Azi_user = "admin"}
+        Dim msg As New List(Of String)
+        Ui.Run(Sub() n.ShowDialog(), onDialog:=Sub(d) msg.AddRange(Ui.Run(Sub() azione(n), DialogResult.Yes)))
+        Return msg
+    End Function
+
+    <Fact>
+    Public Sub NotaAnnullataNonSalvaESpostataSiElimina()
+        Prenotazioni({4, "202403608:00", 0, "2024020508:00", "2024020508:15", "Richiamare"})
+        Assert.Equal({"Ora inizio non inserita"}, Nota(Sub(n)
+                                                          n.btn_annulla.PerformClick()
+                                                          n.btn_salva.PerformClick()
+                                                          n.btn_nuovo.PerformClick()
+                                                          n.editCO_RIC.Text = "06/02/2024"
+                                                          n.editCO_FIN2.Text = "09:00"
+                                                          n.btn_salva.PerformClick()
+                                                          n.btn_annulla.PerformClick()
+                                                      End Sub))
+        Assert.Equal(New Object() {"2024020508:00", "2024020508:15"}, Valori(Crmdb, "SELECT PL_BOOK1, PL_BOOK2 FROM PLAN WHERE PL_ID = '4'"))
+        Nota(Sub(n)
+                 n.editCO_INI2.Text = "08:30"
+                 n.editCO_FIN2.Text = "08:45"
+                 n.btn_salva.PerformClick()
+                 n.btn_elimina.PerformClick()
+             End Sub)
+        Assert.Equal(New Object() {"1", "2", "3"}, Valori(Crmdb, "SELECT PL_ID FROM PLAN ORDER BY PL_ID"))
+    End Sub
 End Class

@@ -23,6 +23,8 @@ Public Class AppuntamentiTest
         Dim f As mnu_agenda.appuntamenti = Apri(New mnu_agenda.appuntamenti)
         Assert.Equal({"Inserire Prospect/Cliente per registrare."}, Nuovo(f, "09:00", "10:00", Nothing))
         f.btn_annulla.PerformClick()
+        Assert.Equal({"Ora inizio non inserita"}, Nuovo(f, "", "10:00"))
+        f.btn_annulla.PerformClick()
         Assert.Equal({"Nuovo appuntamento inserito"}, Nuovo(f, "09:00", "10:00"))
         Assert.Equal({"Esiste già un appuntamento questa data"}, Nuovo(f, "08:30", "09:30"))
         f.editCO_INI2.Text = "10:15"
@@ -60,5 +62,20 @@ Public Class AppuntamentiTest
         Assert.Equal(New Object() {"1", "2"}, Valori(Crmdb, "SELECT PL_ID FROM PLAN ORDER BY PL_ID"))
         Assert.Equal({"Appuntamento aggiornato", "Confermi eliminazione appuntamento?"}, msg)
         Assert.Equal({"st_contatti.rpt"}, Report)
+    End Sub
+
+    <Fact>
+    Public Sub UnAppuntamentoSenzaDataDatatoEPoiSpostatoSiElimina()
+        Exec(Crmdb, "INSERT INTO CONTATTI (id, CO_RICHI, CO_FIN2, CO_DESC, CO_PROFILO, CO_TIPOAPP) VALUES (1, 5, '10:00', 'Da fissare', 1, 'App. Vendita')")
+        For Each ora As String In {"09:00", "09:30"}
+            Visuale(1, 5, Sub(a)
+                              a.editCO_RIC.Text = "07/02/2024"
+                              a.editCO_INI2.Text = ora
+                              Ui.Run(Sub() a.btn_salva.PerformClick())
+                          End Sub)
+            Assert.Equal(New Object() {"202403809:00", "2024020709:00", "202403809:00", "20240207" & ora}, Valori(Crmdb, "SELECT CO_ID, PL_ID1, PL_ID2, PL_BOOK1 FROM CONTATTI INNER JOIN PLAN ON PLAN.PL_ID = CONTATTI.id"))
+        Next
+        Visuale(1, 5, Sub(a) Ui.Run(Sub() a.btn_elimina.PerformClick(), DialogResult.Yes))
+        Assert.Empty(Valori(Crmdb, "SELECT PL_ID FROM PLAN"))
     End Sub
 End Class

@@ -39,4 +39,19 @@ Public Class ContattiTest
         Assert.Equal("Rossi Srl", scheda)
         Assert.Equal({"st_indagini.rpt"}, Report)
     End Sub
+
+    <Fact>
+    Public Sub CercaConUnAsteriscoEDialoghiAnnullati_SalvaNonPerdeNulla()
+        Exec(Crmdb, "INSERT INTO INDAGINI (IN_DATA, IN_DESC, IN_COD, IN_CLOSE) VALUES (?, 'Promo 3*2', 5, False)", New Date(2024, 1, 10))
+        Exec(Crmdb, "INSERT INTO INDAGINI (IN_DATA, IN_COD, IN_CLOSE) VALUES (?, 6, False)", New Date(2024, 1, 20))
+        Dim f As mnu_agenda.contatti = Apri(New mnu_agenda.contatti)
+        f.editDESCRI.Text = "3*2"
+        Assert.Equal({"Promo 3*2"}, Elenco(f, "IN_DESC"))
+        f.btn_azz.PerformClick()
+        f.grd_cont2.CurrentCell = f.grd_cont2.Rows(0).Cells("INDESC")
+        Ui.Run(Sub() f.mnu_ricpro.PerformClick())
+        Ui.Run(Sub() f.mnu_prospect.PerformClick())
+        f.btn_salva.PerformClick()
+        Assert.Equal(New Object() {5, 6}, Valori(Crmdb, "SELECT IN_COD FROM INDAGINI ORDER BY ID"))
+    End Sub
 End Class

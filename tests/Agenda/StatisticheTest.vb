@@ -85,6 +85,9 @@ Public Class StatisticheTest
                                    "Rossi Srl", "Primavera", DBNull.Value, New Date(2024, 3, 7), "", "Preventivo", "Sito proposto", New Date(2024, 2, 1)}, scritto.ToArray())
         Assert.Equal({"st_ageana.rpt", "st_contagenzia.rpt", "st_contagenzia.rpt", "st_promoinviate2.rpt", "st_ageana.rpt",
                       "st_promoinviate2.rpt", "st_contagenzia.rpt", "st_promoinviate2.rpt", "st_contagenzia.rpt"}, Report)
+        f.serpro.Text = ""
+        f.serpro.Text = "Sito web"
+        Assert.Equal({"Selezionare 'Servizi richiesti' con F3"}, Ui.Run(Sub() f.btn_stampa.PerformClick()))
     End Sub
 
     <Fact>
@@ -93,6 +96,7 @@ Public Class StatisticheTest
         Exec(Crmdb, "INSERT INTO SERVIZI (SER, SERDES, SERCOD, SERCLI) VALUES ('SITO', 'Sito in uso', 1, 5)")
         Exec(Crmdb, "INSERT INTO SERPRO (SPSER, SPDES, SPCOD, SPCLI) VALUES ('SITO', 'Sito proposto', 1, 6)")
         Exec(Crmdb, "INSERT INTO SERPRO (SPSER, SPDES, SPCOD, SPCLI, DATACON) VALUES ('SITO', 'Sito acquisito', 1, 5, ?)", New Date(2024, 4, 10))
+        Exec(Crmdb, "INSERT INTO TB_SERVIZI (TS_SERVIZIO, TS_DESCRI) VALUES ('TEL', 'Telefonia')")
         Dim f As mnu_agenda.st_prospect = Apri(New mnu_agenda.st_prospect)
         Assert.Equal({"Nessuna scelta effettuata"}, Stampa(Sub() f.btn_stampa.PerformClick()))
         For Each l As CheckedListBox In {f.list_fascia, f.list_serpro}
@@ -109,5 +113,9 @@ Public Class StatisticheTest
         Next
         Assert.Equal(New Object() {"Sito in uso", "Fascia A", "Sito proposto", "Fascia A", "Sito acquisito", "Fascia A"}, scritto.ToArray())
         Assert.Equal({"st_statage.rpt", "st_statage2.rpt", "st_statage.rpt", "st_statage2.rpt", "st_statage.rpt", "st_statage2.rpt"}, Report)
+        ' The checked service counts, not another one clicked after it.
+        f.list_serpro.SelectedIndex = 1
+        Stampa(Sub() f.btn_stampa.PerformClick())
+        Assert.Equal(New Object() {"Sito acquisito", "Fascia A"}, Valori(Stampe, "SELECT ST_DES, ST_DESFASCIA FROM ST_STATAGE"))
     End Sub
 End Class
