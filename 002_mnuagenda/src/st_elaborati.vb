@@ -1584,6 +1584,7 @@ Public Class st_elaborati
                 fascia.Text = Dia_fas.P_fascia
                 editCODF.Text = (Dia_fas.P_codfas)
             End If
+            Dia_fas.Dispose()
 
         End If
     End Sub
@@ -1660,6 +1661,7 @@ Public Class st_elaborati
             tc.AZI_user = AZI_User
             tc.ShowDialog()
             destipo.Text = tc.G_tipocli
+            tc.Dispose()
         End If
     End Sub
 
@@ -1672,6 +1674,7 @@ Public Class st_elaborati
             sc.AZI_User = AZI_User
             sc.ShowDialog()
             cit1.Text = sc.P_incomune
+            sc.Dispose()
         End If
     End Sub
 
@@ -1687,6 +1690,7 @@ Public Class st_elaborati
             Else
                 settore.Text = tsel.P_settore
             End If
+            tsel.Dispose()
         End If
     End Sub
 
@@ -1702,6 +1706,7 @@ Public Class st_elaborati
             Else
                 soddisfazione.Text = tsel.P_soddis
             End If
+            tsel.Dispose()
         End If
     End Sub
 
@@ -1719,6 +1724,7 @@ Public Class st_elaborati
                 serinuso.Text = Dia_serv.P_tsdescri
                 codserinuso.Text = (Dia_serv.P_codid)
             End If
+            Dia_serv.Dispose()
         End If
     End Sub
     Private Sub serpro_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles serpro.KeyDown
@@ -1735,6 +1741,7 @@ Public Class st_elaborati
                 serpro.Text = Dia_serv.P_tsdescri
                 codserpro.Text = (Dia_serv.P_codid)
             End If
+            Dia_serv.Dispose()
         End If
     End Sub
 
