@@ -452,7 +452,12 @@ Partial Public Class clienti2
         grd_app.DataSource = Nothing
         Me.ContattiDS.Clear()
         Me.ContattiDS.EnforceConstraints = False
-        Me.CONTATTITableAdapter.FillCORICHI(Me.ContattiDS.CONTATTI, CInt(Me.editCODCLI.Text))
+        Dim codcli As Integer
+        If Not Integer.TryParse(editCODCLI.Text, codcli) Then
+            MsgBox("Selezione codice errata")
+            Exit Sub
+        End If
+        Me.CONTATTITableAdapter.FillCORICHI(Me.ContattiDS.CONTATTI, codcli)
         grd_app.DataSource = CONTATTIBindingSource
         Me.grd_app.Refresh()
     End Sub
