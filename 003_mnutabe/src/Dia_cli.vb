@@ -249,9 +249,13 @@ Public Class Dia_cli
         ' the returned rows.
         Me.ContattiDS.EnforceConstraints = False
 
-        ' editCODCLI must hold an integer. Empty or non-numeric text makes CInt throw before any
-        ' fill.
-        Me.CONTATTITableAdapter.FillCORICHI(Me.ContattiDS.CONTATTI, CInt(editCODCLI.Text))
+        ' An empty or non-numeric code, as for a customer no longer in CLIENTI, is refused before any fill.
+        Dim codcli As Integer
+        If Not Integer.TryParse(editCODCLI.Text, codcli) Then
+            MsgBox("Selezione codice errata")
+            Exit Sub
+        End If
+        Me.CONTATTITableAdapter.FillCORICHI(Me.ContattiDS.CONTATTI, codcli)
         grd_cont.DataSource = CONTATTIBindingSource
 
 
