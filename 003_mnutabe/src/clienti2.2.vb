@@ -6,12 +6,13 @@ Partial Class clienti2
 
     Sub agg_log(ByVal descri As String)
         Dim dbs1 As Database
-        Dim log100 As Recordset
+        Dim log100 As Recordset = Nothing
 
 
         ' Each log entry opens and closes its own DAO connection. Nothing stays open between
         ' calls.
         dbs1 = DAODBEngine_definst.OpenDatabase(G_dir & "\CRMDB.MDB", False, False, ";PWD=<password>")
+        Try
         log100 = dbs1.OpenRecordset("LOG")
         log100.AddNew()
         log100.Fields("LOG_UTENTE").Value = AZI_user
@@ -22,8 +23,10 @@ Partial Class clienti2
         ' The description is cut to its first 50 characters. Shorter text is stored unchanged.
         log100.Fields("LOG_DES").Value = Mid(descri, 1, 50)
         log100.Update()
-        log100.Close()
+        Finally
+        If log100 IsNot Nothing Then log100.Close()
         dbs1.Close()
+        End Try
     End Sub
 
 #End Region
