@@ -55,6 +55,26 @@ Public Class ClientiTest
         Assert.Equal({"admin|Ins.Cli.:Rossi Srl 1", "admin|Ins.Cli.:Bianchi Spa 2"}, Column(Crmdb, "SELECT LOG_UTENTE, LOG_DES FROM LOG"))
     End Sub
 
+    ''' <summary>
+    ''' An empty counter table is seeded by the first save: the first two customers take 1 and 2. A customer deleted
+    ''' by another user while shown is neither reported nor logged as updated.
+    ''' </summary>
+    <Fact>
+    Public Sub EmptyCounterIsSeededAndAFailedUpdateIsNotReportedAsSaved()
+        VerificaDb()
+        Exec(Crmdb, "DELETE FROM CODCLIENTI")
+        Dim f = Apri(Of mnu_tabe.clienti2)()
+        Customer(f, "Rossi Srl")
+        Customer(f, "Bianchi Spa")
+        Assert.Equal({"1|Rossi Srl", "2|Bianchi Spa"}, Column(Crmdb, "SELECT CODCLI, RAGCLI FROM CLIENTI ORDER BY CODCLI"))
+        Assert.Equal({"CLI|3"}, Column(Crmdb, "SELECT KEY01, NUMCLI FROM CODCLIENTI"))
+        f.btn_load.PerformClick()
+        Exec(Crmdb, "DELETE FROM CLIENTI WHERE CODCLI = 1")
+        f.editTELCASA.Text = "06 123456"
+        Assert.Equal({"Dati variati da altro utente. Chiudere e riaprire il Cliente"}, Ui.Run(Sub() f.btn_salva.PerformClick()))
+        Assert.Equal({"Ins.Cli.:Rossi Srl 1", "Ins.Cli.:Bianchi Spa 2"}, Column(Crmdb, "SELECT LOG_DES FROM LOG"))
+    End Sub
+
     <Fact>
     Public Sub BrowseEditAndDelete()
         VerificaDb()
@@ -193,6 +213,23 @@ Public Class ClientiTest
         Assert.Equal({"st_documento st_contagenzia.rpt"}, Print(Sub() f.btn_stapp.PerformClick()))
         Assert.Equal({"0|True|False|Mario|Visita|09:00|10:00|nota|Rossi Srl"}, Column(StBrinebex, "SELECT id, ST_CONF, ST_SVOLTO, ST_PERSONA, ST_TIPOAPP, ST_ORE, ST_OREFINE, ST_NOTE, ST_PROP FROM ST_CONTATTI"))
         Assert.Equal(New Date(2026, 4, 2), Rows(StBrinebex, "SELECT ST_DATAAPP FROM ST_CONTATTI").Rows(0)(0))
+    End Sub
+
+    ''' <summary>The contact and appointment searches, and the card's, with no customer shown refuse the empty code.</summary>
+    <Fact>
+    Public Sub ContactSearchesWithoutACustomerShowAMessage()
+        VerificaDb()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
+        f.TabControl1.SelectedIndex = 3
+        Application.DoEvents()
+        Assert.Equal({"Selezione codice errata"}, Ui.Run(Sub() f.btn_searchcont.PerformClick()))
+        f.TabControl1.SelectedIndex = 4
+        Application.DoEvents()
+        Assert.Equal({"Selezione codice errata"}, Ui.Run(Sub() f.btn_searchapp.PerformClick()))
+        Dim card As New mnu_tabe.Dia_cli With {.P_codcli = 9, .AZI_codice = "01", .AZI_user = "admin"}
+        Dim shown As List(Of String) = Nothing
+        Ui.Run(Sub() card.ShowDialog(), onDialog:=Sub(d) shown = Ui.Run(Sub() card.btn_cercont.PerformClick()))
+        Assert.Equal({"Selezione codice errata"}, shown)
     End Sub
 
     <Fact>
