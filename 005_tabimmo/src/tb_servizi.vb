@@ -31,7 +31,7 @@ Public Class tb_servizi
             ' k is the last row's index: with 5 rows, k is 4.
             k = k - 1
         End If
-        If k >= 0 AndAlso grd.Item("ID", k).Value < 0 Then
+        If k >= 0 AndAlso Me.TBSERVIZIBindingSource.Position = k AndAlso grd.Item("ID", k).Value < 0 Then
             Me.TBSERVIZIBindingSource.RemoveCurrent()
             Me.TBSERVIZIBindingSource.EndEdit()
         End If
