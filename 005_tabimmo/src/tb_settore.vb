@@ -30,7 +30,7 @@ Public Class tb_settore
             ' Last row index: 3 rows give k = 2.
             k = k - 1
         End If
-        If k >= 0 AndAlso grd.Item("ID", k).Value < 0 Then
+        If k >= 0 AndAlso Me.TBSETTOREBindingSource.Position = k AndAlso grd.Item("ID", k).Value < 0 Then
             Me.TBSETTOREBindingSource.RemoveCurrent()
             Me.TBSETTOREBindingSource.EndEdit()
         End If
