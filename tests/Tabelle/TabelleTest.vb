@@ -39,6 +39,14 @@ Public Class TabelleTest
         Dim lista As List(Of String) = Nothing
         Ui.Run(Sub() dialogo.ShowDialog(), onDialog:=Sub(d) lista = Elenco(d, campo))
         Assert.Equal({"Primo", "Tre"}, lista)
+
+        ' A row typed, then a click on another row, then Salva: the typed row is saved and no other row is deleted.
+        f = Apri(Of T)()
+        Aggiungi(Ctl(f, "grd"), {campo, "Quattro"}, {})
+        Clic(Ctl(f, "grd"), 0, colonna)
+        Premi(f, "btn_salva")
+        f.Close()
+        Assert.Equal({"Primo", "Tre", "Quattro"}, Elenco(Apri(Of T)(), campo))
     End Sub
 
     <Fact>
@@ -54,6 +62,13 @@ Public Class TabelleTest
     <Fact>
     Public Sub Soddisfazione()
         Giro(Of tb_soddis)("TB_SODDIS", "SO_DESC", "SO_DESC", New Utility.dia_soddis)
+        ' Every row deleted (Delete key), then Salva: the table is left empty.
+        Dim f As Form = Apri(Of tb_soddis)()
+        For i As Integer = 1 To 3
+            Elimina(Ctl(f, "grd"), 0)
+        Next
+        Premi(f, "btn_salva")
+        Assert.Equal(0, Rows(Crmdb, "SELECT * FROM TB_SODDIS").Rows.Count)
     End Sub
 
     <Fact>
