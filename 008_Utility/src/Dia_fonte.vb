@@ -3,7 +3,7 @@ Public Class Dia_fonte
     Public AZI_codice As String
     Public P_codfon As Integer
     ''' <summary>
-    ''' P_fonte holds "ANNULLA" until a row with a non-null description is chosen, so callers read
+    ''' P_fonte holds "ANNULLA" until a row is chosen (a null description gives ""), so callers read
     ''' that value as cancel.
     ''' </summary>
     Public P_fonte As String = "ANNULLA"
@@ -37,6 +37,7 @@ Public Class Dia_fonte
         ' "ID" and "FONTEDES" are the designer column names; renaming those columns breaks these
         ' lookups. The hidden ID column still carries the value.
         P_codfon = grd_agenti.Item("ID", riga).Value
+        P_fonte = ""
         If Not IsDBNull(grd_agenti.Item("FONTEDES", riga).Value) Then
             P_fonte = Trim(grd_agenti.Item("FONTEDES", riga).Value)
         End If
@@ -60,6 +61,7 @@ Public Class Dia_fonte
             Exit Sub
         End If
         P_codfon = grd_agenti.Item("ID", riga).Value
+        P_fonte = ""
         If Not IsDBNull(grd_agenti.Item("FONTEDES", riga).Value) Then
             P_fonte = Trim(grd_agenti.Item("FONTEDES", riga).Value)
         End If
