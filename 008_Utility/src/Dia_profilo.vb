@@ -38,7 +38,8 @@ Public Class Dia_profilo
         End If
 
         P_codset = grd_agenti.Item("ID", riga).Value
-        ' A null PROFILO leaves P_settore at "ANNULLA" even though P_codset is set.
+        ' A null PROFILO gives an empty P_settore, not the cancel marker.
+        P_settore = ""
         If Not IsDBNull(grd_agenti.Item("PROFILO", riga).Value) Then
             P_settore = Trim(grd_agenti.Item("PROFILO", riga).Value)
         End If
@@ -64,6 +65,7 @@ Public Class Dia_profilo
             Exit Sub
         End If
         P_codset = grd_agenti.Item("ID", riga).Value
+        P_settore = ""
         If Not IsDBNull(grd_agenti.Item("PROFILO", riga).Value) Then
             P_settore = Trim(grd_agenti.Item("PROFILO", riga).Value)
         End If
