@@ -40,7 +40,8 @@ Public Class Dia_servizi
         End If
         P_codid = grd_servizi.Item("ID", riga).Value
         
-        ' A null cell leaves the field's earlier value, so a null name keeps "ANNULLA".
+        ' A null description leaves P_tsdescri's earlier value; a null name gives "", not "ANNULLA".
+        P_tsservizi = ""
         If Not IsDBNull(grd_servizi.Item("TSSERVIZIO", riga).Value) Then
             P_tsservizi = Trim(grd_servizi.Item("TSSERVIZIO", riga).Value)
         End If
@@ -70,6 +71,7 @@ Public Class Dia_servizi
         End If
         P_codid = grd_servizi.Item("ID", riga).Value
 
+        P_tsservizi = ""
         If Not IsDBNull(grd_servizi.Item("TSSERVIZIO", riga).Value) Then
             P_tsservizi = Trim(grd_servizi.Item("TSSERVIZIO", riga).Value)
         End If
