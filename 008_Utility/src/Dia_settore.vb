@@ -41,8 +41,8 @@ Public Class Dia_settore
         End If
         '
         P_codset = Me.grd_agenti.Item("ID", riga).Value
-        ' A null description leaves P_settore as "ANNULLA" even though P_codset is set, so the
-        ' caller reads it as a cancel.
+        ' A null description gives an empty P_settore, so the caller does not read it as a cancel.
+        P_settore = ""
         If IsDBNull(Me.grd_agenti.Item("SIDESC", riga).Value) = False Then
             P_settore = Trim(Me.grd_agenti.Item("SIDESC", riga).Value)
         End If
@@ -68,6 +68,7 @@ Public Class Dia_settore
         End If
         '
         P_codset = Me.grd_agenti.Item("ID", riga).Value
+        P_settore = ""
         If IsDBNull(Me.grd_agenti.Item("SIDESC", riga).Value) = False Then
             P_settore = Trim(Me.grd_agenti.Item("SIDESC", riga).Value)
         End If
