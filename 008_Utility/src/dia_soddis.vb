@@ -1,8 +1,8 @@
 Public Class Dia_soddis
     Public P_codsod As Integer
     ''' <summary>
-    ''' "ANNULLA" is the cancel marker the caller checks; it stays unless a row with a description
-    ''' is picked.
+    ''' "ANNULLA" is the cancel marker the caller checks; it stays unless a row is picked (a null
+    ''' description gives "").
     ''' </summary>
     Public P_soddis As String = "ANNULLA"
     Public AZI_codice As String
@@ -39,7 +39,7 @@ Public Class Dia_soddis
             Exit Sub
         End If
         P_codsod = grd_agenti.Item("ID", i).Value
-        ' A null description leaves P_soddis at "ANNULLA" although P_codsod is already set.
+        P_soddis = ""
         If Not IsDBNull(grd_agenti.Item("SODESC", i).Value) Then
             P_soddis = Trim(grd_agenti.Item("SODESC", i).Value)
         End If
@@ -66,6 +66,7 @@ Public Class Dia_soddis
             Exit Sub
         End If
         P_codsod = grd_agenti.Item("ID", i).Value
+        P_soddis = ""
         If Not IsDBNull(grd_agenti.Item("SODESC", i).Value) Then
             P_soddis = Trim(grd_agenti.Item("SODESC", i).Value)
         End If
