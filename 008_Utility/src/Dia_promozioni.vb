@@ -56,7 +56,8 @@ Public Class Dia_promozioni
         End If
         ' Mono looks a column up by its exact name, so the designer names this column "ID" too.
         P_codid = grd_promo.Item("ID", riga).Value
-        ' A null name leaves P_nome as "ANNULLA", so the caller sees a cancel.
+        ' A null name gives an empty P_nome, so the caller does not see a cancel.
+        P_nome = ""
         If Not IsDBNull(grd_promo.Item("PROMNOME", riga).Value) Then
             P_nome = Trim(grd_promo.Item("PROMNOME", riga).Value)
         End If
@@ -120,6 +121,7 @@ Public Class Dia_promozioni
             Return
         End If
         P_codid = grd_promo.Item("ID", riga).Value
+        P_nome = ""
         If Not IsDBNull(grd_promo.Item("PROMNOME", riga).Value) Then
             P_nome = Trim(grd_promo.Item("PROMNOME", riga).Value)
         End If
