@@ -71,17 +71,22 @@ Public Class LookupTest
     <Fact>
     Public Sub TheTownAndCountryLookupsReturnTheRowFoundByTheTypedName()
         VerificaDb()
-        Seed("GEO_COMUNI", "COMUNE, CAP, SIGLA", {"Roma", "00100", "RM"}, {"Milano", "20100", "MI"})
-        Seed("GEO_COMUNI_CF", "COMUNE, PROV, CODICEFIS", {"Roma", "RM", "H501"}, {"Milano", "MI", "F205"})
+        Seed("GEO_COMUNI", "COMUNE, CAP, SIGLA", {"Roma", "00100", "RM"}, {"Milano", "20100", "MI"}, {"Rozzano", "20089", "MI"})
+        Seed("GEO_COMUNI_CF", "COMUNE, PROV, CODICEFIS", {"Roma", "RM", "H501"}, {"Milano", "MI", "F205"}, {"Rozzano", "MI", "H623"})
         Seed("GEO_NAZIONI", "NOME, CODICE, SIGLA", {"Francia", "F", "FR"}, {"Italia", "I", "IT"})
 
         Dim c As Object = Pick(New Utility.Dia_citta, "grd_citta", -1, "btn_ok", "editCITTA", "Mi")
         Assert.Equal({"Milano", "MI", "20100"}, {c.P_incomune, c.P_inprov, c.P_cap})
         Assert.Equal("ANNULLA", Pick(New Utility.Dia_citta, "grd_citta", 0, "btn_annulla").P_incomune)
+        ' A name that goes on with z after the typed text is found too.
+        Assert.Equal("Rozzano", Pick(New Utility.Dia_citta, "grd_citta", -1, "btn_ok", "editCITTA", "Roz").P_incomune)
+        Assert.Equal("Rozzano", Pick(New Utility.Dia_citta3, "grd_citta", -1, "OK_Button", "editCITTA", "Roz").P_incomune)
         Dim c3 As Object = Pick(New Utility.Dia_citta3, "grd_citta", -1, "OK_Button", "editCITTA", "Mi")
         Assert.Equal({"Milano", "MI", "F205", "ITALIA"}, {c3.P_incomune, c3.P_inprov, c3.P_CF, c3.P_innazione})
         Assert.Equal("ANNULLA", Pick(New Utility.Dia_citta3, "grd_citta", 0, "Cancel_Button").P_incomune)
         Assert.Equal("Italia", Pick(New Utility.Dia_nazione, "DataGrid1", -1, "OK_Button", "nazione", "It").P_nazione)
         Assert.Equal("", Pick(New Utility.Dia_nazione, "DataGrid1", 0, "Cancel_Button").P_nazione)
+        ' OK with a name that no country reaches: nothing is chosen, and the dialog stays until closed.
+        Assert.Null(Pick(New Utility.Dia_nazione, "DataGrid1", -1, "OK_Button", "nazione", "Zz").P_nazione)
     End Sub
 End Class

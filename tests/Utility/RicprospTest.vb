@@ -7,7 +7,7 @@ Public Class RicprospTest
     <Fact>
     Public Sub FindsCustomersByNameAndReturnsTheirAddresses()
         VerificaDb()
-        For Each c As Object() In {New Object() {4, "Rossi Mario", "mario@rossi.it", "ufficio@rossi.it", "", "casa@rossi.it"}, New Object() {5, "Rosa Bianca", "bianca@rosa.it", "", "", ""}, New Object() {6, "Verdi", "verdi@verdi.it", "", "", ""}}
+        For Each c As Object() In {New Object() {4, "Rossi Mario", "mario@rossi.it", "ufficio@rossi.it", "", "casa@rossi.it"}, New Object() {5, "Rosa Bianca", "bianca@rosa.it", "", "", ""}, New Object() {6, "Verdi", "verdi@verdi.it", "", "", ""}, New Object() {7, "D'Amico", "info@damico.it", "", "", ""}}
             Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI, EMAIL, EMAIL1, EMAIL2, EMAIL3) VALUES (?,?,?,?,?,?)", c)
         Next
         Dim caller As New Form
@@ -30,6 +30,8 @@ Public Class RicprospTest
         CType(web.Controls.Find("fl_WEB", True)(0), RadioButton).Checked = True
         web.Controls.Find("editRAGCLI", True)(0).Text = "ss"
         Assert.Equal({"Rossi Mario"}, CType(web.Controls.Find("grd_clienti", True)(0), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("RAGCLI").Value))
+        web.Controls.Find("editRAGCLI", True)(0).Text = "D'A"
+        Assert.Equal({"D'Amico"}, CType(web.Controls.Find("grd_clienti", True)(0), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("RAGCLI").Value))
         web.Close()
 
         Dim cancelled As New Utility.Dia_ricprosp With {.AZI_codice = "01", .AZI_user = "admin"}
