@@ -162,7 +162,7 @@ Public Class prospcli
             Exit Sub
         End If
 
-        If IsNumeric(dial_serv.P_codid) = False OrElse CDbl(dial_serv.P_codid) <= 0 Then
+        If IsNumeric(dial_serv.P_codid) = False OrElse dial_serv.P_codid <= 0 Then
             MsgBox("Servizio non selezionato")
             Exit Sub
         End If

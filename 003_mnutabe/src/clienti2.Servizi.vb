@@ -33,7 +33,7 @@ Partial Public Class clienti2
         ' The dialog reports a cancel by returning "ANNULLA" in P_tsservizi.
         If dia_ser.P_tsservizi = "ANNULLA" Then Exit Sub
 
-        If IsNumeric(dia_ser.P_codid) = False OrElse CDbl(dia_ser.P_codid) <= 0 Then
+        If IsNumeric(dia_ser.P_codid) = False OrElse dia_ser.P_codid <= 0 Then
             MsgBox("Servizio non selezionato")
             Exit Sub
         End If
@@ -135,7 +135,7 @@ Partial Public Class clienti2
 
         If dia_ser.P_tsservizi = "ANNULLA" Then Exit Sub
 
-        If IsNumeric(dia_ser.P_codid) = False OrElse CDbl(dia_ser.P_codid) <= 0 Then
+        If IsNumeric(dia_ser.P_codid) = False OrElse dia_ser.P_codid <= 0 Then
             MsgBox("Servizio non selezionato")
             Exit Sub
         End If
