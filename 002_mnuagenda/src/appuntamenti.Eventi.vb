@@ -161,7 +161,7 @@ Partial Public Class appuntamenti
                 End If
                 ' An appointment saved without a date has no CO_ID: it takes the key a new one gets,
                 ' which its booking's PLID2 repeats below.
-                If Trim(editCO_ID.Text) = "" Then editCO_ID.Text = Mid(editCO_RIC.Text, 7, 4) & wggric & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
+                If Trim(editCO_ID.Text) = "" Then editCO_ID.Text = Mid(wpla, 1, 4) & wggric & Mid(wpla, 9)
             End If
             ' A failed contact update is reported and ends the save, before the PLAN update and
             ' the log entry.
