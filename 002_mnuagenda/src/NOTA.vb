@@ -427,9 +427,9 @@ Public Class nota
             ' coid reads the saved row's id.
             Me.ContattiDS.Clear()
             If codapp = "9999" Then ' non ha in effetti data ricontatto
-                ' The placeholder row is fetched again, and its recall date is blanked and written
-                ' back.
-                Me.CONTATTITableAdapter.FillRIC(Me.ContattiDS.CONTATTI, CDate(codapp))
+                ' The marker is no date, so the saved row kept an empty recall date: fetched by an
+                ' empty date, no row comes back and the blanking below writes nothing.
+                Me.CONTATTITableAdapter.FillRIC(Me.ContattiDS.CONTATTI, Nothing)
                 id_contatto = coid.Text
                 editCO_RIC.Text = ""
                 scrivi_campi(Me.CONTATTIBindingSource)

@@ -109,15 +109,19 @@ Public Class AgendaTest
     <Fact>
     Public Sub NotaAnnullataNonSalvaESpostataSiElimina()
         Prenotazioni({4, "202403608:00", 0, "2024020508:00", "2024020508:15", "Richiamare"})
-        Assert.Equal({"Ora inizio non inserita"}, Nota(Sub(n)
+        Assert.Equal({"Ora inizio non inserita", "Nuovo nota inserita"}, Nota(Sub(n)
                                                           n.btn_annulla.PerformClick()
                                                           n.btn_salva.PerformClick()
                                                           n.btn_nuovo.PerformClick()
                                                           n.editCO_RIC.Text = "06/02/2024"
                                                           n.editCO_FIN2.Text = "09:00"
                                                           n.btn_salva.PerformClick()
+                                                          n.editCO_RIC.Text = ""
+                                                          n.editCO_DESC.Text = "Senza data"
+                                                          n.btn_salva.PerformClick()
                                                           n.btn_annulla.PerformClick()
                                                       End Sub))
+        Assert.Equal(New Object() {DBNull.Value, "Senza data"}, Valori(Crmdb, "SELECT CO_RIC, CO_DESC FROM CONTATTI WHERE id = 5"))
         Assert.Equal(New Object() {"2024020508:00", "2024020508:15"}, Valori(Crmdb, "SELECT PL_BOOK1, PL_BOOK2 FROM PLAN WHERE PL_ID = '4'"))
         Nota(Sub(n)
                  n.editCO_INI2.Text = "08:30"
