@@ -63,8 +63,8 @@ Partial Public Class appuntamenti
                 editCO_ID.Text = Mid(editCO_RIC.Text, 7, 4) & wggric & Mid(editCO_INI2.Text, 1, 2) & ":" & Mid(editCO_INI2.Text, 4, 2)
                 co_ric = editCO_ID.Text
             Else
-                ' With no valid date, "9999" is written as a marker. After the save, the new row
-                ' is found again by this marker, and then the marker is blanked.
+                ' With no valid date, "9999" is written as a marker. It is no date, so the new row
+                ' keeps an empty date, and co_ric tells the code below that it has none.
                 editCO_RIC.Text = "9999"
                 co_ric = "9999"
             End If
@@ -80,7 +80,8 @@ Partial Public Class appuntamenti
             Me.ContattiDS.Clear()
             'recupero il CO_ID del record inserito dall' aggiornamento tabella
             If co_ric = "9999" Then
-                Me.CONTATTITableAdapter.FillRIC(Me.ContattiDS.CONTATTI, CDate(co_ric))
+                ' Fetched by an empty date, no row comes back and the blanking below writes nothing.
+                Me.CONTATTITableAdapter.FillRIC(Me.ContattiDS.CONTATTI, Nothing)
                 wcoid = CInt(coid.Text)
                 'ripristino sostituzione 9999 con ""
                 editCO_RIC.Text = ""
@@ -95,7 +96,7 @@ Partial Public Class appuntamenti
                 wcoid = CInt(coid.Text)
             End If
             ' A PLAN booking is created only for contacts that have a date.
-            If Trim(editCO_RIC.Text) <> "" Then
+            If IsDate(editCO_RIC.Text) Then
                 wRic = editCO_RIC.Text
                 wggric = "000" & Trim(Str(wRic.Date.DayOfYear))
                 wggric = Mid(wggric, Len(wggric) - 2, 3)

@@ -3,13 +3,13 @@ Public Class AppuntamentiTest
     Inherits AgendaBase
 
     ''' <summary>Nuovo in CRM's Appuntamenti window, the fields filled as a user does (F3 lookups), Salva.</summary>
-    Private Function Nuovo(ByVal f As mnu_agenda.appuntamenti, ByVal ora As String, ByVal fine As String, Optional ByVal cliente As String = "Rossi") As List(Of String)
+    Private Function Nuovo(ByVal f As mnu_agenda.appuntamenti, ByVal ora As String, ByVal fine As String, Optional ByVal cliente As String = "Rossi", Optional ByVal data As String = "05/02/2024") As List(Of String)
         f.btn_nuovo.PerformClick()
         If cliente IsNot Nothing Then F3(f.editCO_RICHI, Riga(cliente, True))
         F3(f.editCO_AGENTE, Riga())
         F3(f.editCO_FONTE, Riga())
         F3(f.profilo, Riga())
-        f.editCO_RIC.Text = "05/02/2024"
+        f.editCO_RIC.Text = data
         f.editCO_INI2.Text = ora
         f.editCO_FIN2.Text = fine
         f.editCO_TIPOAPP.Text = "Dimostrazione"
@@ -36,6 +36,9 @@ Public Class AppuntamentiTest
                      Valori(Crmdb, "SELECT CO_ID, CO_RICHI, CO_AGENTE, CO_FONTE, CO_PROFILO, CO_TIPOAPP, CO_DESC, CO_TEL FROM CONTATTI ORDER BY id"))
         Assert.Equal(New Object() {"1", "2024020509:00", "202403609:00", "2024020510:00", "2", "2024020510:15", "202403610:15", "2024020511:00"},
                      Valori(Crmdb, "SELECT PL_ID, PL_ID1, PL_ID2, PL_BOOK2 FROM PLAN ORDER BY PL_ID"))
+        Assert.Equal({"Nuovo appuntamento inserito"}, Nuovo(f, "", "12:00", "Bianchi", ""))
+        Assert.Equal(New Object() {DBNull.Value, 6, "Demo "}, Valori(Crmdb, "SELECT CO_RIC, CO_RICHI, CO_DESC FROM CONTATTI WHERE id = 3"))
+        Assert.Equal(2, Valori(Crmdb, "SELECT PL_ID FROM PLAN").Length)
     End Sub
 
     ''' <summary>Appointment id opened as ricapp and viscont open it (VISUAL), azione done in it.</summary>
