@@ -440,6 +440,8 @@ Public Class promozioni
         PROMOINVIATETableAdapter.Update(PROMOINVIATE_DS.PROMOINVIATE)
         PROMOINVIATE_DS.AcceptChanges()
         azzera()
+        ' A saved new promotion ends its insertion, as btn_ann does.
+        G_promnew = False
     End Sub
 
     Private Sub btn_ricerca_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ricerca.Click

@@ -31,7 +31,6 @@ Public Class PromozioniClientiTest
                                                               Next
                                                               f.btn_search.PerformClick()
                                                               f.btn_salva.PerformClick()
-                                                              f.btn_ann.PerformClick()
                                                           End Sub
         nuova("Primavera", New Date(2024, 3, 7), {f.editCITCLI, f.editTIPO, f.editSETTORE, f.editFASCIA, f.editSODDISF, f.editSERINUSO})
         f.editSODDISF.Text = ""
