@@ -108,8 +108,12 @@ Public Class instbpromo
             cm.ExecuteNonQuery()
             Application.DoEvents()
         Catch ex As Exception
-            ' A failed insert only shows the message and SQL, then the lookup below still runs.
+            ' A failed insert shows the message and SQL, and the dialog stays open with nothing
+            ' handed back, to be corrected or cancelled.
             MsgBox(Err.Description & vbCr & stringa, MsgBoxStyle.OkOnly, "")
+            cm.Dispose()
+            cn.Close()
+            Exit Sub
         End Try
         cm.Dispose()
         cn.Close()

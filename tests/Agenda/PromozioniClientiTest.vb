@@ -17,14 +17,18 @@ Public Class PromozioniClientiTest
         Exec(Crmdb, "UPDATE CLIENTI SET SODDISF = 'Alta' WHERE CODCLI = 5")
         Dim f As mnu_agenda.promozioni = Apri(New mnu_agenda.promozioni)
         Assert.Equal({"Selezionare una promozione"}, Ui.Run(Sub() f.btn_ricerca.PerformClick()))
+        Dim aperta As Boolean
         Dim nuova As Action(Of String, Date, Control()) = Sub(nome, data, filtri)
                                                               Ui.Run(Sub() f.btn_nuovo.PerformClick(), onDialog:=Sub(d)
                                                                                                                      Dim p As mnu_agenda.instbpromo = d
                                                                                                                      p.editPROM_NOME.Text = nome
+                                                                                                                     Ui.Run(Sub() p.btn_salva.PerformClick()) ' no date picked: the insert fails
+                                                                                                                     aperta = p.Visible
                                                                                                                      p.dt1.Value = data
                                                                                                                      p.editPROM_MAIL.Checked = True
                                                                                                                      p.btn_salva.PerformClick()
                                                                                                                  End Sub)
+                                                              Assert.True(aperta)
                                                               Assert.Equal(nome, f.editPROMO.Text)
                                                               For Each c As Control In filtri
                                                                   F3(c, Riga())
