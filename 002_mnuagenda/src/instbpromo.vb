@@ -129,13 +129,13 @@ Public Class instbpromo
             Exit Sub
         End Try
         stringa = ""
-        stringa = "SELECT ALL * FROM TB_PROMO WHERE PROM_NOME=?"
+        stringa = "SELECT ALL * FROM TB_PROMO WHERE PROM_NOME=? ORDER BY ID"
         cm.CommandText = stringa
         ' OLE DB parameters are positional, so the "?" name is ignored.
         cm.Parameters.AddWithValue("?", editPROM_NOME.Text)
         rd = cm.ExecuteReader
-        ' With duplicate names, the last row read wins. With no row, P_codid keeps its previous
-        ' value.
+        ' With duplicate names, the last row read, the one just inserted (highest ID), wins. With
+        ' no row, P_codid keeps its previous value.
         While rd.Read
             P_codid = rd.Item("ID")
         End While
