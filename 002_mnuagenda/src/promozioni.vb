@@ -356,6 +356,7 @@ Public Class promozioni
         cmd.Dispose()
         sqlReader.Close()
         sqlReader.Dispose()
+        dataCN.Close()
         editNUMCLI.Text = xRow
         Me.Cursor = Cursors.Default
     End Sub
@@ -540,6 +541,7 @@ Public Class promozioni
         cmd.Dispose()
         sqlReader.Close()
         sqlReader.Dispose()
+        dataCN.Close()
         Me.Cursor = Cursors.Default
 
     End Sub
