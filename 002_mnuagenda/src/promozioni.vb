@@ -722,9 +722,9 @@ Public Class promozioni
         nuovomessaggio.AZI_codice = AZI_codice
         nuovomessaggio.AZI_User = AZI_User
         nuovomessaggio.ShowDialog()
-        ' CInt needs editCODPRO to hold an integer. After azzera the box is empty, and CInt of an
-        ' empty string throws.
-        updateidmail(CInt(editCODPRO.Text), nuovomessaggio.P_idmail)
+        ' CInt needs editCODPRO to hold an integer. After azzera the box is empty: the clients were
+        ' searched for no promotion, and no promotion takes the message.
+        If Trim(editCODPRO.Text) <> "" Then updateidmail(CInt(editCODPRO.Text), nuovomessaggio.P_idmail)
 
     End Sub
     Private Sub updateidmail(ByVal id As Integer, ByVal idmail As Integer)

@@ -50,15 +50,17 @@ Public Class PromozioniClientiTest
 
         StartServer()
         Account(Indirizzo, "Io")
-        Ui.Run(Sub() f.btn_email.PerformClick(), onDialog:=Sub(d)
-                                                               If TypeOf d Is mnu_email.sel_mail Then
-                                                                   Ctl(d, "emaillist").Focus()
-                                                                   CType(Ctl(d, "emaillist"), ComboBox).SelectedIndex = 0
-                                                                   CType(Ctl(d, "btnsalva2"), Button).PerformClick()
-                                                               Else
-                                                                   Ui.Run(Sub() Premi(d, "btn_Invia"))
-                                                               End If
-                                                           End Sub)
+        ' The sender picked, the new message sent (invia) or closed unsent.
+        Dim email As Action(Of Boolean) = Sub(invia) Ui.Run(Sub() f.btn_email.PerformClick(), onDialog:=Sub(d)
+                                                                                                    If TypeOf d Is mnu_email.sel_mail Then
+                                                                                                        Ctl(d, "emaillist").Focus()
+                                                                                                        CType(Ctl(d, "emaillist"), ComboBox).SelectedIndex = 0
+                                                                                                        CType(Ctl(d, "btnsalva2"), Button).PerformClick()
+                                                                                                    ElseIf invia Then
+                                                                                                        Ui.Run(Sub() Premi(d, "btn_Invia"))
+                                                                                                    End If
+                                                                                                End Sub)
+        email(True)
         Assert.Contains("Subject: Promozione: Primavera", File.ReadAllText(Held("rossi@example.org").Single()))
         Assert.Equal(New Object() {1, DBNull.Value}, Valori(Crmdb, "SELECT PROM_IDMAIL FROM TB_PROMO ORDER BY ID"))
 
@@ -71,5 +73,11 @@ Public Class PromozioniClientiTest
         Stampa(Sub() f.btn_stampa.PerformClick())
         Assert.Equal(New Object() {5, "Rossi Srl", "ROMA", "rossi@example.org"}, Valori(Stampe, "SELECT ST_CODCLI, ST_RAGCLI, ST_CITCLI, ST_EMAIL FROM ST_PROMO"))
         Assert.Equal({"st_promoinviate.rpt"}, Report)
+
+        ' Clients searched with no promotion on screen are e-mailed.
+        f.btn_ann.PerformClick()
+        f.btn_search.PerformClick()
+        Assert.Equal("2", f.editNUMCLI.Text)
+        email(False)
     End Sub
 End Class
