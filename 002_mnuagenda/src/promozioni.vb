@@ -723,8 +723,9 @@ Public Class promozioni
         nuovomessaggio.AZI_User = AZI_User
         nuovomessaggio.ShowDialog()
         ' CInt needs editCODPRO to hold an integer. After azzera the box is empty: the clients were
-        ' searched for no promotion, and no promotion takes the message.
-        If Trim(editCODPRO.Text) <> "" Then updateidmail(CInt(editCODPRO.Text), nuovomessaggio.P_idmail)
+        ' searched for no promotion, and no promotion takes the message. A message closed unsent or
+        ' not sent has id 0, and the promotion keeps the id of the one it had.
+        If Trim(editCODPRO.Text) <> "" And nuovomessaggio.P_idmail > 0 Then updateidmail(CInt(editCODPRO.Text), nuovomessaggio.P_idmail)
 
     End Sub
     Private Sub updateidmail(ByVal id As Integer, ByVal idmail As Integer)

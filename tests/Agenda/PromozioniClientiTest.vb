@@ -62,6 +62,7 @@ Public Class PromozioniClientiTest
                                                                                                 End Sub)
         email(True)
         Assert.Contains("Subject: Promozione: Primavera", File.ReadAllText(Held("rossi@example.org").Single()))
+        email(False)
         Assert.Equal(New Object() {1, DBNull.Value}, Valori(Crmdb, "SELECT PROM_IDMAIL FROM TB_PROMO ORDER BY ID"))
 
         Dim salva As SaveFileDialog = Componente(f, "salva")
