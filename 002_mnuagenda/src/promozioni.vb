@@ -103,6 +103,7 @@ Public Class promozioni
                     azzera()
                     editPROMO.Text = dia_PROMO.P_nome
                     editCODPRO.Text = dia_PROMO.P_codid
+                    G_idmail = dia_PROMO.P_promidmail
 
                     If dia_PROMO.P_tel Then
                         fl_protel.Checked = True
@@ -466,6 +467,22 @@ Public Class promozioni
             Return
         End If
 
+        ' The code and the linked message are those of the promotion of that name, as F3 gives
+        ' them; with duplicate names the newest row wins, as in instbpromo.
+        editCODPRO.Text = ""
+        G_idmail = 0
+        Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + G_dir + "\CRMDB.MDB;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>")
+        Dim cm As New System.Data.OleDb.OleDbCommand("SELECT ID, PROM_IDMAIL FROM TB_PROMO WHERE PROM_NOME=? ORDER BY ID", cn)
+        cm.Parameters.AddWithValue("?", editPROMO.Text)
+        cn.Open()
+        Dim rd As System.Data.OleDb.OleDbDataReader = cm.ExecuteReader()
+        While rd.Read()
+            editCODPRO.Text = rd("ID")
+            If IsDBNull(rd("PROM_IDMAIL")) = False Then G_idmail = rd("PROM_IDMAIL") Else G_idmail = 0
+        End While
+        rd.Close()
+        cm.Dispose()
+        cn.Close()
 
         Dim j As Integer
         Dim xsel As String
@@ -561,10 +578,11 @@ Public Class promozioni
         PROMOINVIATEBindingSource.EndEdit()
         grd_clienti.AllowUserToAddRows = True
         grd_clienti.Refresh()
-        ' Only the header, city, province, sector and band boxes and the channel buttons are
-        ' cleared. The type, services and satisfaction boxes, their codes and the Facebook and
-        ' Twitter buttons keep their values.
+        ' Only the header, city, province, sector and band boxes, the channel buttons and the
+        ' linked message are cleared. The type, services and satisfaction boxes, their codes and
+        ' the Facebook and Twitter buttons keep their values.
         PROMOINVIATE_DS.Clear()
+        G_idmail = 0
         editPROMO.Text = ""
         editCITCLI.Text = ""
         editCODPRO.Text = ""
@@ -725,7 +743,10 @@ Public Class promozioni
         ' CInt needs editCODPRO to hold an integer. After azzera the box is empty: the clients were
         ' searched for no promotion, and no promotion takes the message. A message closed unsent or
         ' not sent has id 0, and the promotion keeps the id of the one it had.
-        If Trim(editCODPRO.Text) <> "" And nuovomessaggio.P_idmail > 0 Then updateidmail(CInt(editCODPRO.Text), nuovomessaggio.P_idmail)
+        If Trim(editCODPRO.Text) <> "" And nuovomessaggio.P_idmail > 0 Then
+            updateidmail(CInt(editCODPRO.Text), nuovomessaggio.P_idmail)
+            G_idmail = nuovomessaggio.P_idmail
+        End If
 
     End Sub
     Private Sub updateidmail(ByVal id As Integer, ByVal idmail As Integer)
@@ -1013,7 +1034,8 @@ Public Class promozioni
             MsgBox("Selezionare una riga valida", 0, "")
             Return
         End Try
-        ' G_idmail belongs to the whole promotion and comes from the promotion picked through F3.
+        ' G_idmail belongs to the whole promotion: the one picked through F3, loaded by Ricerca or
+        ' just e-mailed.
         ' Any row shows the same message, and a value of 0 or less means no message is linked.
         If G_idmail <= 0 Then
             MsgBox("Nessuna mail inviata", 0, "")

@@ -64,6 +64,14 @@ Public Class PromozioniClientiTest
         Assert.Contains("Subject: Promozione: Primavera", File.ReadAllText(Held("rossi@example.org").Single()))
         email(False)
         Assert.Equal(New Object() {1, DBNull.Value}, Valori(Crmdb, "SELECT PROM_IDMAIL FROM TB_PROMO ORDER BY ID"))
+        ' A double-click on the first client: the subject of the promotion's message, or the message box saying there is none.
+        Dim doppio As Func(Of String) = Function()
+                                            Dim oggetto As String = ""
+                                            Clic(f.grd_clienti, 0, "RAGCLI")
+                                            Return String.Join("", Ui.Run(Sub() Evento(f.grd_clienti, "CellDoubleClick", New DataGridViewCellEventArgs(f.grd_clienti.CurrentCell.ColumnIndex, 0)),
+                                                                          onDialog:=Sub(d) oggetto = Ctl(d, "edit_Oggetto").Text)) & oggetto
+                                        End Function
+        Assert.Equal("Promozione: Primavera", doppio())
 
         Dim salva As SaveFileDialog = Componente(f, "salva")
         Ui.Run(Sub() f.btn_Excel.PerformClick(), onDialog:=Sub(d)
@@ -78,7 +86,12 @@ Public Class PromozioniClientiTest
         ' Clients searched with no promotion on screen are e-mailed.
         f.btn_ann.PerformClick()
         f.btn_search.PerformClick()
-        Assert.Equal("2", f.editNUMCLI.Text)
+        Assert.Equal({"2", "Nessuna mail inviata"}, {f.editNUMCLI.Text, doppio()})
         email(False)
+        f.editPROMO.Text = "Primavera"
+        f.btn_ricerca.PerformClick()
+        Assert.Equal({"1", "Promozione: Primavera"}, {f.editCODPRO.Text, doppio()})
+        F3(f.editPROMO, Riga("Primavera"))
+        Assert.Equal("Promozione: Primavera", doppio())
     End Sub
 End Class
