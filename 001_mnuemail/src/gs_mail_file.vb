@@ -658,9 +658,6 @@ Public Class gs_mail_file
                     ' AllowUserToAddRows is off, so RowCount - 1 is the row AddNew has just
                     ' created.
                     j = grd_mail.RowCount - 1
-                    ' "ARRIVATA" must match the EM_TIPO value that postaarrivata filters on.
-                    ' "INVIATA" and "ELIMINATA" are the other types read back.
-                    regmail(nome, nr, Mitt_mail, Mitt_nome, msg._Subject, "", "", "", "", Trim(value.ToString), "ARRIVATA")
 
                     grd_mail("MBUTENTE", j).Value = AZI_User
                     grd_mail("MBACCOUNT", j).Value = emaillist.Text
@@ -683,6 +680,8 @@ Public Class gs_mail_file
                     grd_mail("MBPRIORITA", j).Value = ""
 
                     grd_mail("MBBODY", j).Value = Trim(value.ToString)
+                    ' "ARRIVATA" must match the EM_TIPO value that postaarrivata filters on.
+                    ' "INVIATA" and "ELIMINATA" are the other types read back.
                     grd_mail("EMTIPO", j).Value = "ARRIVATA"
 
 
