@@ -871,7 +871,7 @@ Public Class gs_mail_file
         End If
 
 
-        txtDest.Text = grd_mail("MBCCN", selectedrow).Value
+        txtDest.Text = grd_mail("MBCCN", selectedrow).Value.ToString
 
         txtOg.Text = grd_mail("MBOGGETTO", selectedrow).Value
         If Not IsDBNull(grd_mail("MBALLEGATI", selectedrow).Value) Then

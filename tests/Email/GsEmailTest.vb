@@ -58,12 +58,14 @@ Public Class GsEmailTest
         Assert.Equal(New Object() {"admin", Indirizzo, Indirizzo, "Offerta", "tu@example.com", "c:\brinebex.net\email\allegati\offerta.txt;", "INVIATA"}, t.Rows(0).ItemArray)
 
         ' Posta inviata lists it; a click shows it, its text read back from the file the sending saved.
+        ' A row saved without a CCN (null) shows an empty one.
+        Exec(Crmdb, "UPDATE MAILBOX SET MB_CCN = NULL")
         Dim tree As TreeView = Ctl(f, "mnu_mail")
         tree.SelectedNode = tree.Nodes(0).Nodes(1)
         Assert.Equal(1, CType(Ctl(f, "grd_mail"), DataGridView).RowCount)
         Assert.Empty(Click(f))
-        Assert.Equal(New String() {"Io", Indirizzo, "Offerta", "c:\brinebex.net\email\allegati\offerta.txt"},
-                     {Ctl(f, "lbl_MItt").Text, Ctl(f, "lbl_Mitmail").Text, Ctl(f, "txtOg").Text, CType(Ctl(f, "lsvAll"), ListView).Items(0).Text})
+        Assert.Equal(New String() {"Io", Indirizzo, "Offerta", "", "c:\brinebex.net\email\allegati\offerta.txt"},
+                     {Ctl(f, "lbl_MItt").Text, Ctl(f, "lbl_Mitmail").Text, Ctl(f, "txtOg").Text, Ctl(f, "txtDest").Text, CType(Ctl(f, "lsvAll"), ListView).Items(0).Text})
     End Sub
 
     <Fact>
