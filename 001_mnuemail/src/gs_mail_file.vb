@@ -25,7 +25,7 @@ Public Class gs_mail_file
     Public AZI_User As String
     Public AZI_Codice As String
     Private G_lblMItt, G_txtOg, G_txtDest As String
-    Private G_body As POP3Message1.Message
+    Private G_body As New POP3Message1.Message
     Private G_Email As String
     Private G_Password As String
     Private G_Nomevis As String

@@ -88,6 +88,10 @@ Public Class GsEmailTest
         Assert.Equal({"Testo email cancellato"}, Click(f))
         Assert.Equal(New String() {"Mario Rossi ", "mario@example.com", "Preventivo"}, {Ctl(f, "lbl_MItt").Text, Ctl(f, "lbl_Mitmail").Text, Ctl(f, "txtOg").Text})
 
+        ' visMess shows a message of the server by its number.
+        Assert.Empty(Ui.Run(Sub() f.visMess(2)))
+        Assert.Equal(New String() {"bianchi@example.com", "Però grazie", Indirizzo}, {Ctl(f, "lbl_MItt").Text, Ctl(f, "txtOg").Text, Ctl(f, "txtDest").Text})
+
         Dim id As Integer = grid("MBID", 0).Value
         Assert.Equal({"Sicuro di cancellare la mail selezionata?" & vbCr & "Preventivo"}, Ui.Run(Sub() Premi(f, "btn_elimina"), DialogResult.Yes))
         Assert.Equal(1, grid.RowCount)
