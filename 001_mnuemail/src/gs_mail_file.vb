@@ -258,6 +258,7 @@ Public Class gs_mail_file
             messag = messag.Substring(x1, System.Math.Abs(x2 - x1 + 7))
 
         End If
+        editBODY.DocumentText = messag
     End Sub
     ''' <summary>
     ''' Fills the account list with the AccountUT rows of AZI_User, ordered by address. Rows with a
