@@ -225,7 +225,7 @@ Public Class gs_mail_file
             G_body._Body = editBODY.DocumentText
         End If
 
-        slblMess.Text = "N° messaggi: " & (grd_mail.RowCount - 1)
+        slblMess.Text = "N° messaggi: " & grd_mail.RowCount
         Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
@@ -697,11 +697,11 @@ Public Class gs_mail_file
             Me.MailboxDS.AcceptChanges()
             lbl_msg.Text = "Posta in arrivo"
         End If
-        If grd_mail.RowCount - 1 <= 0 Then
+        If grd_mail.RowCount <= 0 Then
             slblMess.Text = "N° messaggi: 0"
             MsgBox("Nessun messaggio in arrivo", 0, "GS_Email")
         Else
-            slblMess.Text = "N° messaggi: " & grd_mail.RowCount - 1
+            slblMess.Text = "N° messaggi: " & grd_mail.RowCount
         End If
 
         Me.Cursor = System.Windows.Forms.Cursors.Default

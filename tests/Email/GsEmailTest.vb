@@ -77,6 +77,7 @@ Public Class GsEmailTest
         smtp.Send(New MailMessage("bianchi@example.com", Indirizzo, "Però grazie", "A presto"))
 
         Assert.Empty(Ui.Run(Sub() Premi(f, "btn_ricevi")))
+        Assert.Equal("N° messaggi: 2", CType(Componente(f, "slblMess"), StatusBarPanel).Text)
         Dim t As DataTable = Rows(Crmdb, "SELECT TRIM(MB_NOME), MB_DAA, MB_OGGETTO, MB_DATA, MB_BODY FROM MAILBOX WHERE EM_TIPO = 'ARRIVATA' AND MB_ACCOUNT = ? ORDER BY MB_OGGETTO", Indirizzo)
         Assert.Equal(2, t.Rows.Count)
         Assert.Equal(New Object() {"bianchi@example.com", "", "Però grazie", Today, "A presto"}, t.Rows(0).ItemArray)
