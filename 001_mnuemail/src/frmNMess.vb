@@ -378,6 +378,8 @@ Public Class frmNMess
         Catch ex As Exception
             MessageBox.Show("Errore: " & Chr(13) & Err.Description)
             MsgBox(strSQL)
+            DBcnn.Close()
+            Exit Sub
         End Try
         '--------------------------------------------------
 

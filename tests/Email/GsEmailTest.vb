@@ -69,6 +69,26 @@ Public Class GsEmailTest
     End Sub
 
     <Fact>
+    Public Sub AMailThatCannotBeRecordedLeavesTheTextOfThePreviousOneAlone()
+        Dim f As mnu_email.gs_mail_file = Open()
+        For Each testo As String In {"Primo", "Secondo"}
+            Using cn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Crmdb)
+                ' While the second mail is recorded another station holds the database for writing.
+                If testo = "Secondo" Then cn.Open() : cn.BeginTransaction()
+                Ui.Run(Sub() Premi(f, "btn_nuovo"), DialogResult.OK,
+                    Sub(d As Form)
+                        Ctl(d, "edit_A").Text = "tu@example.com"
+                        Ctl(d, "editBody").Text = testo
+                        Ui.Run(Sub() Premi(d, "btn_Invia"))
+                    End Sub)
+            End Using
+        Next
+        Assert.Equal(2, Held("tu@example.com").Length)
+        Assert.Equal(1, Rows(Crmdb, "SELECT * FROM MAILBOX").Rows.Count)
+        Assert.Contains("Primo", File.ReadAllText("C:\brinebex.net\email\testo\000001.rtf"))
+    End Sub
+
+    <Fact>
     Public Sub ReceivesTwoMessagesThenShowsAndDeletesOne()
         Dim f As mnu_email.gs_mail_file = Open()
         Dim smtp As New SmtpClient("127.0.0.1", SmtpPort)
