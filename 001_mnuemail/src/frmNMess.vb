@@ -822,6 +822,7 @@ Public Class frmNMess
             For pos2 = index To G_indimg
                 G_immagini(pos2, 1) = G_immagini(pos2 + 1, 1)
             Next pos2
+            G_indimg = G_indimg - 1
             editBody.Select(posiz, 1)
             editBody.Cut()
             Clipboard.Clear()
