@@ -808,8 +808,9 @@ Public Class frmNMess
             Next
             G_immagini(index, 1) = ""
             For pos2 = index To G_indimg
-                G_immagini(index, 1) = G_immagini(index + 1, 1)
+                G_immagini(pos2, 1) = G_immagini(pos2 + 1, 1)
             Next pos2
+            G_indimg = G_indimg - 1
             editBody.Select(posiz, 1)
             editBody.Cut()
             Clipboard.Clear()
