@@ -41,8 +41,9 @@ Public NotInheritable Class Ui
             t.Dispose()
             ' Disposed newest first, before the windows that own them: on Mono a window finalized
             ' after its owner fails and ends the run.
+            ' A file dialog keeps its window for its next ShowDialog: that one stays.
             For Each f As Form In answered
-                f.Dispose()
+                If f.GetType().DeclaringType IsNot GetType(CommonDialog) Then f.Dispose()
             Next
         End Try
         Return texts

@@ -576,9 +576,9 @@ Public Class frmNMess
             nomeimg = "imma" & strapp & nomeimg
             .Image = img ' the picture put on the clipboard: Mono's clipboard holds none
             esten = apri_img.SafeFileName
-            ' esten is the last three characters of the file name, compared case-sensitively. For
-            ' example "foto.png" gives "png". If no branch matches, nothing is saved.
-            esten = Mid(esten, Len(esten) - 2, 3)
+            ' esten is the file name's extension in lower case. For example "FOTO.JPEG" gives
+            ' "jpeg". If no branch matches, nothing is saved.
+            esten = LCase(Mid(esten, InStrRev(esten, ".") + 1))
             Try
                 If esten = "jpg" Or esten = "jpeg" Then formato = Imaging.ImageFormat.Jpeg
                 If esten = "png" Then formato = Imaging.ImageFormat.Png

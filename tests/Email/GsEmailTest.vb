@@ -22,8 +22,13 @@ Public Class GsEmailTest
         Return Ui.Run(Sub() Raise(f, "grd_mail_CellClick", New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, 0)))
     End Function
 
-    ''' <summary>The file dialog that a form has open: the file is chosen and Apri pressed.</summary>
+    ''' <summary>
+    ''' The file dialog that a form has open: the file is chosen and Apri pressed, once the dialog has drawn the
+    ''' thumbnails of the folder's pictures (Mono's dialog hangs if it closes while it draws one).
+    ''' </summary>
     Private Shared Sub Choose(ByVal dialog As FileDialog, ByVal file As String)
+        Dim drawn As Date = Now.AddSeconds(0.5)
+        Do While Now < drawn : Application.DoEvents() : Loop
         dialog.FileName = file
         CType(GetType(FileDialog).GetField("form", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), Form).DialogResult = DialogResult.OK
     End Sub
@@ -33,6 +38,7 @@ Public Class GsEmailTest
         Dim f As mnu_email.gs_mail_file = Open()
         File.WriteAllText("offerta.txt", "listino")
         Call New Drawing.Bitmap(8, 8).Save("foto.png", Drawing.Imaging.ImageFormat.Png)
+        Call New Drawing.Bitmap(8, 8).Save("LOGO.JPEG", Drawing.Imaging.ImageFormat.Jpeg)
         Dim sent As List(Of String) = Nothing
         Dim texts As List(Of String) = Ui.Run(Sub() Premi(f, "btn_nuovo"), DialogResult.OK,
             Sub(d As Form)
@@ -42,7 +48,9 @@ Public Class GsEmailTest
                 Dim allega As OpenFileDialog = Componente(d, "dlgApri")
                 allega.FileName = Path.Combine(Root, "offerta.txt")
                 GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(allega, New Object() {New ComponentModel.CancelEventArgs()})
-                Ui.Run(Sub() Componente(d, "mnu_insimg").PerformClick(), DialogResult.OK, Sub(x) Choose(Componente(d, "apri_img"), Path.Combine(Root, "foto.png")))
+                For Each img As String In {"foto.png", "LOGO.JPEG"}
+                    Ui.Run(Sub() Componente(d, "mnu_insimg").PerformClick(), DialogResult.OK, Sub(x) Choose(Componente(d, "apri_img"), Path.Combine(Root, img)))
+                Next
                 sent = Ui.Run(Sub() Premi(d, "btn_Invia"))
             End Sub)
         Assert.Empty(texts)
@@ -53,7 +61,7 @@ Public Class GsEmailTest
         Assert.Contains("Subject: Offerta", mail)
         Assert.Contains("From: ""Io"" <io@example.com>", mail)
         Assert.Contains("filename=offerta.txt", mail)
-        Assert.Contains("content-disposition: inline", mail)
+        Assert.Equal(2, Text.RegularExpressions.Regex.Matches(mail, "content-disposition: inline").Count)
         Dim t As DataTable = Rows(Crmdb, "SELECT MB_UTENTE, MB_ACCOUNT, MB_DAA, MB_OGGETTO, MB_CC, MB_ALLEGATI, EM_TIPO FROM MAILBOX")
         Assert.Equal(New Object() {"admin", Indirizzo, Indirizzo, "Offerta", "tu@example.com", "c:\brinebex.net\email\allegati\offerta.txt;", "INVIATA"}, t.Rows(0).ItemArray)
 
