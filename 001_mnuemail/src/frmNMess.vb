@@ -37,7 +37,7 @@ Public Class frmNMess
     ''' </summary>
     Dim G_immagini(100, 100) As Object 'riga 0 posizione immagine nel testo
     Dim G_indimg As Integer
-    Dim G_imgcount As Integer 'il numero delle immagini attualmente all'interno del richText
+    Dim G_imgcount As Integer 'il numero delle immagini inserite: dà a ciascuna un file temporaneo suo
     Dim posiz As Integer
 
     Private Sub frmNMess_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -236,8 +236,8 @@ Public Class frmNMess
                 ' most 100 pictures are read (rows 0 to 99).
                 If Trim(G_immagini(i, 1)) = "" Then Exit For 'se il campo percorso = "" esci dal for
                 percor = G_immagini(i, 1)
-                ' The Content-ID is the file name with its dots removed, for example "imma12.jpg"
-                ' becomes "imma12jpg". The placeholder replaced below must point to the same id.
+                ' The Content-ID is the file name with its dots removed, for example "imma12_3.jpg"
+                ' becomes "imma12_3jpg". The placeholder replaced below must point to the same id.
                 Dim idnome As String = Path.GetFileName(percor).Replace(".", "")
                 Dim attach As New Attachment(percor)
                 attach.ContentDisposition.Inline = True
@@ -567,13 +567,14 @@ Public Class frmNMess
         With pw
             G_immagini(G_indimg, 0) = posiz
             nomeimg = apri_img.SafeFileName
-            ' The temporary name is "imma" plus the caret position plus the last four characters
-            ' of the file name. For example "foto.jpg" at position 12 gives "imma12.jpg". Two
-            ' inserts at the same position produce the same name.
+            ' The temporary name is "imma" plus the caret position, "_", the number of pictures
+            ' inserted so far and the last four characters of the file name. For example
+            ' "foto.jpg" at position 12, as the third picture, gives "imma12_3.jpg".
             nomeimg = Mid(nomeimg, Len(nomeimg) - 3, 4)
             strapp = posiz.ToString
             strapp = Trim(strapp)
-            nomeimg = "imma" & strapp & nomeimg
+            G_imgcount = G_imgcount + 1
+            nomeimg = "imma" & strapp & "_" & G_imgcount & nomeimg
             .Image = img ' the picture put on the clipboard: Mono's clipboard holds none
             esten = apri_img.SafeFileName
             ' esten is the file name's extension in lower case. For example "FOTO.JPEG" gives

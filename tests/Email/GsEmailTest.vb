@@ -39,6 +39,7 @@ Public Class GsEmailTest
         File.WriteAllText("offerta.txt", "listino")
         Call New Drawing.Bitmap(8, 8).Save("foto.png", Drawing.Imaging.ImageFormat.Png)
         Call New Drawing.Bitmap(8, 8).Save("LOGO.JPEG", Drawing.Imaging.ImageFormat.Jpeg)
+        Call New Drawing.Bitmap(16, 16).Save("mappa.png", Drawing.Imaging.ImageFormat.Png)
         Dim sent As List(Of String) = Nothing
         Dim texts As List(Of String) = Ui.Run(Sub() Premi(f, "btn_nuovo"), DialogResult.OK,
             Sub(d As Form)
@@ -48,7 +49,8 @@ Public Class GsEmailTest
                 Dim allega As OpenFileDialog = Componente(d, "dlgApri")
                 allega.FileName = Path.Combine(Root, "offerta.txt")
                 GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(allega, New Object() {New ComponentModel.CancelEventArgs()})
-                For Each img As String In {"foto.png", "LOGO.JPEG"}
+                ' Three pictures at the same caret position, each with its own file.
+                For Each img As String In {"foto.png", "LOGO.JPEG", "mappa.png"}
                     Ui.Run(Sub() Componente(d, "mnu_insimg").PerformClick(), DialogResult.OK, Sub(x) Choose(Componente(d, "apri_img"), Path.Combine(Root, img)))
                 Next
                 sent = Ui.Run(Sub() Premi(d, "btn_Invia"))
@@ -61,7 +63,8 @@ Public Class GsEmailTest
         Assert.Contains("Subject: Offerta", mail)
         Assert.Contains("From: ""Io"" <io@example.com>", mail)
         Assert.Contains("filename=offerta.txt", mail)
-        Assert.Equal(2, Text.RegularExpressions.Regex.Matches(mail, "content-disposition: inline").Count)
+        Assert.Equal(3, Text.RegularExpressions.Regex.Matches(mail, "content-disposition: inline").Count)
+        Assert.Equal(3, Text.RegularExpressions.Regex.Matches(mail, "content-id: <[^>]*>", Text.RegularExpressions.RegexOptions.IgnoreCase).Cast(Of Text.RegularExpressions.Match)().Select(Function(m) m.Value).Distinct().Count())
         Dim t As DataTable = Rows(Crmdb, "SELECT MB_UTENTE, MB_ACCOUNT, MB_DAA, MB_OGGETTO, MB_CC, MB_ALLEGATI, EM_TIPO FROM MAILBOX")
         Assert.Equal(New Object() {"admin", Indirizzo, Indirizzo, "Offerta", "tu@example.com", "c:\brinebex.net\email\allegati\offerta.txt;", "INVIATA"}, t.Rows(0).ItemArray)
 
