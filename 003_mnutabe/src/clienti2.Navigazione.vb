@@ -217,15 +217,15 @@ Partial Class clienti2
             btnCancel.Enabled = True
             grd_uso.DataSource = Nothing
             Me.Servizi_DS.Clear()
-            ' Unlike numrec, this branch fills the grids without checking that the client code is
-            ' numeric.
+            ' As in numrec, the grids are filled only for a numeric client code: an empty table
+            ' leaves the code blank.
             lblNavLocation.Text = (CLIENTIBindingSource.Position + 1) & " di " & CLIENTIBindingSource.Count.ToString
-            Me.SERVIZITableAdapter.FillCODCLI(Me.Servizi_DS.SERVIZI, CType(editCODCLI.Text, Integer?))
+            If IsNumeric(editCODCLI.Text) Then Me.SERVIZITableAdapter.FillCODCLI(Me.Servizi_DS.SERVIZI, CType(editCODCLI.Text, Integer?))
             grd_uso.DataSource = SERVIZIBindingSource
             grd_uso.Refresh()
             grd_propos.DataSource = Nothing
             Serpro_DS.Clear()
-            Me.SERPROTableAdapter.FillCODCLI(Me.Serpro_DS.SERPRO, CType(editCODCLI.Text, Integer?))
+            If IsNumeric(editCODCLI.Text) Then Me.SERPROTableAdapter.FillCODCLI(Me.Serpro_DS.SERPRO, CType(editCODCLI.Text, Integer?))
             grd_propos.DataSource = SERPROBindingSource
             grd_propos.Refresh()
         End If

@@ -17,7 +17,7 @@ Partial Public Class clienti2
 
     End Sub
     Private Sub stampa()
-        If G_clivis = False Then
+        If G_clivis = False Or IsNumeric(editCODCLI.Text) = False Then
             MsgBox("Nulla da stampare", , "A T T E N Z I O N E")
             Exit Sub
         End If

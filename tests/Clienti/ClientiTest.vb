@@ -232,6 +232,16 @@ Public Class ClientiTest
         Assert.Equal({"Selezione codice errata"}, shown)
     End Sub
 
+    ''' <summary>Visualizza over an empty table leaves the code blank; the prospect print says there is nothing to print.</summary>
+    <Fact>
+    Public Sub ProspectPrintWithNoCustomerOpensNoReport()
+        VerificaDb()
+        Dim f = Apri(Of mnu_tabe.clienti2)()
+        f.btn_load.PerformClick()
+        Assert.Equal("0 di 0", f.lblNavLocation.Text)
+        Assert.Equal({"Nulla da stampare"}, Ui.Run(Sub() f.btn_stampa.PerformClick()))
+    End Sub
+
     <Fact>
     Public Sub ProspectSheetFillsStProspAndSttemp()
         VerificaDb()
