@@ -6,10 +6,11 @@ Partial Public Class clienti2
 
     ''' <summary>
     ''' stampa fills the temporary tables before the report opens. When no customer is shown it only
-    ''' warns and returns, and the report still opens over whatever the tables held before.
+    ''' warns and returns, and the report is not opened.
     ''' </summary>
     Private Sub btn_stampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_stampa.Click
         stampa()
+        If G_clivis = False Or IsNumeric(editCODCLI.Text) = False Then Exit Sub
         Dim DOC = New st_documento
         DOC.P_titrep = "Stampa Prospect"
         DOC.P_nomerep = "st_prosp.rpt"

@@ -232,11 +232,15 @@ Public Class ClientiTest
         Assert.Equal({"Selezione codice errata"}, shown)
     End Sub
 
-    ''' <summary>Visualizza over an empty table leaves the code blank; the prospect print says there is nothing to print.</summary>
+    ''' <summary>
+    ''' With no customer shown, and in Visualizza over an empty table (the code left blank), the prospect print
+    ''' says there is nothing to print and opens no report.
+    ''' </summary>
     <Fact>
     Public Sub ProspectPrintWithNoCustomerOpensNoReport()
         VerificaDb()
         Dim f = Apri(Of mnu_tabe.clienti2)()
+        Assert.Empty(Print(Sub() f.btn_stampa.PerformClick()))
         f.btn_load.PerformClick()
         Assert.Equal("0 di 0", f.lblNavLocation.Text)
         Assert.Equal({"Nulla da stampare"}, Ui.Run(Sub() f.btn_stampa.PerformClick()))
