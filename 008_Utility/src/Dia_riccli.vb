@@ -339,10 +339,12 @@ Public Class Dia_riccli
             End If
         End If
         If Trim(editINDCLI.Text) <> "" Then
+            ' Quotes are doubled and LIKE's wildcards bracketed, so "Via dell'Orso" is searched as typed.
+            Dim ind As String = System.Text.RegularExpressions.Regex.Replace(Replace(Trim(editINDCLI.Text), "'", "''"), "[\[\]\*%]", "[$0]")
             If Trim(vw1) = "" Then
-                vw1 = "(INDCLI LIKE '%" & Trim(editINDCLI.Text) & "%')"
+                vw1 = "(INDCLI LIKE '%" & ind & "%')"
             Else
-                vw1 = vw1 & " AND (INDCLI LIKE '%" & Trim(editINDCLI.Text) & "%')"
+                vw1 = vw1 & " AND (INDCLI LIKE '%" & ind & "%')"
             End If
         End If
         If Trim(editCITCLI.Text) <> "" Then

@@ -56,6 +56,22 @@ Public Class RiccliTest
         caller.Close()
     End Sub
 
+    ''' <summary>An apostrophe in the address searched is text to find.</summary>
+    <Fact>
+    Public Sub SearchesTextWithAnApostrophe()
+        VerificaDb()
+        AddCustomer(4, "Rossi Mario", "Roma", "00100", "RM", "")
+        Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI, CITCLI, INDCLI, TIPO) VALUES (?,?,?,?,?)", 5, "Bianchi", "Sant'Angelo", "Via dell'Orso 1", "Ente d'ambito")
+        Dim d As New Utility.Dia_riccli With {.AZI_codice = "01", .AZI_user = "admin"}
+        d.Show()
+        Dim field = Function(n As String) d.Controls.Find(n, True)(0)
+        Dim g As DataGridView = field("grd_clienti")
+        field("editINDCLI").Text = "dell'Orso"
+        CType(field("ToolStrip1"), ToolStrip).Items("btn_cerca").PerformClick()
+        Assert.Equal({"Bianchi"}, g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("RAGCLI").Value)))
+        d.Close()
+    End Sub
+
     <Fact>
     Public Sub ChecksTheVatNumberWhenItsFieldIsLeft()
         VerificaDb()
