@@ -310,7 +310,7 @@ Public Class Dia_riccli
     Private Sub cercacli()
         Dim vw1 As String = ""
         If Trim(editCL_TIPO.Text) <> "" Then
-            vw1 = "(TIPO ='" & Trim(editCL_TIPO.Text) & "')"
+            vw1 = "(TIPO ='" & Replace(Trim(editCL_TIPO.Text), "'", "''") & "')"
         End If
         If Trim(editRAGCLI.Text) <> "" Then
             Dim rgc As String
@@ -348,12 +348,14 @@ Public Class Dia_riccli
             End If
         End If
         If Trim(editCITCLI.Text) <> "" Then
+            ' Quotes are doubled, so a town such as Sant'Angelo stays inside the literal.
+            Dim cit As String = Replace(Trim(editCITCLI.Text), "'", "''")
             If Trim(vw1) = "" Then
                 ' This is a prefix range. "Rom" matches "Roma" because "Roma" sorts between "Rom"
                 ' and "Romzzz".
-                vw1 = "(CITCLI >='" & Trim(editCITCLI.Text) & "' AND CITCLI <='" & Trim(editCITCLI.Text) & "zzz')"
+                vw1 = "(CITCLI >='" & cit & "' AND CITCLI <='" & cit & "zzz')"
             Else
-                vw1 = vw1 & " AND (CITCLI >='" & Trim(editCITCLI.Text) & "' AND CITCLI <='" & Trim(editCITCLI.Text) & "zzz')"
+                vw1 = vw1 & " AND (CITCLI >='" & cit & "' AND CITCLI <='" & cit & "zzz')"
             End If
         End If
         If Trim(editCAP.Text) <> "" Then

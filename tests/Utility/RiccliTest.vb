@@ -56,7 +56,7 @@ Public Class RiccliTest
         caller.Close()
     End Sub
 
-    ''' <summary>An apostrophe in the address searched is text to find.</summary>
+    ''' <summary>An apostrophe in the address, the town or the type searched is text to find.</summary>
     <Fact>
     Public Sub SearchesTextWithAnApostrophe()
         VerificaDb()
@@ -67,6 +67,10 @@ Public Class RiccliTest
         Dim field = Function(n As String) d.Controls.Find(n, True)(0)
         Dim g As DataGridView = field("grd_clienti")
         field("editINDCLI").Text = "dell'Orso"
+        CType(field("ToolStrip1"), ToolStrip).Items("btn_cerca").PerformClick()
+        Assert.Equal({"Bianchi"}, g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("RAGCLI").Value)))
+        field("editCITCLI").Text = "Sant'A"
+        field("editCL_TIPO").Text = "Ente d'ambito"
         CType(field("ToolStrip1"), ToolStrip).Items("btn_cerca").PerformClick()
         Assert.Equal({"Bianchi"}, g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("RAGCLI").Value)))
         d.Close()
