@@ -56,9 +56,10 @@ Public Class gs_mail_file
         stb00.Panels("SB_utente").Text = AZI_User
         stb00.Panels("slblMess").Text = ""
 
-        ' regmail saves MB_UTENTE from this combo's text, while leggi_mail and FillLEGGIMAIL
-        ' filter on AZI_User. Setting both to the same value here keeps saved mail visible. The
-        ' combo is disabled in the designer, so the user cannot change it.
+        ' A new message saves MB_UTENTE from this combo's text (NewMessage.AZI_User), while
+        ' leggi_mail, FillLEGGIMAIL and the received rows use AZI_User. Setting both to the same
+        ' value here keeps saved mail visible. The combo is disabled in the designer, so the user
+        ' cannot change it.
         edit_UTENTE.Text = AZI_User
 
         leggi_account()
