@@ -416,7 +416,8 @@ Public Class frmNMess
             oggetto = "I00000" & P_idmail.ToString
             oggetto = Mid(oggetto, Len(oggetto) - 6 + 1, 6)
             est = G_immagini(i, 1)
-            est = Mid(est, 22, Len(est) - 21)
+            ' The folder "C:\brinebex.net\email\tmp\" is 26 characters, so the file name starts at 27.
+            est = Mid(est, 27, Len(est) - 26)
             oggetto = oggetto & est
             My.Computer.FileSystem.CopyFile(G_immagini(i, 1), "c:\brinebex.net\email\img\" & oggetto)
         Next i

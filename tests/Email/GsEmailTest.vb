@@ -67,6 +67,8 @@ Public Class GsEmailTest
         Assert.Equal(3, Text.RegularExpressions.Regex.Matches(mail, "content-id: <[^>]*>", Text.RegularExpressions.RegexOptions.IgnoreCase).Cast(Of Text.RegularExpressions.Match)().Select(Function(m) m.Value).Distinct().Count())
         Dim t As DataTable = Rows(Crmdb, "SELECT MB_UTENTE, MB_ACCOUNT, MB_DAA, MB_OGGETTO, MB_CC, MB_ALLEGATI, EM_TIPO FROM MAILBOX")
         Assert.Equal(New Object() {"admin", Indirizzo, Indirizzo, "Offerta", "tu@example.com", "c:\brinebex.net\email\allegati\offerta.txt;", "INVIATA"}, t.Rows(0).ItemArray)
+        ' The pictures are kept under the message's id, in the folder img.
+        Assert.Equal(3, Directory.GetFiles(Root).Count(Function(n) Path.GetFileName(n).StartsWith("c:\brinebex.net\email\img\000001imma")))
 
         ' Posta inviata lists it; a click shows it, its text read back from the file the sending saved.
         ' A row saved without a CCN (null) shows an empty one.
