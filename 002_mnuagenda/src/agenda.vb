@@ -518,6 +518,8 @@ Public Class agenda
                     If PLANBindingSource.Count > 0 Then
 
                         toIns = ""
+                        ' Reset for each day, as in the month view.
+                        precIns = ""
                         For j = 1 To PLANBindingSource.Count
                             ' The edit text boxes are bound to the current row of their binding
                             ' source, so they serve as field readers. After MoveNext they show the

@@ -61,6 +61,15 @@ Public Class AgendaTest
         Assert.Equal({"st_appgio2.rpt", "st_appset2.rpt"}, Report)
     End Sub
 
+    <Fact>
+    Public Sub LaSettimanaMostraIlGiornoDopoUnaPrenotazioneSpostata()
+        ' The appointment of 05/02/2024 at 16:00, moved to 11:00 of the next day: its booking keeps the key of the 5th.
+        Prenotazioni({4, "202403616:00", 5, "2024020611:00", "2024020612:00", "Spostato"})
+        Dim f As mnu_agenda.agenda = Agenda()
+        f.fl_settimana.Checked = True
+        Assert.Equal("11:00 Demo" & vbCr & vbCr, f.grd_plan(1, 1).Value)
+    End Sub
+
     ''' <summary>Prenotazioni, and on 05/02/2024 a note at 08:00 and appointments at 10:00 and 12:00: the day view, profile Mario.</summary>
     Private Function Giorno() As mnu_agenda.agenda
         Prenotazioni({4, "202403608:00", 0, "2024020508:00", "2024020508:15", "Richiamare"},
