@@ -1188,6 +1188,7 @@ Public Class st_elaborati
         Cmd.Dispose()
         Lr1.Close()
         Lr1.Dispose()
+        Cn.Close()
 
         cmd1.Dispose()
         Cn1.Close()
@@ -1246,6 +1247,7 @@ Public Class st_elaborati
         cmd.Dispose()
         Lr.Close()
         Lr.Dispose()
+        Cn.Close()
         Return (Blocco)
 
     End Function
