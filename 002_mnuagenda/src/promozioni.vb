@@ -312,10 +312,11 @@ Public Class promozioni
             While (sqlReader.Read())
                 'se la ragione sociale è valida lo aggiungo come nuovo cliente
                 If IsDBNull(sqlReader("RAGCLI")) = False Then
-                    PROMOINVIATE_DS.PROMOINVIATE.Rows.Add(Trim(editCODPRO.Text) & Trim(sqlReader("CODCLI"))) ' as AddNew, which Mono's grid can't follow
-                    ' The row key is the promotion code followed by the client code as text. For
-                    ' example, code "12" and client 345 give "12345".
-                    grd_clienti("ID", xRow).Value = Trim(editCODPRO.Text) & Trim(sqlReader("CODCLI"))
+                    PROMOINVIATE_DS.PROMOINVIATE.Rows.Add(Trim(editCODPRO.Text) & Format(sqlReader("CODCLI"), "000000")) ' as AddNew, which Mono's grid can't follow
+                    ' The row key is the promotion code followed by the client code in six digits.
+                    ' For example, code "12" and client 345 give "12000345", and code "1" with
+                    ' client 2345 can't give the same key.
+                    grd_clienti("ID", xRow).Value = Trim(editCODPRO.Text) & Format(sqlReader("CODCLI"), "000000")
                     ' This and the cells below are unbound, so they live only in the grid. Only
                     ' PR_CLI, PR_NOME, id, PR_RISPOSTA and PR_NOTE reach PROMOINVIATE when the
                     ' list is saved.
@@ -1200,23 +1201,24 @@ Public Class promozioni
         stRiga = "</Row>"
         PrintLine(2, stRiga)
         'contenuto
+        ' Each value is escaped, so a name such as "Rossi & Figli" keeps the file well formed.
         For i = 0 To nRighe - 2
             stRiga = "<Row>"
             PrintLine(2, stRiga)
 
-            stRiga = "<Cell><Data ss:Type='String'>" & grd_clienti("RAGCLI", i).Value & "</Data></Cell>"
+            stRiga = "<Cell><Data ss:Type='String'>" & System.Security.SecurityElement.Escape(grd_clienti("RAGCLI", i).Value & "") & "</Data></Cell>"
             PrintLine(2, stRiga)
-            stRiga = "<Cell><Data ss:Type='String'>" & grd_clienti("INDCLI", i).Value & "</Data></Cell>"
+            stRiga = "<Cell><Data ss:Type='String'>" & System.Security.SecurityElement.Escape(grd_clienti("INDCLI", i).Value & "") & "</Data></Cell>"
             PrintLine(2, stRiga)
-            stRiga = "<Cell><Data ss:Type='String'>" & grd_clienti("CITCLI", i).Value & "</Data></Cell>"
+            stRiga = "<Cell><Data ss:Type='String'>" & System.Security.SecurityElement.Escape(grd_clienti("CITCLI", i).Value & "") & "</Data></Cell>"
             PrintLine(2, stRiga)
-            stRiga = "<Cell><Data ss:Type='String'>" & grd_clienti("PR", i).Value & "</Data></Cell>"
+            stRiga = "<Cell><Data ss:Type='String'>" & System.Security.SecurityElement.Escape(grd_clienti("PR", i).Value & "") & "</Data></Cell>"
             PrintLine(2, stRiga)
-            stRiga = "<Cell><Data ss:Type='String'>" & grd_clienti("TELUFF", i).Value & "</Data></Cell>"
+            stRiga = "<Cell><Data ss:Type='String'>" & System.Security.SecurityElement.Escape(grd_clienti("TELUFF", i).Value & "") & "</Data></Cell>"
             PrintLine(2, stRiga)
-            stRiga = "<Cell><Data ss:Type='String'>" & grd_clienti("CELLUFF", i).Value & "</Data></Cell>"
+            stRiga = "<Cell><Data ss:Type='String'>" & System.Security.SecurityElement.Escape(grd_clienti("CELLUFF", i).Value & "") & "</Data></Cell>"
             PrintLine(2, stRiga)
-            stRiga = "<Cell><Data ss:Type='String'>" & grd_clienti("EMAIL", i).Value & "</Data></Cell>"
+            stRiga = "<Cell><Data ss:Type='String'>" & System.Security.SecurityElement.Escape(grd_clienti("EMAIL", i).Value & "") & "</Data></Cell>"
             PrintLine(2, stRiga)
             stRiga = "</Row>"
             PrintLine(2, stRiga)

@@ -14,7 +14,7 @@ Public Class PromozioniClientiTest
         Exec(Crmdb, "INSERT INTO GEO_COMUNI (COMUNE, CAP, SIGLA) VALUES ('ROMA', '00100', 'RM')")
         Exec(Crmdb, "INSERT INTO SERVIZI (SER, SERDES, SERCOD, SERCLI) SELECT 'SITO', 'Sito web', 1, CODCLI FROM CLIENTI")
         Exec(Crmdb, "UPDATE CLIENTI SET CITCLI = 'ROMA', TIPO = 'Azienda', SETTORE = 'Edilizia', FASCIA = 1, PR = 'RM', SODDISF = 'Bassa'")
-        Exec(Crmdb, "UPDATE CLIENTI SET SODDISF = 'Alta' WHERE CODCLI = 5")
+        Exec(Crmdb, "UPDATE CLIENTI SET SODDISF = 'Alta', INDCLI = 'Via Rossi & C. <2>' WHERE CODCLI = 5")
         Dim f As mnu_agenda.promozioni = Apri(New mnu_agenda.promozioni)
         Assert.Equal({"Selezionare una promozione"}, Ui.Run(Sub() f.btn_ricerca.PerformClick()))
         Dim aperta As Boolean
@@ -40,7 +40,7 @@ Public Class PromozioniClientiTest
         f.editSODDISF.Text = ""
         nuova("Autunno", New Date(2025, 10, 7), {})
         Assert.Equal(New Object() {1, "Primavera", New Date(2024, 3, 7), 2, "Autunno", New Date(2025, 10, 7)}, Valori(Crmdb, "SELECT ID, PROM_NOME, PROM_DATA FROM TB_PROMO ORDER BY ID"))
-        Assert.Equal(New Object() {15, 5, "Primavera", 25, 5, "Autunno", 26, 6, "Autunno"}, Valori(Crmdb, "SELECT id, PR_CLI, PR_NOME FROM PROMOINVIATE ORDER BY id"))
+        Assert.Equal(New Object() {1000005, 5, "Primavera", 2000005, 5, "Autunno", 2000006, 6, "Autunno"}, Valori(Crmdb, "SELECT id, PR_CLI, PR_NOME FROM PROMOINVIATE ORDER BY id"))
         f.editPROMO.Text = "Autunno"
         f.btn_ricerca.PerformClick()
         Assert.Equal({"Rossi Srl", "Bianchi Spa", "2"}, {f.grd_clienti("RAGCLI", 0).Value, f.grd_clienti("RAGCLI", 1).Value, f.editNUMCLI.Text})
@@ -78,7 +78,9 @@ Public Class PromozioniClientiTest
                                                                salva.FileName = Path.Combine(Root, "lista")
                                                                CType(GetType(FileDialog).GetField("form", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(salva), Form).DialogResult = DialogResult.OK
                                                            End Sub)
-        Assert.Contains("Rossi Srl", File.ReadAllText(Path.Combine(Root, "lista.xml")))
+        Dim lista As New Xml.XmlDocument
+        lista.Load(Path.Combine(Root, "lista.xml"))
+        Assert.Contains("Rossi SrlVia Rossi & C. <2>ROMA", lista.DocumentElement.InnerText)
         Stampa(Sub() f.btn_stampa.PerformClick())
         Assert.Equal(New Object() {5, "Rossi Srl", "ROMA", "rossi@example.org"}, Valori(Stampe, "SELECT ST_CODCLI, ST_RAGCLI, ST_CITCLI, ST_EMAIL FROM ST_PROMO"))
         Assert.Equal({"st_promoinviate.rpt"}, Report)
@@ -93,5 +95,26 @@ Public Class PromozioniClientiTest
         Assert.Equal({"1", "Promozione: Primavera"}, {f.editCODPRO.Text, doppio()})
         F3(f.editPROMO, Riga("Primavera"))
         Assert.Equal("Promozione: Primavera", doppio())
+    End Sub
+
+    <Fact>
+    Public Sub PromozioniEClientiDiversiHannoRigheDiverse()
+        Exec(Crmdb, "INSERT INTO CLIENTI (CODCLI, RAGCLI) VALUES (25, 'Verdi Snc')")
+        Exec(Crmdb, "UPDATE CLIENTI SET PR = 'RM'")
+        Dim f As mnu_agenda.promozioni = Apri(New mnu_agenda.promozioni)
+        ' Promotions 1 and 12, each to every client: 1 with client 25 and 12 with client 5 are two rows.
+        For Each nome As String In {"Primavera", "Natale"}
+            Ui.Run(Sub() f.btn_nuovo.PerformClick(), onDialog:=Sub(d)
+                                                                   Dim p As mnu_agenda.instbpromo = d
+                                                                   p.editPROM_NOME.Text = nome
+                                                                   p.dt1.Value = New Date(2024, 12, 1)
+                                                                   p.btn_salva.PerformClick()
+                                                               End Sub)
+            f.editPR.Text = "RM"
+            f.btn_search.PerformClick()
+            f.btn_salva.PerformClick()
+            If nome = "Primavera" Then Exec(Crmdb, "INSERT INTO TB_PROMO (ID, PROM_NOME) VALUES (11, 'Vecchia')")
+        Next
+        Assert.Equal(New Object() {5, 6, 25, 5, 6, 25}, Valori(Crmdb, "SELECT PR_CLI FROM PROMOINVIATE ORDER BY PR_NOME DESC, PR_CLI"))
     End Sub
 End Class
